@@ -1,0 +1,4 @@
+Partial Class Devices
+    Inherits MetroFramework.Forms.MetroForm
+
+End Class

@@ -1,0 +1,7 @@
+Imports System.Timers
+Imports System.Drawing.Printing
+Imports EasyModbus
+Partial Public Class MainForm
+    Inherits MetroFramework.Forms.MetroForm
+
+End Class

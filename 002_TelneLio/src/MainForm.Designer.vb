@@ -1,0 +1,57 @@
+Partial Class MainForm
+    Inherits MetroFramework.Forms.MetroForm
+
+    Friend WithEvents ImageBar As System.Windows.Forms.ImageList
+    Friend WithEvents ConnectToolTip As MetroFramework.Components.MetroToolTip
+    Friend WithEvents ToolStripLabelFile As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripLabelView As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripDropDownButton3 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripDropDownButton4 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ScopeTabPage As MetroFramework.Controls.MetroTabPage
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents EtherCATTabPage As MetroFramework.Controls.MetroTabPage
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents ProfinetTabPage As MetroFramework.Controls.MetroTabPage
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents CanOpenTabPage As MetroFramework.Controls.MetroTabPage
+    Friend WithEvents ModbusDebugTabPage As MetroFramework.Controls.MetroTabPage
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents RealTime_Charts As MetroFramework.Controls.MetroTabControl
+    Friend WithEvents ImageTree As System.Windows.Forms.ImageList
+    Friend WithEvents DeviceTreeView As System.Windows.Forms.TreeView
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents MetroContextMenu1 As MetroFramework.Controls.MetroContextMenu
+    Friend WithEvents MainMenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConnectToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DisconnectToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeviceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ModbusDebugToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DevicesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WindowsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MaximizedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConnectionParametersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScopeToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FirmwareUpgradeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ParametersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadFromFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveToFileToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SaveToEEPROMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LibraryVersionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MotorDetailsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents WELVINIA550TreeView As System.Windows.Forms.TreeView
+    Friend WithEvents DeviceGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents ConnectionPanel As MetroFramework.Controls.MetroPanel
+    Friend WithEvents okPictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents UpgradeButton As System.Windows.Forms.Button
+    Friend WithEvents SaveButton As System.Windows.Forms.Button
+    Friend WithEvents SettingsButton As System.Windows.Forms.Button
+    Friend WithEvents DisconnectButton As System.Windows.Forms.Button
+End Class
