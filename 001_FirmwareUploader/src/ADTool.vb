@@ -70,7 +70,7 @@ Public Class ADTool
         Select Case Nbytes
 
             Case &H1
-                Find_Dimension = &H200
+                Find_Dimension = &H400
 
             Case &H2
                 Find_Dimension = &H800

@@ -174,7 +174,7 @@ ERROR_:  ' Error Handling
             ' Slots the file never filled write 0. More than 513 value lines throw.
             For count = 0 To Validation.Length - 1
                 EthWin.m_srv.WriteSingleRegister(count, Validation(count))
-                EthWin.StatusProgressBar.Value = EthWin.StatusProgressBar.Value + 1
+                EthWin.StatusProgressBar.Value = 100 * (count + 1) / Validation.Length
             Next count
             If (Validation.Length < 0) Then
                 MsgBox("Error while saving ")

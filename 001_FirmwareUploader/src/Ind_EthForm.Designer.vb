@@ -1429,7 +1429,7 @@ Partial Class Ind_EthForm
         '
         'EthTool_ToolTip
         '
-        Me.EthTool_ToolTip.BackColor = System.Drawing.Color.Transparent
+        Me.EthTool_ToolTip.BackColor = System.Drawing.Color.White
         Me.EthTool_ToolTip.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         '
         'Ind_EthForm

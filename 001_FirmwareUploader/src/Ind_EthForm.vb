@@ -337,7 +337,7 @@ Public Class Ind_EthForm
             For i = 0 To 126 Step 2
                 ' Each pair of bytes becomes one register with the first byte high, so 0x12, 0x34
                 ' give 0x1234.
-                data_word(i / 2) = (source(i + index * 128) << 8) + source(i + 1 + index * 128)
+                data_word(i / 2) = (CType(source(i + index * 128), Integer) << 8) + source(i + 1 + index * 128)
             Next
 
             ' 64 blocks are 8192 bytes, so progress text appears once per 8 KiB while the bar

@@ -30,6 +30,7 @@ Partial Class MainWindow
         Me.SerialButton = New MetroFramework.Controls.MetroButton()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.CANButton = New MetroFramework.Controls.MetroButton()
+        Me.UploadButton = New MetroFramework.Controls.MetroButton()
         Me.TableLayoutPanel2.SuspendLayout()
         Me.TableLayoutPanel1.SuspendLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -56,6 +57,7 @@ Partial Class MainWindow
         Me.TableLayoutPanel1.Controls.Add(Me.CANButton, 2, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.IndEthButton, 0, 0)
         Me.TableLayoutPanel1.Controls.Add(Me.SerialButton, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.UploadButton, 3, 0)
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
         '
         'IndEthButton
@@ -86,6 +88,12 @@ Partial Class MainWindow
         Me.CANButton.Name = "CANButton"
         Me.CANButton.UseSelectable = True
         '
+        'UploadButton
+        '
+        resources.ApplyResources(Me.UploadButton, "UploadButton")
+        Me.UploadButton.Name = "UploadButton"
+        Me.UploadButton.UseSelectable = True
+        '
         'MainWindow
         '
         resources.ApplyResources(Me, "$this")
@@ -108,4 +116,5 @@ Partial Class MainWindow
     Friend WithEvents SerialButton As MetroFramework.Controls.MetroButton
     Friend WithEvents IndEthButton As MetroFramework.Controls.MetroButton
     Friend WithEvents CANButton As MetroFramework.Controls.MetroButton
+    Friend WithEvents UploadButton As MetroFramework.Controls.MetroButton
 End Class

@@ -1,6 +1,6 @@
 Public Class MainWindow
 
-    Private Sub UploadButton_Click(sender As Object, e As EventArgs)
+    Private Sub UploadButton_Click(sender As Object, e As EventArgs) Handles UploadButton.Click
         Dim ComForm As New COMchoice
         ComForm.Show()
     End Sub
@@ -26,7 +26,7 @@ Public Class MainWindow
 
         ' Runs the CAN uploader as its own process with argument LOAD; if it cannot be found,
         ' Process.Start throws and nothing catches it.
-        System.Diagnostics.Process.Start("CanFW_Uploader", "LOAD")
+        System.Diagnostics.Process.Start("CanFW_Uploader.exe", "LOAD")
 
     End Sub
 End Class

@@ -27,9 +27,9 @@ Public Class Upload
             ' With an empty list the index is -1 and the exception below is raised.
             M_PortComboBox.SelectedItem = M_PortComboBox.Items.Item(M_PortComboBox.Items.Count - 1) 'ultima della lista
         Catch ex As Exception
-            ' The match is on the exact message text. Any other exception is ignored and the
+            ' The match is on the exception type. Any other exception is ignored and the
             ' method just ends.
-            If (ex.Message = "InvalidArgument=Valore di '-1' non valido per 'index'" Or ex.Message = "Il valore non può essere null." & vbCrLf & "Nome parametro: PortName") Then
+            If (TypeOf ex Is ArgumentOutOfRangeException Or TypeOf ex Is ArgumentNullException) Then
                 MsgBox("No COM port detected")
                 Return
             End If
@@ -251,7 +251,7 @@ Public Class Upload
         Try
             m_srv = New EasyModbus.ModbusClient(M_PortComboBox.SelectedItem)
         Catch ex As Exception
-            If ex.Message = "Il valore non può essere null." & vbCrLf & "Nome parametro: PortName" Then
+            If TypeOf ex Is ArgumentNullException Then
                 MsgBox("No COM port detected")
                 Return
             End If

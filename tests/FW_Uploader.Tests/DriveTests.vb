@@ -1,0 +1,161 @@
+Imports System.IO
+Imports Firmware_Uploader
+
+''' <summary>The jobs that talk to a drive, against build/DriveStandIn.exe.</summary>
+Public Class DriveTests
+    Implements IDisposable
+
+    Private Const ModbusPort As String = "15020"
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        CloseAll()
+    End Sub
+
+    Private Shared Function EthForm(page As Func(Of Ind_EthForm, TabPage)) As Ind_EthForm
+        Dim frm As New Ind_EthForm
+        frm.Show()
+        frm.MetroTabControl1.SelectedTab = page(frm)
+        frm.TCP_Port.Text = ModbusPort
+        frm.TransferWaitingTime = 100
+        frm.Start_IP.Text = "127.0.0.1"
+        frm.Last_IP.Text = "127.0.0.1"
+        frm.ManualSelButton.PerformClick()
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub ModTcpFormUploadsTheFirmwareToOneDrive()
+        Dim dir = NewFolder()
+        Dim fw = Path.Combine(dir, "fw.bin")
+        File.WriteAllBytes(fw, Image(128 * 20))
+        Using drive As New StandIn(dir, "--modbus", ModbusPort, "--http", "0", "--can", "0")
+            Reset(fw)
+            Dim frm As New Mod_TCPForm
+            frm.Show()
+            frm.TCP_AddressIP.Text = "127.0.0.1"
+            frm.TCP_Port.Text = ModbusPort
+            frm.FileSel.PerformClick()
+            frm.Connect.PerformClick()
+            frm.BootMode.PerformClick()
+            frm.Start.PerformClick()
+            Assert.True(WaitFor(Function() File.Exists(drive.Received), 20))
+            Assert.Equal(File.ReadAllBytes(fw), File.ReadAllBytes(drive.Received))
+            Assert.Contains("W 517 1", drive.Lines())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IndEthFormUploadsTheFirmwareToTheSelectedDrives()
+        Dim dir = NewFolder()
+        Dim fw = Path.Combine(dir, "fw.bin")
+        File.WriteAllBytes(fw, Image(128 * 20))
+        Using drive As New StandIn(dir, "--modbus", ModbusPort, "--http", "0", "--can", "0")
+            Reset(fw)
+            Dim frm = EthForm(Function(f) f.ModbusTCPTabPage)
+            frm.FileSel.PerformClick()
+            frm.Start.PerformClick()
+            Assert.True(WaitFor(Function() File.Exists(drive.Received), 30))
+            Assert.Equal(File.ReadAllBytes(fw), File.ReadAllBytes(drive.Received))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IndEthFormDownloadsAParameterFileAndSavesItToFlash()
+        Dim dir = NewFolder()
+        Dim prm = Path.Combine(dir, "drive.prm")
+        File.WriteAllLines(prm, {"[PARAMETERS]"}.Concat(Enumerable.Range(0, 513).Select(Function(i) "P" & i & "=" & (i * 7 + 1) & ";parameter " & i)).Concat({"[INFO]", "Model=X"}))
+        Using drive As New StandIn(dir, "--modbus", ModbusPort, "--http", "0", "--can", "0")
+            Reset(prm)
+            Dim frm = EthForm(Function(f) f.ModbusTCPTabPage)
+            frm.TransferTypeComboBox.SelectedItem = "Parameters"
+            frm.SaveCheckBox.Checked = True
+            frm.FileSel.PerformClick()
+            frm.Start.PerformClick()
+            Assert.True(WaitFor(Function() frm.TextBox.Text.Contains("Parameters Saved"), 30))
+            Dim writes = drive.Lines().Where(Function(l) l.StartsWith("W ")).ToList()
+            Assert.Equal(Enumerable.Range(0, 513).Select(Function(i) "W " & i & " " & (i * 7 + 1)), writes.Take(513))
+            Assert.Equal({"W 514 0", "W 514 1"}, writes.Skip(513))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IndEthFormRefusesAParameterFileForAFirmwareTransfer()
+        Dim dir = NewFolder()
+        Dim prm = Path.Combine(dir, "drive.prm")
+        File.WriteAllText(prm, "P0=1")
+        Reset(prm)
+        Dim frm = EthForm(Function(f) f.ModbusTCPTabPage)
+        frm.TransferTypeComboBox.SelectedItem = "Parameters"
+        frm.FileSel.PerformClick()
+        frm.TransferTypeComboBox.SelectedItem = "Firmware"
+        frm.Start.PerformClick()
+        Assert.True(WaitFor(Function() Messages.Contains("Non-Compliant File"), 5))
+        Assert.False(frm.M_CONNECTED)
+    End Sub
+
+    <Fact>
+    Public Sub IndEthFormSendsTheNetxZipOverHttpAndResetsTheDrive()
+        ' The HTTP transfer uses the drive's port 80 (the address has no port).
+        Dim dir = NewFolder()
+        Dim zip = Path.Combine(dir, "netx.zip")
+        File.WriteAllBytes(zip, Image(5000))
+        Using drive As New StandIn(dir, "--modbus", "0", "--http", "80", "--can", "0")
+            Reset(zip)
+            Dim frm = EthForm(Function(f) f.HTTPTabPage)
+            frm.HttpFileSel.PerformClick()
+            frm.TransferZip.PerformClick()
+            Assert.True(WaitFor(Function() frm.HttpTextBox.Text.Contains("Drive RESET"), 30))
+            Assert.Equal(File.ReadAllBytes(zip), File.ReadAllBytes(drive.Received))
+            Assert.Equal("IP:127.0.0.1 Transfer Status : OK", frm.StatusStripLabel.Text)
+            Assert.Equal("517000000", frm.DevNoLabel.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IndEthFormScanFindsTheLoopbackHostsWithNoMac()
+        Reset()
+        Dim frm As New Ind_EthForm
+        frm.Show()
+        frm.SubNETval.Text = "127.0.0."
+        frm.ScanButton.PerformClick()
+        Assert.True(WaitFor(Function() frm.StatusStripLabel.Text = "Scan Complete", 60))
+        Dim row As DataGridViewRow = Nothing
+        Assert.True(WaitFor(Function()
+                                row = frm.IpAddressList.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) CStr(r.Cells(0).Value) = "127.0.0.1")
+                                Return row IsNot Nothing
+                            End Function, 10))
+        Assert.Equal("Success", CStr(row.Cells(1).Value))
+        Assert.Equal("", CStr(row.Cells(2).Value))
+        frm.IpAddressList.ClearSelection()
+        row.Selected = True
+        frm.SelectButton.PerformClick()
+        Assert.Equal("127.0.0.1", frm.TCP_AddressIP.Text)
+    End Sub
+
+    <Fact>
+    Public Sub UploadSendsTheFirmwareThroughTheSerialBootloader()
+        Dim dir = NewFolder()
+        Dim fw = Path.Combine(dir, "fw.bin")
+        File.WriteAllBytes(fw, Image(256 * 6))
+        Dim pc = Path.Combine(dir, "ttyPC"), dev = Path.Combine(dir, "ttyDrive")
+        Dim socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & pc & " pty,raw,echo=0,link=" & dev) With {.UseShellExecute = False})
+        Try
+            Assert.True(WaitFor(Function() File.Exists(pc) AndAlso File.Exists(dev), 10))
+            Using drive As New StandIn(dir, "--modbus", "0", "--http", "0", "--can", "0", "--serial", dev)
+                Reset(fw)
+                Dim frm As New Upload
+                frm.Show()
+                frm.M_PortComboBox.Items.Add(pc)
+                frm.M_PortComboBox.SelectedItem = pc
+                frm.FileSel.PerformClick()
+                frm.BootMode.PerformClick()
+                frm.Start.PerformClick()
+                Assert.True(WaitFor(Function() Messages.Contains("Application programmed"), 30), frm.TextBox.Text & String.Join(",", Messages) & String.Join(",", drive.Lines()))
+                Assert.Equal(File.ReadAllBytes(fw), File.ReadAllBytes(drive.Received))
+                Assert.Contains("W 517 1", drive.Lines())
+            End Using
+        Finally
+            socat.Kill()
+        End Try
+    End Sub
+End Class
