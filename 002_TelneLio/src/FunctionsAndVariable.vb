@@ -252,6 +252,12 @@ Module FunctionsAndVariable
     Public Const WELVINIA_AXIS1_IN As Integer = 50
     '------------------------------------------------------------------------------------------------------------------
     Public Type As Integer
+    ' The values of Type that the Parameters pages select on.
+    Public Enum enumForms
+        Generic = 0
+        Axis1 = 1
+        Axis2 = 2
+    End Enum
 
     'WELVINIA Size Output Array 
     Public Const WELVINIA_GENERIC_OUT As Integer = 28

@@ -131,7 +131,7 @@ Public Class Homing
     End Sub
 
     Private Sub StartButton_Click(sender As Object, e As EventArgs) Handles StartButton.Click
-        Dim Output = 0
+        Dim Output As Object = 0
         If m_CONNECTED Then ''' Check connection
             Output = ReadRegisters(m_BaseOutput + 2, 1, MainForm)
             Output(0) = 0
@@ -158,7 +158,7 @@ Public Class Homing
     End Sub
 
     Private Sub StopButton_Click(sender As Object, e As EventArgs) Handles StopButton.Click
-        Dim Output = 0
+        Dim Output As Object = 0
         If m_CONNECTED Then ''' Check connection
             Output = ReadRegisters(m_BaseOutput + 2, 1, MainForm)
             Output(0) = 0

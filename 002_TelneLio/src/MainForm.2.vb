@@ -28,7 +28,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Public WithEvents COM As Ports.SerialPort
+    Public WithEvents COM As IO.Ports.SerialPort
     Public Shared RXcanMessage As ICanMessage = Nothing
     Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -41,10 +41,10 @@ Partial Public Class MainForm
         EnScope = False
 
         Dim ConfigFile As String = "Admin.txt"
-        Dim lines As String = My.Computer.FileSystem.ReadAllText(ConfigFile)
+        Dim lines As String = If(IO.File.Exists(ConfigFile), My.Computer.FileSystem.ReadAllText(ConfigFile), "")
 
         ' Only the exact file text unlocks admin mode; a trailing newline or space fails the
-        ' match. A missing file throws here. Both branches call AdvancedParam_Unlock, and Password
+        ' match. A missing file reads as empty. Both branches call AdvancedParam_Unlock, and Password
         ' decides what it unlocks.
         If lines = "MPCadmin" Then
             Password = True

@@ -163,57 +163,13 @@ Partial Public Class MainForm
                              ' While disconnected or while WELVINIATreeView is hidden, the loop only
                              ' waits and checks again.
                              If ModbusRTU.m_CONNECTED And (WELVINIATreeView.Visible = True) Then
-                                 Dim dataAX1 As ChartData = ChartFunctions.DataChartAX1(Charts_Timer.Interval)
-                                 Dim axv1 As Integer = ChartFunctions.axv
-
-                                 With RealTimeValue_Chart
-
-                                     .Series(0).Points.AddXY(axv1, dataAX1.X)
-                                     .ChartAreas("Default").AxisY.Maximum = 1.1 * dataAX1.X
-                                     .ChartAreas("Default").AxisY.Minimum = 0
-                                     .Series(1).Points.AddXY(axv1, dataAX1.Y)
-                                     ' This replaces the maximum set from X, so the axis scales to
-                                     ' 1.1 times the latest Y sample; e.g. Y = 200 gives 220.
-                                     .ChartAreas("Default").AxisY.Maximum = 1.1 * dataAX1.Y
-                                     .ChartAreas("Default").AxisY.Minimum = 0
-
-                                     ' One point is removed after each add, so each series keeps
-                                     ' at most 200 points as a sliding window.
-                                     If .Series(0).Points.Count > 200 Then .Series(0).Points.RemoveAt(0)
-                                     If .Series(1).Points.Count > 200 Then .Series(1).Points.RemoveAt(0)
-
-                                     ' The X range follows the oldest and newest kept points, so
-                                     ' the view scrolls as samples arrive.
-                                     .ChartAreas("Default").AxisX.Minimum = .Series(0).Points(0).XValue
-                                     .ChartAreas("Default").AxisX.Maximum = .Series(0).Points(.Series(0).Points.Count - 1).XValue
-
-                                     .Invalidate()
-                                 End With
-
-                                 With RealTimeValue_Chart2
-                                     .Series(0).Points.AddXY(axv1, dataAX1.MotorT)
-                                     .ChartAreas("Default").AxisY.Maximum = 1.1 * dataAX1.MotorT
-                                     .ChartAreas("Default").AxisY.Minimum = 0
-
-                                     .Series(1).Points.AddXY(axv1, dataAX1.fbaseT)
-                                     .ChartAreas("Default").AxisY.Maximum = 1.1 * dataAX1.fbaseT
-                                     .ChartAreas("Default").AxisY.Minimum = 0
-
-                                     If .Series(0).Points.Count > 200 Then .Series(0).Points.RemoveAt(0)
-                                     If .Series(1).Points.Count > 200 Then .Series(1).Points.RemoveAt(0)
-
-
-                                     .ChartAreas("Default").AxisX.Minimum = .Series(0).Points(0).XValue
-                                     .ChartAreas("Default").AxisX.Maximum = .Series(0).Points(.Series(0).Points.Count - 1).XValue
-
-                                     .Invalidate()
-                                 End With
+                                 Me.Invoke(Sub() ChartFunctions.DataChartAX1(AX1_ChartDelay))
 
                              End If
 
-                             ' Interval is read on every pass, so changing Charts_Timer.Interval
+                             ' The delay is read on every pass, so changing AX1_ChartDelay
                              ' changes the sample rate without a restart.
-                             Await Task.Delay(Charts_Timer.Interval)
+                             Await Task.Delay(AX1_ChartDelay)
                          End While
                      End Function, cancellationToken)
         End If
@@ -243,45 +199,7 @@ Partial Public Class MainForm
                              ' visible.
                              If ModbusRTU.m_CONNECTED And (WELVINIA550TreeView.Visible = True) Then
 
-                                 Dim dataAX2 As ChartData = ChartFunctions.DataChartAX2(Charts_TimerAX2.Interval)
-                                 Dim axv2 As Integer = ChartFunctions.axv2
-                                 With RealTimeValue_ChartAX2
-                                     .Series(0).Points.AddXY(axv2, dataAX2.X)
-                                     .ChartAreas("Default").AxisY.Maximum = 1.1 * dataAX2.X
-                                     .ChartAreas("Default").AxisY.Minimum = 0
-
-                                     .Series(1).Points.AddXY(axv2, dataAX2.Y)
-                                     .ChartAreas("Default").AxisY.Maximum = 1.1 * dataAX2.Y
-                                     .ChartAreas("Default").AxisY.Minimum = 0
-
-                                     If .Series(0).Points.Count > 200 Then .Series(0).Points.RemoveAt(0)
-                                     If .Series(1).Points.Count > 200 Then .Series(1).Points.RemoveAt(0)
-
-
-                                     .ChartAreas("Default").AxisX.Minimum = .Series(0).Points(0).XValue
-                                     .ChartAreas("Default").AxisX.Maximum = .Series(0).Points(.Series(0).Points.Count - 1).XValue
-
-                                     .Invalidate()
-                                 End With
-
-                                 With RealTimeValue_Chart2AX2
-                                     .Series(0).Points.AddXY(axv2, dataAX2.MotorT)
-                                     .ChartAreas("Default").AxisY.Maximum = 1.1 * dataAX2.MotorT
-                                     .ChartAreas("Default").AxisY.Minimum = 0
-
-                                     .Series(1).Points.AddXY(axv2, dataAX2.fbaseT)
-                                     .ChartAreas("Default").AxisY.Maximum = 1.1 * dataAX2.fbaseT
-                                     .ChartAreas("Default").AxisY.Minimum = 0
-
-                                     If .Series(0).Points.Count > 200 Then .Series(0).Points.RemoveAt(0)
-                                     If .Series(1).Points.Count > 200 Then .Series(1).Points.RemoveAt(0)
-
-
-                                     .ChartAreas("Default").AxisX.Minimum = .Series(0).Points(0).XValue
-                                     .ChartAreas("Default").AxisX.Maximum = .Series(0).Points(.Series(0).Points.Count - 1).XValue
-
-                                     .Invalidate()
-                                 End With
+                                 Me.Invoke(Sub() ChartFunctions.DataChartAX2(Charts_TimerAX2.Interval))
 
                              End If
 
@@ -311,7 +229,7 @@ Partial Public Class MainForm
                          While Not cancellationToken.IsCancellationRequested
                              ' Polls every 200 ms, and only while Ixxat is enabled and the CANopen
                              ' node is Operational.
-                             If IXXATEnable And my_node.state = Canopen.EnumNodeState.Operational Then
+                             If CanCOM_Active And Axis1_Outputs(38) = 5 Then
 
                                  If PALLETEnable Then
 
@@ -410,7 +328,7 @@ Partial Public Class MainForm
                 ' Text after the first ';' is dropped before splitting on '='; e.g.
                 ' "Speed=250;rpm" gives 250. CInt throws on a value that is not numeric. Data
                 ' holds 513 entries (0 to 512), so a 514th value line overflows it.
-                Temp = Split(Split(line, ";", -1, CompareMethod.Binary)(0), "=")
+                Temp = Split(Split(line, ";", -1, Microsoft.VisualBasic.CompareMethod.Binary)(0), "=")
                 Data(i) = CInt(Temp(1)) : i = i + 1 : Continue For
             End If
         Next

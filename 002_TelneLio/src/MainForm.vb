@@ -60,7 +60,7 @@ Partial Public Class MainForm
     ''' a fresh instance. It is IDisposable, so a replaced instance should be disposed.
     ''' </summary>
     Public AX1_ChartTaskCts As CancellationTokenSource
-    Public AX1_ChartDelay As Integer
+    Public AX1_ChartDelay As Integer = 100
 
     ''' <summary>
     ''' The same single-use rule applies here for axis 2. Cancelling this source leaves the axis 1

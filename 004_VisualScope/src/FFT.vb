@@ -62,7 +62,7 @@ Public Class FFT
     Public Function FPMult(ByRef Val1 As FP1000, ByRef Val2 As FP1000) As FP1000   'FP calculation Val1 * Val2
         'Since native resolution is 1000 and mult would result in 1000000, a intermediate division by 10 is required
         'before combining in order to avoid overflow.
-        FPMult.Numerator = (Val1.Numerator \ 10 * (Val2.Numerator \ 10)) \ 10
+        FPMult.Numerator = ((Val1.Numerator \ 10) * (Val2.Numerator \ 10)) \ 10
     End Function   'FPMult
 
     ''' <summary>
@@ -183,6 +183,7 @@ Public Class FFT
     End Function
 
     Private Sub FFT_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        Dim MainForm As MainForm = Owner
         Dim Child_Form As Scope
         For Each Child_Form In MainForm.MdiChildren
             ' Series 0 is never listed. The click handler skips it the same way, so the names stay
@@ -195,6 +196,7 @@ Public Class FFT
     End Sub
 
     Private Sub Ok_Button_Click(sender As Object, e As EventArgs) Handles Ok_Button.Click
+        Dim MainForm As MainForm = Owner
         Dim CF_Channel() As FPComplex = New FPComplex(256) {}, DF_Channel() As FPComplex = New FPComplex(256) {}
         Dim FFT_Window As Scope = New Scope
         Dim Mag_Channel(128) As Double, Freq_Channel(128) As Double
@@ -227,7 +229,7 @@ Public Class FFT
                         Mag_Channel(i) = (Math.Sqrt((W_R * W_R) + (W_I * W_I))) / 128
                         ' Bin spacing is 1 / (Sample_Time * 256). With Sample_Time 0.001, bin 10
                         ' lies at about 39.06.
-                        Freq_Channel(i) = ((i / Visual_Scope.MainForm.Sample_Time)) / FFT_Size
+                        Freq_Channel(i) = ((i / MainForm.Sample_Time)) / FFT_Size
                         Series_t.Points.Add(New SeriesPoint(Freq_Channel(i), Mag_Channel(i)))
                         i = i + 1
                     Loop Until i > 127
@@ -236,7 +238,7 @@ Public Class FFT
             Next
         Next
         CType(CType(FFT_Window.ChartControl_Scope.Diagram, XYDiagram).AxisX.Title, Title).Text = "Frequency (Hz)"
-        FFT_Window.MdiParent = Visual_Scope.MainForm
+        FFT_Window.MdiParent = MainForm
         FFT_Window.Show()
         Me.Close()
     End Sub

@@ -40,46 +40,46 @@ Module Functions
         Dim Fcounter As Integer = 1
         Dim Counter As Integer = 0
         Do
-            If main.Functions.Item(Counter) <> "None" And main.Functions.Item(Counter) <> "-1" Then
+            If main.Functions(Counter) <> "None" And main.Functions(Counter) <> "-1" Then
                 ' Two entries with the same channel number both add their series to the same
                 ' window.
-                Select Case main.Channels.Item(Counter)
+                Select Case main.Channels(Counter)
                     Case 1
                         Form1.MdiParent = mainf
-                        Form1.Text = "Channel " & main.Channels.Item(Counter)
+                        Form1.Text = "Channel " & main.Channels(Counter)
                         Scope.Add_Series(Form1, Fcounter, Counter)
                     Case 2
                         Form2.MdiParent = mainf
-                        Form2.Text = "Channel " & main.Channels.Item(Counter)
+                        Form2.Text = "Channel " & main.Channels(Counter)
                         Scope.Add_Series(Form2, Fcounter, Counter)
                     Case 3
                         Form3.MdiParent = mainf
-                        Form3.Text = "Channel " & main.Channels.Item(Counter)
+                        Form3.Text = "Channel " & main.Channels(Counter)
                         Scope.Add_Series(Form3, Fcounter, Counter)
                     Case 4
                         Form4.MdiParent = mainf
-                        Form4.Text = "Channel " & main.Channels.Item(Counter)
+                        Form4.Text = "Channel " & main.Channels(Counter)
                         Scope.Add_Series(Form4, Fcounter, Counter)
                     Case 5
                         Form5.MdiParent = mainf
-                        Form5.Text = "Channel " & main.Channels.Item(Counter)
+                        Form5.Text = "Channel " & main.Channels(Counter)
                         Scope.Add_Series(Form5, Fcounter, Counter)
                     Case 6
                         Form6.MdiParent = mainf
-                        Form6.Text = "Channel " & main.Channels.Item(Counter)
+                        Form6.Text = "Channel " & main.Channels(Counter)
                         Scope.Add_Series(Form6, Fcounter, Counter)
                     Case 7
                         Form7.MdiParent = mainf
-                        Form7.Text = "Channel " & main.Channels.Item(Counter)
+                        Form7.Text = "Channel " & main.Channels(Counter)
                         Scope.Add_Series(Form7, Fcounter, Counter)
                     Case 8
                         Form8.MdiParent = mainf
-                        Form8.Text = "Channel " & main.Channels.Item(Counter)
+                        Form8.Text = "Channel " & main.Channels(Counter)
                         Scope.Add_Series(Form8, Fcounter, Counter)
                 End Select
                 Fcounter = Fcounter + 1
 
-            ElseIf main.Functions.Item(Counter) = "None" Then
+            ElseIf main.Functions(Counter) = "None" Then
                 Fcounter = Fcounter + 1
             End If
             Counter = Counter + 1
@@ -261,13 +261,13 @@ Module Functions
             MainForm.Read_Version(grf)
             If MainForm.Version = "V2" Then
                 MainForm.Read_V2GRF(grf)
-                ' Only the part of the path after the last backslash goes into the window titles.
-                Filename = open.FileName.Substring(open.FileName.LastIndexOf("\") + 1)
+                ' Only the file name, without its folder, goes into the window titles.
+                Filename = IO.Path.GetFileName(grf)
                 Functions.Show_NewScope(Filename, MainForm, main)
             Else
                 MainForm.Read_OldGRF(grf)
 
-                Filename = open.FileName.Substring(open.FileName.LastIndexOf("\") + 1)
+                Filename = IO.Path.GetFileName(grf)
                 Functions.Show_NewScope(Filename, MainForm, main)
             End If
         Else
@@ -277,11 +277,11 @@ Module Functions
                 MainForm.Read_Version(OGrf)
                 If MainForm.Version = "V2" Then
                     MainForm.Read_V2GRF(OGrf)
-                    Filename = open.FileName.Substring(open.FileName.LastIndexOf("\") + 1)
+                    Filename = IO.Path.GetFileName(open.FileName)
                     Functions.Show_NewScope(Filename, MainForm, main)
                 Else
                     MainForm.Read_OldGRF(OGrf)
-                    Filename = open.FileName.Substring(open.FileName.LastIndexOf("\") + 1)
+                    Filename = IO.Path.GetFileName(open.FileName)
 
                     Functions.Show_NewScope(Filename, MainForm, main)
                 End If
@@ -295,7 +295,7 @@ Module Functions
     ''' index 0 it wraps to the last window. Every MDI child must be a Scope, because the loop
     ''' variable's type casts each one.
     ''' </summary>
-    Public Sub Activate_PrevWindow()
+    Public Sub Activate_PrevWindow(ByVal MainForm As MainForm)
         Dim ActivForm As Scope = MainForm.ActiveMdiChild
         Dim MDIForms As Scope
         Dim count As Integer = MainForm.MdiChildren.Length
@@ -314,7 +314,7 @@ Module Functions
     ''' <summary>
     ''' Moves to the window with the next TabIndex. From the last one it wraps to index 0.
     ''' </summary>
-    Public Sub Activate_NextWindow()
+    Public Sub Activate_NextWindow(ByVal MainForm As MainForm)
         Dim ActivForm As Scope = MainForm.ActiveMdiChild
         Dim MDIForms As Scope
         Dim count As Integer = MainForm.MdiChildren.Length

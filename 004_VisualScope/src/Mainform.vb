@@ -54,7 +54,7 @@ Public Class MainForm
 
         ' With "LOAD" on the command line the first .grf in the startup folder is opened
         ' maximised; at least one must exist there. GetFiles returns files in no particular order.
-        Dim files() As String = Directory.GetFiles(InitDirectory, "*.grf")
+        Dim files() As String = Directory.GetFiles(InitDirectory).Where(Function(f) Path.GetExtension(f).ToLower = ".grf").ToArray
         Dim [Char]() As String = Environment.GetCommandLineArgs
 
         For l As Integer = 0 To [Char].Length - 1
@@ -115,7 +115,7 @@ Public Class MainForm
 
             NewWindow.bar2.Visible = True
             NewWindow.bar1.Visible = True
-            Visual_Scope.Functions.Open_FL(Me, NewWindow)
+            Visual_Scope.Functions.Open_FL(NewWindow, NewWindow)
             Visual_Scope.Functions.ZoomOut_AllWindows(NewWindow)
 
         Else
@@ -268,7 +268,7 @@ Public Class MainForm
 
         Dim _StreamReader As StreamReader
         Dim Len_Check As Integer = 0
-        Dim Channel_Scope As Integer = 7
+        Dim Channel_Scope As Integer = 8
         Dim DataArrayCount As Integer = 0
 
         _StreamReader = New StreamReader(File, Encoding.[Default])
@@ -410,12 +410,12 @@ Public Class MainForm
 
         ElseIf e.Control AndAlso e.KeyCode = Keys.Left Then
 
-            Visual_Scope.Functions.Activate_PrevWindow()
+            Visual_Scope.Functions.Activate_PrevWindow(Me)
 
 
         ElseIf e.Control AndAlso e.KeyCode = Keys.Right Then
 
-            Visual_Scope.Functions.Activate_NextWindow()
+            Visual_Scope.Functions.Activate_NextWindow(Me)
 
         End If
     End Sub
@@ -601,7 +601,7 @@ Err1:
 
     Private Sub FFTButtonItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FFTButtonItem.ItemClick
         Dim FFTWin As New FFT
-        FFTWin.Show()
+        FFTWin.Show(Me)
     End Sub
 
     Private Sub SincWindow_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SincWindow.ItemClick, SyncButtonItem.ItemClick
@@ -632,11 +632,11 @@ Err1:
     End Sub
 
     Private Sub PrevButtonItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrevButtonItem.ItemClick
-        Visual_Scope.Functions.Activate_PrevWindow()
+        Visual_Scope.Functions.Activate_PrevWindow(Me)
     End Sub
 
     Private Sub NextButtonItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles NextButtonItem.ItemClick
-        Visual_Scope.Functions.Activate_NextWindow()
+        Visual_Scope.Functions.Activate_NextWindow(Me)
     End Sub
 
     Private Sub GridCheck_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GridCheck.CheckedChanged

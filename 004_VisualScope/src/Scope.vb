@@ -43,6 +43,8 @@ Public Class Scope
 
     Public Sub Add_Series(Scope As Scope, index As Integer, ind As Integer)
 
+        ' The data come from the main window that holds the chart, the one Open_FL read the file into.
+        Dim MainForm As MainForm = Scope.MdiParent
         Dim series_ As Series
         series_ = New Series(MainForm.Functions(ind), ViewType.Spline)
         CType(series_.View, SplineSeriesView).LineTensionPercent = 50
@@ -76,6 +78,7 @@ Public Class Scope
 
     Public Sub Cursor_Movement(ByVal sender As Object, ByVal e As ConstantLineMovedEventArgs) Handles ChartControl_Scope.ConstantLineMoved
 
+        Dim MainForm As MainForm = Me.MdiParent
         If Not MainForm.SyncBarItem.Checked Then
 
             If e.ConstantLine.Name = "CL_1" Then
@@ -247,6 +250,7 @@ Public Class Scope
     End Sub
 
     Private Sub chartControl_Zoom(sender As Object, e As ChartZoomEventArgs) Handles ChartControl_Scope.Zoom
+        Dim MainForm As MainForm = Me.MdiParent
         ' Zoom and scroll are only mirrored while sync is checked; otherwise each chart keeps its
         ' own range.
         If MainForm.SyncBarItem.Checked Then
@@ -256,6 +260,7 @@ Public Class Scope
 
     ' Handle Scroll event to sync scroll with other forms
     Private Sub chartControl_Scroll(sender As Object, e As ChartScrollEventArgs) Handles ChartControl_Scope.Scroll
+        Dim MainForm As MainForm = Me.MdiParent
         If MainForm.SyncBarItem.Checked Then
             SyncZoomAndScroll(CType(sender, ChartControl), e.NewXRange, e.NewYRange)
         End If
@@ -263,6 +268,7 @@ Public Class Scope
 
     ' Synchronize zoom and scroll across all child forms
     Private Sub SyncZoomAndScroll(ByVal sourceChart As ChartControl, ByVal newXRange As DevExpress.XtraCharts.RangeInfo, ByVal newYRange As DevExpress.XtraCharts.RangeInfo)
+        Dim MainForm As MainForm = Me.MdiParent
 
         ' Use OfType to take only Scope instances from MdiChildren
         For Each targetChart As DevExpress.XtraCharts.ChartControl In MainForm.MdiChildren.OfType(Of Scope)().Select(Function(sc) sc.ChartControl_Scope).ToArray()
