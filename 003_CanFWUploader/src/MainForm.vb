@@ -198,7 +198,7 @@ Public Class MainForm
 
                 'Se il messaggio viene correttamente letto inizio a convalidare il messaggio
                 ' Convalido l'ID per assicurarmi che sia il messaggio desiderato
-                If ((LastIDsent - 1536)) = CInt(NodeIDSelector.Text) Then
+                If ((LastIDsent - 1536)) = CInt(NodeIDSelector.Text) And (RXcanMessage.Identifier And &HFFFUI) <> 2020 Then
 
                     ' Devo far passare almeno due messaggi: Heartbeat di risposta e SDOresponse per poter dire che sono connesso
                     If ((RXcanMessage.Identifier And &HFFFUI) - 1408) = CInt(NodeIDSelector.Text) Then
@@ -272,7 +272,7 @@ Public Class MainForm
                 ElseIf (RXcanMessage.Identifier And &HFFFUI) = 2020 Then
                     ' LSS inquire control
                     ReceivedDATAready = True
-                    ' Reached only when LastIDsent minus 1536 differs from the selected node. 2020
+                    ' Reached for every LSS reply, also after a DeviceCheck to the selected node. 2020
                     ' is the LSS reply to requests on 0x7E5. For command 0x5E, byte 1 is the node
                     ' ID. Other inquiries return a 32-bit value in bytes 1 to 4, low byte first;
                     ' e.g. 78 56 34 12 becomes 305419896.
@@ -1661,6 +1661,15 @@ Public Class MainForm
     End Sub
     Delegate Sub BootTextCallback()
     Delegate Sub StatusBarCallBack()
+    ' Shows the bytes sent so far: Filesize counts those still to send.
+    Public Sub StatusBar()
+        If TransmissionStatusBar.InvokeRequired() Then
+            Dim WS As New StatusBarCallBack(AddressOf StatusBar)
+            Me.Invoke(WS, New Object() {})
+        Else
+            TransmissionStatusBar.Value = TransmissionStatusBar.Maximum - Filesize
+        End If
+    End Sub
     Delegate Sub AppTransferbuttonCallback()
     Public Sub AppTransferButtonEnable()
         If AppTransferButton.InvokeRequired() Then
@@ -1684,6 +1693,15 @@ Public Class MainForm
         Dim writer As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(FileName, False) 'Scrive solo il necessario non altro
         writer.WriteLine(Baud)
         writer.Close()
+
+    End Sub
+
+    Public Sub Read_MemoryFile()
+
+        Dim FileName As String = "MeM.txt"
+        If IO.File.Exists(FileName) Then
+            ListBoxBaudrate.SelectedIndex = CInt(My.Computer.FileSystem.ReadAllText(FileName))
+        End If
 
     End Sub
 

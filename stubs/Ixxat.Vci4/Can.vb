@@ -1,6 +1,6 @@
 ' Stands in for the IXXAT VCI4 driver (its .NET API) and a CAN interface in this project: the CAN line of
 ' the one interface. A channel carries its frames over a loopback TCP link to the drive stand-in (the rest
-' of the bus), 16 bytes a frame both ways: identifier (UInt32 little-endian), data length, flags (bit 0
+' of the bus; one link to each stand-in where several are named), 16 bytes a frame both ways: identifier (UInt32 little-endian), data length, flags (bit 0
 ' remote, bit 1 extended), 2 zero bytes, 8 data bytes. Frames arrive only while the line is started; a
 ' frame sent with SelfReceptionRequest also comes back to the sender's reader. With no link (stand-in not
 ' running) the line behaves as a bus with no partner: nothing arrives.
@@ -289,14 +289,15 @@ Namespace Ixxat.Vci4.Bal.Can
 
     End Class
 
-    ''' <summary>A message channel on the line: one TCP link to the drive stand-in, its reader and its writer.</summary>
+    ''' <summary>A message channel on the line: its TCP link(s) to the drive stand-in, its reader and its writer.</summary>
     Friend Class CanChannel
         Implements ICanChannel
 
         Private ReadOnly m_Reader As New CanMessageReader()
         Private ReadOnly m_Writer As CanMessageWriter
-        Private m_Link As TcpClient
-        Private m_Stream As NetworkStream
+        Private ReadOnly m_Links As New List(Of TcpClient)()
+        Private ReadOnly m_Streams As New List(Of NetworkStream)()
+        Private m_Active As Boolean
 
         Public Sub New()
             m_Writer = New CanMessageWriter(Me)
@@ -320,22 +321,26 @@ Namespace Ixxat.Vci4.Bal.Can
             Return m_Writer
         End Function
 
-        ' Opens the link. If nobody listens the channel stays open with no partner on the bus.
+        ' Opens the link, or one to each address where VCI_CAN_LINK lists several (comma separated: a bus
+        ' of several stand-in nodes). Where nobody listens the channel has no partner there.
         Public Sub Activate() Implements ICanChannel.Activate
-            If m_Link IsNot Nothing Then Exit Sub
-            Try
-                Dim link As String = LinkAddress()
-                Dim colon As Integer = link.LastIndexOf(":"c)
-                m_Link = New TcpClient()
-                m_Link.NoDelay = True
-                m_Link.Connect(link.Substring(0, colon), CInt(link.Substring(colon + 1)))
-                m_Stream = m_Link.GetStream()
-                Dim rx As New Thread(AddressOf ReceiveLoop)
-                rx.IsBackground = True
-                rx.Start(m_Stream)
-            Catch ex As Exception
-                m_Stream = Nothing
-            End Try
+            If m_Active Then Exit Sub
+            m_Active = True
+            For Each address As String In LinkAddress().Split(","c)
+                Try
+                    Dim colon As Integer = address.LastIndexOf(":"c)
+                    Dim link As New TcpClient()
+                    link.NoDelay = True
+                    m_Links.Add(link)
+                    link.Connect(address.Substring(0, colon).Trim(), CInt(address.Substring(colon + 1)))
+                    Dim stream As NetworkStream = link.GetStream()
+                    m_Streams.Add(stream)
+                    Dim rx As New Thread(AddressOf ReceiveLoop)
+                    rx.IsBackground = True
+                    rx.Start(stream)
+                Catch ex As Exception
+                End Try
+            Next
         End Sub
 
         Private Sub ReceiveLoop(ByVal stream As Object)
@@ -361,16 +366,18 @@ Namespace Ixxat.Vci4.Bal.Can
         Friend Function Send(ByVal msg As ICanMessage) As Boolean
             If Not CanControl.Started Then Return False
             Dim frame As Byte() = CanMessage.ToFrame(msg)
-            SyncLock m_Writer
-                If m_Stream Is Nothing Then Return True
-                Try
-                    m_Stream.Write(frame, 0, frame.Length)
-                Catch ex As Exception
-                    m_Stream = Nothing
-                    Return True
-                End Try
+            Dim sent As Boolean = False
+            SyncLock m_Streams
+                For Each stream As NetworkStream In m_Streams.ToArray()
+                    Try
+                        stream.Write(frame, 0, frame.Length)
+                        sent = True
+                    Catch ex As Exception
+                        m_Streams.Remove(stream)
+                    End Try
+                Next
             End SyncLock
-            If msg.SelfReceptionRequest Then
+            If sent AndAlso msg.SelfReceptionRequest Then
                 Dim echo As CanMessage = CanMessage.FromFrame(frame)
                 echo.SelfReceptionRequest = True
                 m_Reader.Add(echo)
@@ -385,8 +392,12 @@ Namespace Ixxat.Vci4.Bal.Can
         End Property
 
         Public Sub Dispose() Implements IDisposable.Dispose
-            m_Stream = Nothing
-            If m_Link IsNot Nothing Then m_Link.Close()
+            SyncLock m_Streams
+                m_Streams.Clear()
+            End SyncLock
+            For Each link As TcpClient In m_Links
+                link.Close()
+            Next
         End Sub
 
     End Class

@@ -1,7 +1,8 @@
 ' Stands in for the IXXAT VCI4 driver (its .NET API) and a CAN interface in this project: neither is to be
 ' had here. Written from the calls of TelneLio (Can_Open.vb) and CanFW_Uploader (MainForm.vb). The server
 ' lists exactly one interface; its CAN line is a loopback TCP link to the drive stand-in, at the address
-' in the environment variable VCI_CAN_LINK (host:port, default 127.0.0.1:29500).
+' in the environment variable VCI_CAN_LINK (host:port, default 127.0.0.1:29500; several, comma separated,
+' make a bus of several stand-in nodes).
 Imports System.Collections
 Imports System.Threading
 Imports Ixxat.Vci4.Bal

@@ -1,0 +1,93 @@
+Imports System.IO
+Imports CanFW_Uploader
+
+''' <summary>The jobs C1..C4, each from the program's start against the drive stand-in's CAN side.</summary>
+Public Class JobTests
+
+    Private Shared Sub Link(ParamArray ports() As Integer)
+        Environment.SetEnvironmentVariable("VCI_CAN_LINK", String.Join(",", ports.Select(Function(p) "127.0.0.1:" & p)))
+    End Sub
+
+    <Fact>
+    Public Sub C1_ListsTheInterfaceConnectsAndKeepsTheBitRate()
+        File.Delete(Path.Combine(UI.Dir, "MeM.txt"))
+        Link(35031)
+        Using standIn As New StandIn(35031, 4)
+            UI.Run(Sub(main)
+                       Assert.Equal(1, main.ListViewAvailInterfaces.Items.Count)
+                       Assert.Equal(2, main.ListBoxBaudrate.SelectedIndex)
+                       main.ListBoxBaudrate.SelectedIndex = 1
+                       main.NodeIDSelector.Value = 4
+                       main.Connect.PerformClick()
+                       Assert.Equal("Device connected", main.DirectionLabel.Text)
+                       Assert.True(main.AppTransferButton.Enabled)
+                       main.Disconnect.PerformClick()
+                       Assert.False(main.AppTransferButton.Enabled)
+                   End Sub)
+            UI.Run(Sub(main) Assert.Equal(1, main.ListBoxBaudrate.SelectedIndex))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub C2_UploadsTheBinToTheNode()
+        Link(35032)
+        Dim file = UI.Image(2000)
+        Using standIn As New StandIn(35032, 9)
+            UI.Run(Sub(main)
+                       main.NodeIDSelector.Value = 9
+                       main.Connect.PerformClick()
+                       UI.Answers.Enqueue(file)
+                       main.AppTransferButton.PerformClick()
+                       Assert.True(UI.WaitFor(Function() UI.Shown("Application Transfer Complete"), 30))
+                       Assert.Equal(IO.File.ReadAllBytes(file), IO.File.ReadAllBytes(standIn.Received))
+                       Assert.Equal(main.TransmissionStatusBar.Maximum, main.TransmissionStatusBar.Value)
+                   End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub C3_UploadsTheBinToEachNodeFromStartToFinal()
+        Link(35037, 35038, 35039)
+        Dim file = UI.Image(1500)
+        Using n11 As New StandIn(35037, 11), n12 As New StandIn(35038, 12), n13 As New StandIn(35039, 13)
+            UI.Run(Sub(main)
+                       main.MUStrip_Button.PerformClick()
+                       Dim settings = Application.OpenForms.OfType(Of MupltipleUP).Single()
+                       settings.StartNID.EditValue = 11
+                       settings.FinalNID.EditValue = 13
+                       settings.ENCheckEdit.Checked = True
+                       settings.Close()
+                       Assert.Equal("Multiple Update Enabled", main.MUStripLabel.Text)
+                       main.Connect.PerformClick()
+                       UI.Answers.Enqueue(file)
+                       main.AppTransferButton.PerformClick()
+                       Assert.True(UI.WaitFor(Function() UI.Shown("Application Transfer Complete"), 60))
+                       Assert.Equal("Multiple Update Disabled", main.MUStripLabel.Text)
+                       For Each node In {n11, n12, n13}
+                           Assert.Equal(IO.File.ReadAllBytes(file), IO.File.ReadAllBytes(node.Received))
+                       Next
+                   End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub C4_FindsTheNodeIdAfterAConnectAndInquiresItsIdentity()
+        Link(35034)
+        Using standIn As New StandIn(35034, 7, "--product 517123456")
+            UI.Run(Sub(main)
+                       main.NodeIDSelector.Value = 7
+                       main.Connect.PerformClick()
+                       main.Disconnect.PerformClick()
+                       main.NodeIDSelector.Value = 7
+                       main.AutoNIDButton.PerformClick()
+                       Assert.Equal(7D, main.NodeIDSelector.Value)
+                       Assert.False(UI.Shown("Error"))
+                       main.InquireNODEButton.PerformClick()
+                       Dim inquire = Application.OpenForms.OfType(Of InquireNODEWindow).Single()
+                       inquire.Inquire_ComboBOX.SelectedIndex = 2
+                       inquire.InquireNODEButton.PerformClick()
+                       Assert.Equal("517123456", inquire.DeviceVALReceived.Text)
+                   End Sub)
+        End Using
+    End Sub
+End Class
