@@ -120,7 +120,7 @@ Public Class An_Offset
             Else
                 m_srv.WriteSingleRegister(WELVINIAInputOutput.AI1_Offset.TabIndex, CInt(CDbl(m_OFFSET.Text)))
             End If
-            WELVINIAInputOutput.AI1_Offset.Text = m_OFFSET.Text
+            WELVINIALightInputOutput.AI_Offset.Text = m_OFFSET.Text
         ElseIf DUETEnable Then
             If CanCOM_Active Then
                 SDO_Download(DuetInputOutput.AI_Offset.TabIndex, Convert.ToInt16(CDbl(m_OFFSET.Text)), "INIT", MainForm)

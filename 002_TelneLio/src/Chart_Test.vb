@@ -95,8 +95,8 @@ Public Class Chart_Test
             StartChartUpdateTask(MainForm.AX1_ChartDelay)
         Else
             If Axis2_Outputs(Run.MoOp_Display.TabIndex) = 3 Then 'ONLY CLEARS THE CHART IF THE SWITCH FROM ANOTHER CONTROL MODE
-                ClearChartAX1() 'clear Chart
-                Setting_ChartsAX1_VelMode()   'reSet Chart Mode 
+                ClearChartAX2() 'clear Chart
+                Setting_ChartsAX2_VelMode()   'reSet Chart Mode 
             End If
             Axis2Run.Chart_AxisSelection()  'Make another chart appear is its not (according to the new plot declared)
             StartChartUpdateTask(MainForm.AX2_ChartDelay)

@@ -102,13 +102,18 @@ Public Class Connection_Parameters
         M_PortComboBox1.SelectedItem = M_PortComboBox1.Text
     End Sub
 
-    ''' <summary> One connection type at a time; choosing CANopen lists the CAN interfaces. </summary>
+    ''' <summary>
+    ''' One connection type at a time. Choosing CANopen in the window runs Search_CANInterface (the
+    ''' device list ConnectCanOpen selects from), as MainForm_Load does for a saved CANopen choice.
+    ''' </summary>
     Private Sub ConnectionType_CheckedChanged(sender As Object, e As EventArgs) Handles RTUCheckBox.CheckedChanged, TCPCheckBox.CheckedChanged, CanOpenCheckBox.CheckedChanged
         If sender.Checked = False Then Exit Sub
         If sender IsNot RTUCheckBox Then RTUCheckBox.Checked = False
         If sender IsNot TCPCheckBox Then TCPCheckBox.Checked = False
         If sender IsNot CanOpenCheckBox Then CanOpenCheckBox.Checked = False
-        If sender Is CanOpenCheckBox Then FillListBoxWithInterFaces()
+        If sender Is CanOpenCheckBox Then
+            If Visible And interfaceChangeThread Is Nothing Then Search_CANInterface() Else FillListBoxWithInterFaces()
+        End If
     End Sub
 
     Private Sub ConnParCloseButton_Click(sender As Object, e As EventArgs) Handles ConnParCloseButton.Click

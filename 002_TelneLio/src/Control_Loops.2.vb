@@ -116,7 +116,7 @@ Control_Loops_Err_Load_Handler:
                             WriteSingleRegister(txt.TabIndex, Convert.ToInt16(dbArr(0)), MainForm)
                             Generic_Parameters(txt.TabIndex) = dbArr(0)
                         Else
-                            dbArr(0) = CInt(txt.Text) And (65535 * Axis1_ParametersScaler(txt.TabIndex))
+                            dbArr(0) = CDec(txt.Text) * Axis1_ParametersScaler(txt.TabIndex)
                             WriteSingleRegister(m_BaseAddress + txt.TabIndex, Convert.ToInt16(dbArr(0)), MainForm)
                         End If
                         ' This selects all the text after a write so the next entry replaces it.

@@ -26,8 +26,8 @@ Partial Public Class Control_Loops
                 ' 1. They are joined into one 32-bit value and then shown signed.
                 VelocityLoop_Distance.Text = SignedValueLong(FunctionsAndVariable.Build32(Axis1_Parameters(VelocityLoop_Distance.TabIndex), Axis1_Parameters(VelocityLoop_Distance.TabIndex + 1)))
                 VelocityLoop_Speed.Text = SignedValueLong(FunctionsAndVariable.Build32(Axis1_Parameters(VelocityLoop_Speed.TabIndex), Axis1_Parameters(VelocityLoop_Speed.TabIndex + 1)))
-                VelocityLoop_Acceleration.Text = (Axis1_Parameters(VelocityLoop_Acceleration.TabIndex) And &HFFFF) + ((Axis1_Parameters(VelocityLoop_Acceleration.TabIndex + 1) And &HFFFF) >> 16)
-                VelocityLoop_Deceleration.Text = (Axis1_Parameters(VelocityLoop_Deceleration.TabIndex) And &HFFFF) + ((Axis1_Parameters(VelocityLoop_Deceleration.TabIndex + 1) And &HFFFF) >> 16)
+                VelocityLoop_Acceleration.Text = (Axis1_Parameters(VelocityLoop_Acceleration.TabIndex) And &HFFFF) + ((Axis1_Parameters(VelocityLoop_Acceleration.TabIndex + 1) And &HFFFF) << 16)
+                VelocityLoop_Deceleration.Text = (Axis1_Parameters(VelocityLoop_Deceleration.TabIndex) And &HFFFF) + ((Axis1_Parameters(VelocityLoop_Deceleration.TabIndex + 1) And &HFFFF) << 16)
                 ' The stored value is divided by the scaler at the same index; for example, 250
                 ' with a scaler of 100 shows as 2.5.
                 VelocityLoop_LoadInertia.Text = Axis1_Parameters(VelocityLoop_LoadInertia.TabIndex) / Axis1_ParametersScaler(VelocityLoop_LoadInertia.TabIndex)
@@ -36,8 +36,8 @@ Partial Public Class Control_Loops
                 PositionLoop_Kp.Text = Axis1_Parameters(PositionLoop_Kp.TabIndex)
                 PositionLoop_Distance.Text = SignedValueLong(FunctionsAndVariable.Build32(Axis1_Parameters(PositionLoop_Distance.TabIndex), Axis1_Parameters(PositionLoop_Distance.TabIndex + 1)))
                 PositionLoop_Speed.Text = SignedValueLong(FunctionsAndVariable.Build32(Axis1_Parameters(PositionLoop_Speed.TabIndex), Axis1_Parameters(PositionLoop_Speed.TabIndex + 1)))
-                PositionLoop_Acceleration.Text = (Axis1_Parameters(PositionLoop_Acceleration.TabIndex) And &HFFFF) + ((Axis1_Parameters(PositionLoop_Acceleration.TabIndex + 1) And &HFFFF) >> 16)
-                PositionLoop_Deceleration.Text = (Axis1_Parameters(PositionLoop_Deceleration.TabIndex) And &HFFFF) + ((Axis1_Parameters(PositionLoop_Deceleration.TabIndex + 1) And &HFFFF) >> 16)
+                PositionLoop_Acceleration.Text = (Axis1_Parameters(PositionLoop_Acceleration.TabIndex) And &HFFFF) + ((Axis1_Parameters(PositionLoop_Acceleration.TabIndex + 1) And &HFFFF) << 16)
+                PositionLoop_Deceleration.Text = (Axis1_Parameters(PositionLoop_Deceleration.TabIndex) And &HFFFF) + ((Axis1_Parameters(PositionLoop_Deceleration.TabIndex + 1) And &HFFFF) << 16)
                 PositionLoop_LoadInertia.Text = Axis1_Parameters(PositionLoop_LoadInertia.TabIndex) / Axis1_ParametersScaler(PositionLoop_LoadInertia.TabIndex)
                 'Generic
                 VelocityLoop_GlobalGain.Text = Generic_Parameters(VelocityLoop_GlobalGain.TabIndex) / Generic_ParametersScaler(VelocityLoop_GlobalGain.TabIndex)
@@ -58,16 +58,16 @@ Partial Public Class Control_Loops
                 VelocityLoop_VelocityFilter.Text = Axis2_Parameters(VelocityLoop_VelocityFilter.TabIndex)
                 VelocityLoop_Distance.Text = SignedValueLong(FunctionsAndVariable.Build32(Axis2_Parameters(VelocityLoop_Distance.TabIndex), Axis2_Parameters(VelocityLoop_Distance.TabIndex + 1)))
                 VelocityLoop_Speed.Text = SignedValueLong(FunctionsAndVariable.Build32(Axis2_Parameters(VelocityLoop_Speed.TabIndex), Axis2_Parameters(VelocityLoop_Speed.TabIndex + 1)))
-                VelocityLoop_Acceleration.Text = (Axis2_Parameters(VelocityLoop_Acceleration.TabIndex) And &HFFFF) + ((Axis2_Parameters(VelocityLoop_Acceleration.TabIndex + 1) And &HFFFF) >> 16)
-                VelocityLoop_Deceleration.Text = (Axis2_Parameters(VelocityLoop_Deceleration.TabIndex) And &HFFFF) + ((Axis2_Parameters(VelocityLoop_Deceleration.TabIndex + 1) And &HFFFF) >> 16)
+                VelocityLoop_Acceleration.Text = (Axis2_Parameters(VelocityLoop_Acceleration.TabIndex) And &HFFFF) + ((Axis2_Parameters(VelocityLoop_Acceleration.TabIndex + 1) And &HFFFF) << 16)
+                VelocityLoop_Deceleration.Text = (Axis2_Parameters(VelocityLoop_Deceleration.TabIndex) And &HFFFF) + ((Axis2_Parameters(VelocityLoop_Deceleration.TabIndex + 1) And &HFFFF) << 16)
                 VelocityLoop_LoadInertia.Text = Axis2_Parameters(VelocityLoop_LoadInertia.TabIndex) / Axis2_ParametersScaler(VelocityLoop_LoadInertia.TabIndex)
                 'PosotionLoop
                 PositionLoop_VelocityFeedForward.Text = Axis2_Parameters(PositionLoop_VelocityFeedForward.TabIndex) / 1000
                 PositionLoop_Kp.Text = Axis2_Parameters(PositionLoop_Kp.TabIndex)
                 PositionLoop_Distance.Text = SignedValueLong(FunctionsAndVariable.Build32(Axis2_Parameters(PositionLoop_Distance.TabIndex), Axis2_Parameters(PositionLoop_Distance.TabIndex + 1)))
                 PositionLoop_Speed.Text = SignedValueLong(FunctionsAndVariable.Build32(Axis2_Parameters(PositionLoop_Speed.TabIndex), Axis2_Parameters(PositionLoop_Speed.TabIndex + 1)))
-                PositionLoop_Acceleration.Text = (Axis2_Parameters(PositionLoop_Acceleration.TabIndex) And &HFFFF) + ((Axis2_Parameters(PositionLoop_Acceleration.TabIndex + 1) And &HFFFF) >> 16)
-                PositionLoop_Deceleration.Text = (Axis2_Parameters(PositionLoop_Deceleration.TabIndex) And &HFFFF) + ((Axis2_Parameters(PositionLoop_Deceleration.TabIndex + 1) And &HFFFF) >> 16)
+                PositionLoop_Acceleration.Text = (Axis2_Parameters(PositionLoop_Acceleration.TabIndex) And &HFFFF) + ((Axis2_Parameters(PositionLoop_Acceleration.TabIndex + 1) And &HFFFF) << 16)
+                PositionLoop_Deceleration.Text = (Axis2_Parameters(PositionLoop_Deceleration.TabIndex) And &HFFFF) + ((Axis2_Parameters(PositionLoop_Deceleration.TabIndex + 1) And &HFFFF) << 16)
                 PositionLoop_LoadInertia.Text = Axis2_Parameters(PositionLoop_LoadInertia.TabIndex) / Axis2_ParametersScaler(PositionLoop_LoadInertia.TabIndex)
         End Select
     End Sub

@@ -80,7 +80,7 @@ Public Class Conversion_Factors
 
     End Sub
 
-    Private Sub DetectChange(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub DetectChange(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles PosNumNumericUpDown.KeyDown, PosDenNumericUpDown.KeyDown, VelNumNumericUpDown.KeyDown, VelDenNumericUpDown.KeyDown, AccNumNumericUpDown.KeyDown, AccDenNumericUpDown.KeyDown
 
         Dim TextEditControl As DevExpress.XtraEditors.TextEdit
         Dim ValueToDrive As Object
@@ -388,12 +388,11 @@ Public Class Conversion_Factors
         End Select
 
         Dim StringRadius As String = Radius.Text
-        ' Dots become commas before CDbl/CDec, so parsing relies on the current culture using a
-        ' comma as decimal separator.
-        StringRadius = StringRadius.Replace(".", ",")
+        ' Dots become the current culture's decimal separator before CDbl/CDec.
+        StringRadius = StringRadius.Replace(".", Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator)
 
         Dim StringGearRatio As String = GearRatio.Text
-        StringGearRatio = StringGearRatio.Replace(".", ",")
+        StringGearRatio = StringGearRatio.Replace(".", Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator)
 
         ' Index 0 ("User Defined") has no case, so the fields keep what they hold. The indexes
         ' follow the designer item order of the unit combo boxes.
@@ -472,10 +471,10 @@ Public Class Conversion_Factors
         End Select
 
         Dim StringRadius As String = Radius.Text
-        StringRadius = StringRadius.Replace(".", ",")
+        StringRadius = StringRadius.Replace(".", Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator)
 
         Dim StringGearRatio As String = GearRatio.Text
-        StringGearRatio = StringGearRatio.Replace(".", ",")
+        StringGearRatio = StringGearRatio.Replace(".", Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator)
 
         Select Case index
 
@@ -536,10 +535,10 @@ Public Class Conversion_Factors
         End Select
 
         Dim StringRadius As String = Radius.Text
-        StringRadius = StringRadius.Replace(".", ",")
+        StringRadius = StringRadius.Replace(".", Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator)
 
         Dim StringGearRatio As String = GearRatio.Text
-        StringGearRatio = StringGearRatio.Replace(".", ",")
+        StringGearRatio = StringGearRatio.Replace(".", Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator)
 
         Select Case index
 

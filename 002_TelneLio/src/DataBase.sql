@@ -15,6 +15,11 @@ CREATE TEMP TABLE Known (Address INT, Name TEXT);
 INSERT INTO Known VALUES (2, 'Bus Voltage'), (5, 'Modbus Baud Rate'), (8, 'CANopen Node ID Axis #1'), (9, 'CANopen Node ID Axis #2'), (10, 'CANopen Bit Rate'), (14, 'Enable User Program'), (94, 'Global Gain'), (229, 'Position Feedback Phase'), (421, 'Position Feedback Phase'), (515, 'Restore Default Parameters'), (516, 'Reset Drive'), (517, 'Start Bootloader'), (546, 'Control Word'), (596, 'Control Word'), (640, 'Firmware Version'), (653, 'DC Bus'), (666, 'Bootloader Version'), (667, 'Flash Status'), (668, 'Status Word'), (669, 'Fault Word'), (670, 'Mode of Operation'), (706, 'Fieldbus State'), (717, 'Run Feedback'), (718, 'Status Word'), (719, 'Fault Word'), (720, 'Mode of Operation'), (756, 'Fieldbus State'), (767, 'Run Feedback');
 UPDATE Device_Parameters SET Parameter = COALESCE((SELECT Name FROM Known WHERE Known.Address = Device_Parameters.Address), Parameter);
 UPDATE Device_Parameters SET "Parameter Duet" = Parameter, "Parameter Duet Rev1" = Parameter, "Parameter PC" = Parameter, "Parameter WELVINIALight" = Parameter;
+-- Axis parameters held in two registers, low word first: the row of the low word shows the value, the high word's row is hidden.
+UPDATE Device_Parameters SET Size = '32Bit' WHERE Type IN ('Axis1', 'Axis2') AND (Address - 128) % 192 IN (20, 26, 28, 30, 32, 34, 36, 38, 40, 42, 44, 52, 54, 56, 58, 86, 104, 106, 108, 110, 112, 114);
+UPDATE Device_Parameters SET Display = 'N', "Display Duet" = 'N', "Display PC" = 'N', "Display WELVINIALight" = 'N' WHERE Type IN ('Axis1', 'Axis2') AND (Address - 128) % 192 IN (21, 27, 29, 31, 33, 35, 37, 39, 41, 43, 45, 53, 55, 57, 59, 87, 105, 107, 109, 111, 113, 115);
+-- Thousandths: velocity feed-forward (shown /1000 by Control_Loops), current set-point and actual current (mA, shown in A by Run).
+UPDATE Device_Parameters SET Scaler = 1000, "Scaler Duet Rev0" = 1000, "Scaler Duet Rev1" = 1000, "Scaler WELVINIALight" = 1000 WHERE Address IN (139, 331, 552, 602, 674, 724);
 
 CREATE TABLE Scope (ID INT PRIMARY KEY, Name TEXT, Unit TEXT, Scaler DECIMAL, "Scaler Duet" DECIMAL, "Scaler Duet Rev0" DECIMAL, "Scaler Duet Rev1" DECIMAL,
     "Scaler WELVINIALight" DECIMAL, "Signed/Unsigned" TEXT, Axis TEXT, "Conversion Factor" TEXT, Mode TEXT);

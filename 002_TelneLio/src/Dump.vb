@@ -33,14 +33,14 @@ Public Class Dump
                     DumpMetroGrid1.Rows(ii).Cells(3).Value = AX1DumpRegister(ii - 100) And &HFFFF
 
                 Catch ex As Exception
-                    ' Only an exception with exactly this message moves on to the stack block. Any
+                    ' Only an index-out-of-range exception moves on to the stack block. Any
                     ' other exception leaves the cell unchanged.
-                    If ex.Message = "Indice oltre i limiti della matrice." Then
+                    If TypeOf ex Is IndexOutOfRangeException Then
                         Try
                             ' Row 128 maps to stack register 512 and row 155 to 539.
                             DumpMetroGrid1.Rows(ii).Cells(3).Value = STACKDumpRegister(ii - (100 + 28)) And &HFFFF
                         Catch ex1 As Exception
-                            If ex1.Message = "Indice oltre i limiti della matrice." Then
+                            If TypeOf ex1 Is IndexOutOfRangeException Then
 
                                 ' Row 156 maps to encoder register 640 and row 183 to 667.
                                 DumpMetroGrid1.Rows(ii).Cells(3).Value = ENCODERDumpRegister(ii - ((100 + 28) + 28)) And &HFFFF
@@ -80,12 +80,12 @@ Public Class Dump
                     DumpMetroGrid2.Rows(ii).Cells(3).Value = AX1DumpRegister(ii - 100) And &HFFFF
 
                 Catch ex As Exception
-                    If ex.Message = "Indice oltre i limiti della matrice." Then
+                    If TypeOf ex Is IndexOutOfRangeException Then
                         Try
                             ' Row 192 maps to stack register 540.
                             DumpMetroGrid2.Rows(ii).Cells(3).Value = STACKDumpRegister(ii - (100 + 92)) And &HFFFF
                         Catch ex1 As Exception
-                            If ex1.Message = "Indice oltre i limiti della matrice." Then
+                            If TypeOf ex1 Is IndexOutOfRangeException Then
                                 ' Row 242 maps to encoder register 668.
                                 DumpMetroGrid2.Rows(ii).Cells(3).Value = ENCODERDumpRegister(ii - (100 + 92 + 50)) And &HFFFF
                             End If
@@ -121,11 +121,11 @@ Public Class Dump
                     DumpMetroGrid3.Rows(ii).Cells(3).Value = AX1DumpRegister(ii - 100) And &HFFFF
 
                 Catch ex As Exception
-                    If ex.Message = "Indice oltre i limiti della matrice." Then
+                    If TypeOf ex Is IndexOutOfRangeException Then
                         Try
                             DumpMetroGrid3.Rows(ii).Cells(3).Value = STACKDumpRegister(ii - (100 + 92)) And &HFFFF
                         Catch ex1 As Exception
-                            If ex1.Message = "Indice oltre i limiti della matrice." Then
+                            If TypeOf ex1 Is IndexOutOfRangeException Then
                                 DumpMetroGrid3.Rows(ii).Cells(3).Value = ENCODERDumpRegister(ii - (100 + 92 + 50)) And &HFFFF
                             End If
                         End Try
@@ -253,6 +253,7 @@ Public Class Dump
     ''' WELVINIALight load no Axis #2 table. With no flag set, no grid is filled.
     ''' </summary>
     Sub Dump_LoadData()
+        OnRefersh = True
         If WELVINIA550Enable Then
             Dim Dump As DataTable
             Dump = SQLiteDB.Estrai_DumpTab("Generic", "Parameter")
@@ -287,6 +288,7 @@ Public Class Dump
             SQLiteDB.Populate_Grid_New(DumpMetroGrid2, Dump)
             SQLiteDB.Populate_Grid(DumpMetroGrid4, "Description_Registers")
         End If
+        OnRefersh = False
 
     End Sub
 

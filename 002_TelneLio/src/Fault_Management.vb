@@ -46,6 +46,7 @@ Module Fault_Management
                     Else
                         Fault_Index_Axis1 += 1
                     End If
+                    Fault_Counter_Axis1 = 0
                     Fault_To_String = "[" & Fault_Index_Axis1 + 1 & "/" & Fault_Array.Count & "] " & Fault_Array.Item(Fault_Index_Axis1)
                 Else
                     ' Fault bits may have cleared since the last tick, which can leave the index
@@ -71,6 +72,7 @@ Module Fault_Management
                     Else
                         Fault_Index_Axis2 += 1
                     End If
+                    Fault_Counter_Axis2 = 0
                     Fault_To_String = "[" & Fault_Index_Axis2 + 1 & "/" & Fault_Array.Count & "] " & Fault_Array.Item(Fault_Index_Axis2)
                 Else
                     If Fault_Index_Axis2 >= Fault_Array.Count Then 'Serve per aggiornarmi all’errore successivo nell’array di errori se la frequenza del timer non è un multiplo del secondo

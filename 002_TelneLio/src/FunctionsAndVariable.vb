@@ -1058,11 +1058,12 @@ Module FunctionsAndVariable
     End Sub
 
     ''' <summary>
-    ''' Removes the advanced nodes by Name. Each Find(...)(0) throws if that node is missing, so the
-    ''' nodes removed here must have been added before. Offline mode removes a different set,
-    ''' including the Status_Control and Input/Output nodes.
+    ''' Removes the advanced nodes by Name; a node that is not there (the advanced ones are added
+    ''' only in admin mode) is skipped. Offline mode removes a different set, including the
+    ''' Status_Control and Input/Output nodes.
     ''' </summary>
     Public Sub Remove_Node(ByVal tree As TreeView) 'Remove Node To TreeView
+        On Error Resume Next
         If OfflineActive = False Then
             tree.Nodes.Find("DeviceParameters", True)(0).Remove()
             tree.Nodes.Find("DeviceInput", True)(0).Remove()
@@ -1169,10 +1170,9 @@ L0:
                     ' 65535.
                     Can_Open.SDO_Download(Address, Convert.ToInt16(Value), "INIT", main)
                 Catch ex As Exception
-                    ' The retry runs only when the message text matches this string exactly.
-                    ' SignedValue then turns 65535 into -1, which fits Int16. Any other failure is
-                    ' only logged.
-                    If ex.Message.Contains("Valore troppo grande o troppo piccolo per un Int16") Then
+                    ' The retry runs only for that OverflowException. SignedValue then turns 65535
+                    ' into -1, which fits Int16. Any other failure is only logged.
+                    If TypeOf ex Is OverflowException Then
                         Can_Open.SDO_Download(Address, Convert.ToInt16(SignedValue(Value)), "INIT", main)
                     Else
                         main.ModbusTextBox.AppendText(ex.Message & Environment.NewLine)

@@ -331,7 +331,7 @@ Public Class Homing
                 HAcc.Text = Axis1_Parameters(HAcc.TabIndex) + (65536 * Axis1_Parameters(HAcc.TabIndex + 1))
                 HSpeed1.Text = Axis1_Parameters(HSpeed1.TabIndex) + (65536 * Axis1_Parameters(HSpeed1.TabIndex + 1))
                 HSpeed2.Text = Axis1_Parameters(HSpeed2.TabIndex) + (65536 * Axis1_Parameters(HSpeed2.TabIndex + 1))
-                HOffset.Text = Axis1_Parameters(HOffset.TabIndex) + (65536 * Axis1_Parameters(HOffset.TabIndex + 1))
+                HOffset.Text = SignedValueLong(Build32(Axis1_Parameters(HOffset.TabIndex), Axis1_Parameters(HOffset.TabIndex + 1)))
                 ' Timeout and the current thresholds take one word each, matching the
                 ' single-register writes for TabIndex 60, 68 and 69.
                 HTimeout.Text = Axis1_Parameters(HTimeout.TabIndex)
@@ -344,7 +344,7 @@ Public Class Homing
                 HAcc.Text = Axis2_Parameters(HAcc.TabIndex) + (65536 * Axis2_Parameters(HAcc.TabIndex + 1))
                 HSpeed1.Text = Axis2_Parameters(HSpeed1.TabIndex) + (65536 * Axis2_Parameters(HSpeed1.TabIndex + 1))
                 HSpeed2.Text = Axis2_Parameters(HSpeed2.TabIndex) + (65536 * Axis2_Parameters(HSpeed2.TabIndex + 1))
-                HOffset.Text = Axis2_Parameters(HOffset.TabIndex) + (65536 * Axis2_Parameters(HOffset.TabIndex + 1))
+                HOffset.Text = SignedValueLong(Build32(Axis2_Parameters(HOffset.TabIndex), Axis2_Parameters(HOffset.TabIndex + 1)))
                 HTimeout.Text = Axis2_Parameters(HTimeout.TabIndex)
                 HomingCurrentThreshold.Text = Axis2_Parameters(HomingCurrentThreshold.TabIndex)
                 HomingCurrentThresholdTime.Text = Axis2_Parameters(HomingCurrentThresholdTime.TabIndex)

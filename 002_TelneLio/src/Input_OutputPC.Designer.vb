@@ -290,7 +290,7 @@ Partial Class Input_OutputPC
         Me.AI1_SafeZero.Properties.MaskSettings.Set("MaskManagerType", GetType(DevExpress.Data.Mask.NumericMaskManager))
         Me.AI1_SafeZero.Properties.MaskSettings.Set("mask", "d")
         Me.AI1_SafeZero.Size = New System.Drawing.Size(75, 24)
-        Me.AI1_SafeZero.TabIndex = 132
+        Me.AI1_SafeZero.TabIndex = 131
         '
         'Label3
         '
@@ -437,7 +437,7 @@ Partial Class Input_OutputPC
         Me.AI2_Filter.Properties.MaskSettings.Set("MaskManagerType", GetType(DevExpress.Data.Mask.NumericMaskManager))
         Me.AI2_Filter.Properties.MaskSettings.Set("mask", "d")
         Me.AI2_Filter.Size = New System.Drawing.Size(135, 24)
-        Me.AI2_Filter.TabIndex = 324
+        Me.AI2_Filter.TabIndex = 325
         '
         'AI2_SafeZero
         '

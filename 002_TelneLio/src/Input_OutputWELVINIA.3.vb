@@ -270,11 +270,11 @@ Partial Public Class Input_OutputWELVINIA
     End Sub
 
     Private Sub AnalogInEnableAx1CheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles AnalogInEnableAx1CheckBox.CheckedChanged
-        ' CInt(True) is -1 in Visual Basic, so checking writes -1 and unchecking writes 0.
-        WriteSingleRegister(Axis1AddressPar + 1, CInt(AnalogInEnableAx1CheckBox.Checked), MainForm)
+        ' CheckState writes 1 when checked and 0 when unchecked, as Apply does.
+        WriteSingleRegister(Axis1AddressPar + 1, CInt(AnalogInEnableAx1CheckBox.CheckState), MainForm)
     End Sub
 
     Private Sub AnalogInEnableAX2CheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles AnalogInEnableAX2CheckBox.CheckedChanged
-        WriteSingleRegister(Axis2AddressPar + 1, CInt(AnalogInEnableAX2CheckBox.Checked), MainForm)
+        WriteSingleRegister(Axis2AddressPar + 1, CInt(AnalogInEnableAX2CheckBox.CheckState), MainForm)
     End Sub
 End Class

@@ -247,7 +247,7 @@ Partial Public Class MainForm
             ResponseControlBit(0) = 0
             FunctionsAndVariable.WriteSingleRegister(FunctionsAndVariable.Axis1AddressIn + 6, ResponseControlBit(0), Me)
             ResponseControlBit(0) = 0
-            FunctionsAndVariable.WriteSingleRegister(FunctionsAndVariable.Axis2AddressIn + 6, ResponseControlBit(0), Me)
+            If FunctionsAndVariable.AxisNo = 2 Then FunctionsAndVariable.WriteSingleRegister(FunctionsAndVariable.Axis2AddressIn + 6, ResponseControlBit(0), Me)
         End If
 
         ' The charts are stopped even when no connection is open.

@@ -156,9 +156,9 @@ Partial Public Class MainForm
                             Scaler = Scaler * PDCoeff
                     End Select
                 End If
-                ' Dots are turned into commas, so CDec reads the text with a comma as the decimal
-                ' separator. For example, "1.5" with Scaler 1000 gives 1500.
-                DummyLongValue = CLng(System.Math.Round(CDec(Scope_TriggerValue.Text.Replace(".", ",")) * Scaler))
+                ' Dots are turned into the culture's decimal separator, so CDec reads "1.5" as 1.5
+                ' in any culture. For example, "1.5" with Scaler 1000 gives 1500.
+                DummyLongValue = CLng(System.Math.Round(CDec(Scope_TriggerValue.Text.Replace(".", Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)) * Scaler))
                 ' The 32-bit threshold is sent as two 16-bit words, low word first. For example,
                 ' 70000 (&H11170) gives low 4464 and high 1.
                 LowerValue = DummyLongValue And &HFFFFL

@@ -357,7 +357,7 @@ Partial Public Class MainForm
         RealTime_Charts.SelectTab(2)
         ' Switches to tab 2 and also starts the external scope process by name. Each click starts
         ' another process.
-        System.Diagnostics.Process.Start("Visual_Scope")
+        System.Diagnostics.Process.Start("Visual_Scope.exe")
     End Sub
 
     Private Sub OpenUpgradeFirmware(sender As Object, e As EventArgs) Handles FirmwareUpgradeToolStripMenuItem.Click, UpgradeButton.Click
@@ -370,7 +370,7 @@ Partial Public Class MainForm
         End If
         ' Starts the uploader by name with the argument "LOAD". It does not wait for the uploader
         ' to exit.
-        System.Diagnostics.Process.Start("FW_Uploader", "LOAD")
+        System.Diagnostics.Process.Start("FW_Uploader.exe", "LOAD")
 
     End Sub
 #End Region

@@ -28,28 +28,28 @@ Partial Public Class MainForm
             ' RPDO1 pairs fill indices 8 to 15, so four entries reach the RPDO2 block at 16; TPDO1
             ' likewise ends at 43, and TPDO2 ends at 51, the last register read.
             For i = 1 To EthAX1RPDO1ListView.Items.Count
-                ' Two characters are dropped from the front of the text and the rest goes to
-                ' Convert.ToInt32, which parses base 10 and throws on anything else.
-                Data(9 + ((i - 1) * 2)) = Convert.ToInt32(EthAX1RPDO1ListView.GetItemAt(i - 1, 0).Text.Remove(0, 2)) ' Get object address
-                ' The first parsed value goes into the upper 16 bits and the second is added below
-                ' it; e.g. 2 and 16 give (2 << 16) + 16 = 131088.
-                Data(8 + ((i - 1) * 2)) = (Convert.ToInt32(EthAX1RPDO1ListView.GetItemAt(i - 1, 1).Text.Remove(0, 2)) << 16) + Convert.ToInt32(EthAX1RPDO1ListView.GetItemAt(i - 1, 2).Text.Remove(0, 2)) ' Get subidx and size data 
+                ' The "0x" prefix is dropped from the front of the text and the rest is parsed as
+                ' hex, as the CANopen Apply does.
+                Data(9 + ((i - 1) * 2)) = Convert.ToInt32(EthAX1RPDO1ListView.Items(i - 1).SubItems(0).Text.Remove(0, 2), 16) ' Get object address
+                ' The subindex goes into the high byte and the size into the low byte; e.g. 0x2 and
+                ' 0x10 give (2 << 8) + 16 = &H0210.
+                Data(8 + ((i - 1) * 2)) = (Convert.ToInt32(EthAX1RPDO1ListView.Items(i - 1).SubItems(1).Text.Remove(0, 2), 16) << 8) + Convert.ToInt32(EthAX1RPDO1ListView.Items(i - 1).SubItems(2).Text.Remove(0, 2), 16) ' Get subidx and size data 
             Next i
             Data(7) = EthAX1RPDO2ListView.Items.Count
             For i = 1 To EthAX1RPDO2ListView.Items.Count
 
-                Data(17 + ((i - 1) * 2)) = Convert.ToInt32(EthAX1RPDO2ListView.GetItemAt(i - 1, 0).Text.Remove(0, 2)) ' Get object address
-                Data(16 + ((i - 1) * 2)) = (Convert.ToInt32(EthAX1RPDO2ListView.GetItemAt(i - 1, 1).Text.Remove(0, 2)) << 16) + Convert.ToInt32(EthAX1RPDO2ListView.GetItemAt(i - 1, 2).Text.Remove(0, 2)) ' Get subidx and size data 
+                Data(17 + ((i - 1) * 2)) = Convert.ToInt32(EthAX1RPDO2ListView.Items(i - 1).SubItems(0).Text.Remove(0, 2), 16) ' Get object address
+                Data(16 + ((i - 1) * 2)) = (Convert.ToInt32(EthAX1RPDO2ListView.Items(i - 1).SubItems(1).Text.Remove(0, 2), 16) << 8) + Convert.ToInt32(EthAX1RPDO2ListView.Items(i - 1).SubItems(2).Text.Remove(0, 2), 16) ' Get subidx and size data 
             Next i
             Data(34) = EthAX1TPDO1ListView.Items.Count
             For i = 1 To EthAX1TPDO1ListView.Items.Count
-                Data(37 + ((i - 1) * 2)) = Convert.ToInt32(EthAX1TPDO1ListView.GetItemAt(i - 1, 0).Text.Remove(0, 2)) ' Get object address
-                Data(36 + ((i - 1) * 2)) = (Convert.ToInt32(EthAX1TPDO1ListView.GetItemAt(i - 1, 1).Text.Remove(0, 2)) << 16) + Convert.ToInt32(EthAX1TPDO1ListView.GetItemAt(i - 1, 2).Text.Remove(0, 2)) ' Get subidx and size data 
+                Data(37 + ((i - 1) * 2)) = Convert.ToInt32(EthAX1TPDO1ListView.Items(i - 1).SubItems(0).Text.Remove(0, 2), 16) ' Get object address
+                Data(36 + ((i - 1) * 2)) = (Convert.ToInt32(EthAX1TPDO1ListView.Items(i - 1).SubItems(1).Text.Remove(0, 2), 16) << 8) + Convert.ToInt32(EthAX1TPDO1ListView.Items(i - 1).SubItems(2).Text.Remove(0, 2), 16) ' Get subidx and size data 
             Next i
             Data(35) = EthAX1TPDO2ListView.Items.Count
             For i = 1 To EthAX1TPDO2ListView.Items.Count
-                Data(45 + ((i - 1) * 2)) = Convert.ToInt32(EthAX1TPDO2ListView.GetItemAt(i - 1, 0).Text.Remove(0, 2)) ' Get object address
-                Data(44 + ((i - 1) * 2)) = (Convert.ToInt32(EthAX1TPDO2ListView.GetItemAt(i - 1, 1).Text.Remove(0, 2)) << 16) + Convert.ToInt32(EthAX1TPDO2ListView.GetItemAt(i - 1, 2).Text.Remove(0, 2)) ' Get subidx and size data 
+                Data(45 + ((i - 1) * 2)) = Convert.ToInt32(EthAX1TPDO2ListView.Items(i - 1).SubItems(0).Text.Remove(0, 2), 16) ' Get object address
+                Data(44 + ((i - 1) * 2)) = (Convert.ToInt32(EthAX1TPDO2ListView.Items(i - 1).SubItems(1).Text.Remove(0, 2), 16) << 8) + Convert.ToInt32(EthAX1TPDO2ListView.Items(i - 1).SubItems(2).Text.Remove(0, 2), 16) ' Get subidx and size data 
             Next i
             WriteMultipleRegisters(Axis1AddressPar + 136, Data, Me)
         End If
@@ -62,24 +62,24 @@ Partial Public Class MainForm
             Data = ReadRegisters(Axis2AddressPar + 136, 52, Me)
             Data(6) = EthAX2RPDO1ListView.Items.Count
             For i = 1 To EthAX2RPDO1ListView.Items.Count
-                Data(9 + ((i - 1) * 2)) = Convert.ToInt32(EthAX2RPDO1ListView.GetItemAt(i - 1, 0).Text.Remove(0, 2)) ' Get object address
-                Data(8 + ((i - 1) * 2)) = (Convert.ToInt32(EthAX2RPDO1ListView.GetItemAt(i - 1, 1).Text.Remove(0, 2)) << 16) + Convert.ToInt32(EthAX2RPDO1ListView.GetItemAt(i - 1, 2).Text.Remove(0, 2)) ' Get subidx and size data 
+                Data(9 + ((i - 1) * 2)) = Convert.ToInt32(EthAX2RPDO1ListView.Items(i - 1).SubItems(0).Text.Remove(0, 2), 16) ' Get object address
+                Data(8 + ((i - 1) * 2)) = (Convert.ToInt32(EthAX2RPDO1ListView.Items(i - 1).SubItems(1).Text.Remove(0, 2), 16) << 8) + Convert.ToInt32(EthAX2RPDO1ListView.Items(i - 1).SubItems(2).Text.Remove(0, 2), 16) ' Get subidx and size data 
             Next i
             Data(7) = EthAX2RPDO2ListView.Items.Count
             For i = 1 To EthAX2RPDO2ListView.Items.Count
 
-                Data(17 + ((i - 1) * 2)) = Convert.ToInt32(EthAX2RPDO2ListView.GetItemAt(i - 1, 0).Text.Remove(0, 2)) ' Get object address
-                Data(16 + ((i - 1) * 2)) = (Convert.ToInt32(EthAX2RPDO2ListView.GetItemAt(i - 1, 1).Text.Remove(0, 2)) << 16) + Convert.ToInt32(EthAX2RPDO2ListView.GetItemAt(i - 1, 2).Text.Remove(0, 2)) ' Get subidx and size data 
+                Data(17 + ((i - 1) * 2)) = Convert.ToInt32(EthAX2RPDO2ListView.Items(i - 1).SubItems(0).Text.Remove(0, 2), 16) ' Get object address
+                Data(16 + ((i - 1) * 2)) = (Convert.ToInt32(EthAX2RPDO2ListView.Items(i - 1).SubItems(1).Text.Remove(0, 2), 16) << 8) + Convert.ToInt32(EthAX2RPDO2ListView.Items(i - 1).SubItems(2).Text.Remove(0, 2), 16) ' Get subidx and size data 
             Next i
             Data(34) = EthAX2TPDO1ListView.Items.Count
             For i = 1 To EthAX2TPDO1ListView.Items.Count
-                Data(37 + ((i - 1) * 2)) = Convert.ToInt32(EthAX2TPDO1ListView.GetItemAt(i - 1, 0).Text.Remove(0, 2)) ' Get object address
-                Data(36 + ((i - 1) * 2)) = (Convert.ToInt32(EthAX2TPDO1ListView.GetItemAt(i - 1, 1).Text.Remove(0, 2)) << 16) + Convert.ToInt32(EthAX2TPDO1ListView.GetItemAt(i - 1, 2).Text.Remove(0, 2)) ' Get subidx and size data 
+                Data(37 + ((i - 1) * 2)) = Convert.ToInt32(EthAX2TPDO1ListView.Items(i - 1).SubItems(0).Text.Remove(0, 2), 16) ' Get object address
+                Data(36 + ((i - 1) * 2)) = (Convert.ToInt32(EthAX2TPDO1ListView.Items(i - 1).SubItems(1).Text.Remove(0, 2), 16) << 8) + Convert.ToInt32(EthAX2TPDO1ListView.Items(i - 1).SubItems(2).Text.Remove(0, 2), 16) ' Get subidx and size data 
             Next i
             Data(35) = EthAX2TPDO2ListView.Items.Count
             For i = 1 To EthAX2TPDO2ListView.Items.Count
-                Data(45 + ((i - 1) * 2)) = Convert.ToInt32(EthAX2TPDO2ListView.GetItemAt(i - 1, 0).Text.Remove(0, 2)) ' Get object address
-                Data(44 + ((i - 1) * 2)) = (Convert.ToInt32(EthAX2TPDO2ListView.GetItemAt(i - 1, 1).Text.Remove(0, 2)) << 16) + Convert.ToInt32(EthAX2TPDO2ListView.GetItemAt(i - 1, 2).Text.Remove(0, 2)) ' Get subidx and size data 
+                Data(45 + ((i - 1) * 2)) = Convert.ToInt32(EthAX2TPDO2ListView.Items(i - 1).SubItems(0).Text.Remove(0, 2), 16) ' Get object address
+                Data(44 + ((i - 1) * 2)) = (Convert.ToInt32(EthAX2TPDO2ListView.Items(i - 1).SubItems(1).Text.Remove(0, 2), 16) << 8) + Convert.ToInt32(EthAX2TPDO2ListView.Items(i - 1).SubItems(2).Text.Remove(0, 2), 16) ' Get subidx and size data 
             Next i
             WriteMultipleRegisters(Axis2AddressPar + 136, Data, Me)
         End If
@@ -129,14 +129,14 @@ Partial Public Class MainForm
     End Sub
     Private Sub RealTimeValue_ChartAX2_Click(sender As Object, e As EventArgs) Handles RealTimeValue_ChartAX2.DoubleClick
         MaxAX2_Chart.Text = "Axis #2 Chart 1"
-        MaxAX2_Chart.ChartControl1.Series(0).Name = RealTimeValue_Chart.Series(0).Name
-        MaxAX2_Chart.ChartControl1.Series(1).Name = RealTimeValue_Chart.Series(1).Name
+        MaxAX2_Chart.ChartControl1.Series(0).Name = RealTimeValue_ChartAX2.Series(0).Name
+        MaxAX2_Chart.ChartControl1.Series(1).Name = RealTimeValue_ChartAX2.Series(1).Name
         MaxAX2_Chart.Show()
     End Sub
     Private Sub RealTimeValue_Chart2AX2_Click(sender As Object, e As EventArgs) Handles RealTimeValue_Chart2AX2.DoubleClick
         MaxAX2_Chart2.Text = "Axis #2 Chart 2"
-        MaxAX2_Chart2.ChartControl1.Series(0).Name = RealTimeValue_Chart2.Series(0).Name
-        MaxAX2_Chart2.ChartControl1.Series(1).Name = RealTimeValue_Chart2.Series(1).Name
+        MaxAX2_Chart2.ChartControl1.Series(0).Name = RealTimeValue_Chart2AX2.Series(0).Name
+        MaxAX2_Chart2.ChartControl1.Series(1).Name = RealTimeValue_Chart2AX2.Series(1).Name
         MaxAX2_Chart2.Show()
     End Sub
     Private Sub RestoreDefaultParametersToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RestoreDefaultParametersToolStripMenuItem.Click
@@ -160,9 +160,9 @@ Partial Public Class MainForm
 
             Task.Run(Async Function()
                          While Not cancellationToken.IsCancellationRequested
-                             ' While disconnected or while WELVINIATreeView is hidden, the loop only
+                             ' While disconnected or while no device tree is shown, the loop only
                              ' waits and checks again.
-                             If ModbusRTU.m_CONNECTED And (WELVINIATreeView.Visible = True) Then
+                             If ModbusRTU.m_CONNECTED And (WELVINIATreeView.Visible = True Or WELVINIA550TreeView.Visible = True) Then
                                  Me.Invoke(Sub() ChartFunctions.DataChartAX1(AX1_ChartDelay))
 
                              End If
@@ -302,16 +302,18 @@ Partial Public Class MainForm
         Dim ProductType As Integer = 0
 
         OPMFile = PrmReaderWin.OfflinePRMFile
+        If OPMFile Is Nothing Then Exit Sub
 
         ModbusTextBox.AppendText(OPMFile & " OPENED" & Environment.NewLine)
         ' Each value line fills the next Data entry in file order, and [INFO] lines also advance
         ' the counter, so the index counts positions, not parameter numbers.
         For Each line As String In File.ReadAllLines(OPMFile)
             If line.Contains("[INFO]") Then i = i + 1 : Continue For
-            ' Firmware is taken only when the counter is exactly 513.
+            ' Firmware is taken only when the counter is exactly 513; the dots
+            ' Point_FirmwareVersion put in (1000 -> "1.00.0") are taken out again.
             If (line.Contains("Firmware=")) And (i = 513) Then
                 Temp = Split(line, "=")
-                Firmware_Ver = CInt(Temp(1))
+                Firmware_Ver = CInt(Temp(1).Replace(".", ""))
                 i = i + 1 : Continue For
             End If
             ' The Product Code line ends the scan. ProductType is at least 1 there, so it stays 0

@@ -21,9 +21,9 @@ Module ModbusRTU
         Try
             m_srv = New ModbusClient(ConnPar.M_PortComboBox1.SelectedItem)
         Catch ex As Exception
-            ' Only this exact localized message exits here. Any other exception from the
-            ' constructor is swallowed, and execution continues to the configuration below.
-            If ex.Message = "Il valore non può essere null." & vbCrLf & "Nome parametro: PortName" Then
+            ' Only a missing port name (ArgumentNullException) exits here. Any other exception
+            ' from the constructor is swallowed, and execution continues to the configuration below.
+            If TypeOf ex Is ArgumentNullException Then
                 MsgBox("No COM port detected")
                 Exit Sub
             End If
@@ -48,15 +48,15 @@ Module ModbusRTU
             m_srv.Connect()
 
         Catch ex As Exception
-            ' Only COM4 and COM6 are matched by message text. Every other failure falls to the
-            ' "Access to the COM denied" branch, and every branch disconnects and exits.
-            If ex.Message = "La porta 'COM4' non esiste." Then
+            ' A port that does not exist is matched by its IOException. Every other failure falls to
+            ' the "Access to the COM denied" branch, and every branch disconnects and exits.
+            If TypeOf ex Is IO.IOException Then
                 Main.ModbusTextBox.AppendText("Unable to Open COM PORT" & Environment.NewLine)
                 m_srv.Disconnect()
                 m_serialPort.Dispose()
                 m_serialPort.Close()
                 Exit Sub
-            ElseIf ex.Message = "La porta 'COM6' non esiste." Then
+            ElseIf TypeOf ex Is IO.IOException Then
                 Main.ModbusTextBox.AppendText("Unable to Open COM PORT" & Environment.NewLine)
                 m_srv.Disconnect()
                 m_serialPort.Dispose()
@@ -213,7 +213,7 @@ Module ModbusRTU
         End Select
         If PCode = 0 Then
             Dim msg As New Devices
-            msg.Show()
+            msg.ShowDialog()
         Else
 
             ' The timer is stopped while parameters and inputs load and is restarted afterwards.
@@ -228,8 +228,9 @@ Module ModbusRTU
 
         End If
 
-        ' Runs for recognized and unrecognized codes alike.
-        Param_RevSelection()
+        ' Runs once a model is set: a recognized code, or the choice made in the Devices window
+        ' (its select buttons start the timer); closing that window without a choice skips it.
+        If MainForm.Timer.Enabled Then Param_RevSelection()
 
     End Sub
 

@@ -87,6 +87,7 @@ Partial Class Motor_Data
         Me.Poles.Name = "Poles"
         Me.Poles.ReadOnly = True
         Me.Poles.Size = New System.Drawing.Size(140, 22)
+        Me.Poles.TabIndex = 13
         '
         'Label2
         '
@@ -99,6 +100,7 @@ Partial Class Motor_Data
         Me.Resistance.Name = "Resistance"
         Me.Resistance.ReadOnly = True
         Me.Resistance.Size = New System.Drawing.Size(140, 22)
+        Me.Resistance.TabIndex = 18
         '
         'Label3
         '
@@ -111,6 +113,7 @@ Partial Class Motor_Data
         Me.Inductance.Name = "Inductance"
         Me.Inductance.ReadOnly = True
         Me.Inductance.Size = New System.Drawing.Size(140, 22)
+        Me.Inductance.TabIndex = 19
         '
         'Label4
         '
@@ -123,6 +126,7 @@ Partial Class Motor_Data
         Me.Kt.Name = "Kt"
         Me.Kt.ReadOnly = True
         Me.Kt.Size = New System.Drawing.Size(140, 22)
+        Me.Kt.TabIndex = 16
         '
         'FeedbackDataTableLayoutPanel
         '

@@ -260,6 +260,7 @@ Partial Public Class Run
             Dim token As Threading.CancellationToken = RunTaskCts.Token
             Task.Run(Async Function()
                      End Function, token)
+            TimerHandler(Me, token)
         End If
     End Sub
     Public Sub StopRunTask()

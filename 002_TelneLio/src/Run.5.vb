@@ -77,8 +77,7 @@ Partial Public Class Run
 
         ' Runs the poll loop off the UI thread. Me.Invoke marshals each refresh back to the UI
         ' thread because the refresh writes to controls, and it blocks until that refresh ends, so
-        ' refreshes never overlap. Cancelling e ends the loop at the While check, or by making
-        ' Task.Delay throw.
+        ' refreshes never overlap. Cancelling e ends the loop at the While check.
         Await Task.Run(Async Function()
                            While Not e.IsCancellationRequested
                                If ModbusRTU.m_CONNECTED = True Then
@@ -93,7 +92,7 @@ Partial Public Class Run
                                End If
 
                                ' Wait for set amount of time
-                               Await Task.Delay(400, e)
+                               Await Task.Delay(400)
 
                            End While
                        End Function, tokenSource)

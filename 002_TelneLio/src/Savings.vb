@@ -2,7 +2,6 @@ Imports System.IO
 Imports MetroFramework
 
 Public Class Savings
-    Dim main As New MainForm
 
     Private Sub Savings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -117,7 +116,7 @@ Public Class Savings
                     End If
                 Next
 
-                main.Timer.Enabled = False
+                MainForm.Timer.Enabled = False
 
                 If LoadFromFileToolStripMenuItemClicked = True Then
                     MsgBox("Loading parameters, please wait until it ends ")
@@ -204,7 +203,7 @@ Public Class Savings
                     MsgBox("Loading Parameters DONE")
                 End If
 
-                main.Timer.Enabled = True
+                MainForm.Timer.Enabled = True
                 Save_To_Flash_Check = True
             End If
         End If
@@ -238,7 +237,7 @@ Public Class Savings
                 SaveToFileProgressBar.Maximum = linee.Length
                 Dim segno As Integer
 
-                main.Timer.Enabled = False
+                MainForm.Timer.Enabled = False
 
                 Dim p As Integer = 0
                 Dim i As Integer = 0
@@ -303,7 +302,7 @@ Public Class Savings
                     SaveParamLabel.Text = "Loading Parameters DONE"
                 End If
 
-                main.Timer.Enabled = True
+                MainForm.Timer.Enabled = True
                 MsgBox("Operation Completed")
                 SaveParamLabel.Text = "Operation Completed"
 

@@ -12,7 +12,7 @@ Public Class UpgradeFirmware_Form
 
         ' Relative path resolves against the working directory; returns without waiting for the
         ' uploader.
-        System.Diagnostics.Process.Start("FW_Uploader\FW_Uploader", "LOAD")
+        System.Diagnostics.Process.Start("FW_Uploader.exe", "LOAD")
 
     End Sub
 

@@ -161,6 +161,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                 Dim color As Color = If(s.Color.IsEmpty, palette(i Mod palette.Length), s.Color)
                 Using pen As New Pen(color)
                     Dim last As PointF = PointF.Empty
+                    g.SetClip(plot)
                     For k As Integer = 0 To s.Points.Count - 1
                         Dim p As DataPoint = s.Points(k)
                         Dim pt As New PointF(CSng(plot.Left + (p.XValue - x0) / (x1 - x0) * plot.Width), CSng(plot.Bottom - (p.YValues(0) - y0) / (y1 - y0) * plot.Height))
@@ -168,6 +169,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                         If s.IsValueShownAsLabel Then g.DrawString(p.YValues(0).ToString("G4"), Font, Brushes.Black, pt)
                         last = pt
                     Next
+                    g.ResetClip()
                     g.DrawLine(pen, legendX, 10, legendX + 15, 10)
                 End Using
                 g.DrawString(s.Name, Font, Brushes.Black, legendX + 18, 3)

@@ -1,0 +1,242 @@
+Imports System.IO
+Imports System.Threading
+
+' The tests share the program's modules (the link, the drive state), so they run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The live charts (T16) and the drive scope (T17) against build/DriveStandIn.exe, each on a thread of its own with
+''' that thread's default MainForm connected over Modbus TCP, as a user connects it.
+''' </summary>
+Public Class ChartScopeTests
+
+    ''' <summary>
+    ''' Axis 1 in current mode (670 = 4): IQ 120 / target 150 (674, 676), speed 500 / demand 600 (682, 686).
+    ''' Axis 2 in velocity mode (720 = 3): speed 700 / demand 800 (732, 736).
+    ''' </summary>
+    <Fact>
+    Public Sub ChartsPlotTheDriveValuesByModeAndFollowTheirSettings()
+        Run(27041, {"670=4", "674=120", "676=150", "682=500", "686=600", "720=3", "732=700", "736=800"},
+            Sub(main, drive)
+                Dim iq = 1.0 / TelneLio.FunctionsAndVariable.Axis1_OutputScaler(6)
+                main.RealTime_Charts.SelectedIndex = 1
+                main.StartChart.PerformClick()
+                Pump(1500)
+                With main.RealTimeValue_Chart
+                    Assert.Equal("Actual IQ", .Series(0).Name)
+                    Assert.True(.Series(0).Points.Count > 5)
+                    Assert.Equal(120 * iq, .Series(0).Points.Last().YValues(0))
+                    Assert.Equal(150 * iq, .Series(1).Points.Last().YValues(0))
+                End With
+                Assert.Equal(500.0, main.RealTimeValue_Chart2.Series(0).Points.Last().YValues(0))
+                Dim enlarged = TelneLio.FunctionsAndVariable.MaxAX1_Chart.ChartControl1.Series(0).Points
+                Assert.Equal(120 * iq, enlarged(enlarged.Count - 1).Values(0))
+
+                ' Chart settings: a 200 ms sampling time spaces the points 0.2 s apart.
+                main.ChartSettingsButton.PerformClick()
+                TelneLio.FunctionsAndVariable.MyChart.SamplingTime_Chart.Value = 200
+                Pump(1500)
+                Dim pts = main.RealTimeValue_Chart.Series(0).Points
+                Assert.Equal(0.2, pts(pts.Count - 1).XValue - pts(pts.Count - 2).XValue, 6)
+                TelneLio.FunctionsAndVariable.MyChart.Hide()
+
+                main.StopChart.PerformClick()
+                Pump(300)
+                Dim stopped As Integer = main.RealTimeValue_Chart.Series(0).Points.Count
+                Pump(600)
+                Assert.Equal(stopped, main.RealTimeValue_Chart.Series(0).Points.Count)
+
+                main.ChartTabControl.SelectedIndex = 1
+                main.StartChartAX2.PerformClick()
+                Pump(1000)
+                Assert.Equal("Actual Speed", main.RealTimeValue_ChartAX2.Series(0).Name)
+                Assert.Equal(700.0, main.RealTimeValue_ChartAX2.Series(0).Points.Last().YValues(0))
+                Assert.Equal(800.0, main.RealTimeValue_ChartAX2.Series(1).Points.Last().YValues(0))
+
+                ' A double click enlarges the chart, with its own series names; its Start leaves axis 1 alone.
+                Dim max2 = TelneLio.FunctionsAndVariable.MaxAX2_Chart
+                Handler(main, "RealTimeValue_ChartAX2_Click")
+                Assert.Equal("Actual Speed", max2.ChartControl1.Series(0).Name)
+                Assert.Equal("Speed Demand", max2.ChartControl1.Series(1).Name)
+                max2.StartButton.PerformClick()
+                Pump(500)
+                Assert.Equal(stopped, main.RealTimeValue_Chart.Series(0).Points.Count)
+                Assert.True(max2.ChartControl1.Series(0).Points.Count > 0)
+                max2.Hide()
+                main.StopChartAX2.PerformClick()
+            End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Signals 1 (Actual Position, registers 1/2), 4 (Actual Velocity, 4/5) and 6 (Actual Iq, 6/7) hold 1000, 250 and
+    ''' -300; the conversion ratios are 1, the sample period (1993) 300 µs, so velocity is 250 / 0.3.
+    ''' </summary>
+    <Fact>
+    Public Sub ScopeCaptureGoesToDevScopeGrfThatVisualScopeReadsBack()
+        Dim ratios = {"232=1", "234=1", "236=1", "238=1", "240=1", "242=1", "218=1", "220=1"}
+        Run(27042, ratios.Concat({"1993=300", "1=1000", "4=250", "6=65236", "7=65535"}).ToArray(),
+            Sub(main, drive)
+                main.RealTime_Charts.SelectedIndex = 2
+                main.Channel0_Value.SelectedItem = "Actual Position"
+                main.Channel1_Value.SelectedItem = "Actual Velocity"
+                main.Channel2_Value.SelectedItem = "Actual Iq"
+                main.Channel_1.SelectedIndex = 1
+                main.Channel_2.SelectedIndex = 1
+                main.Scope_TriggerChannel.SelectedItem = "Actual Iq"
+                main.Scope_TriggerMode.SelectedIndex = 1
+                main.Scope_TriggerValue.Text = "1.5"
+                main.Scope_TriggerDelay.Text = "10"
+                main.Scope_Start.PerformClick()
+                Dim deadline = DateTime.Now.AddSeconds(20)
+                While Not main.ModbusTextBox.Text.Contains("Scope Data Acquired") And DateTime.Now < deadline
+                    Pump(100)
+                End While
+
+                ' Trigger: mode ">=" (2), channel 6, threshold 1.5 rounded to 2 in any culture, delay 10.
+                Dim w = drive.Lines()
+                Assert.Equal({"W 115 2", "W 116 6", "W 117 2", "W 118 0", "W 119 10"}, w.SkipWhile(Function(l) l <> "W 115 2").Take(5))
+                Assert.Contains("W 121 8196", w)
+
+                Dim vs = ReadWithVisualScope(Path.GetFullPath("DevSCOPE.GRF"))
+                Assert.Equal(0.0003, vs.Sample_Time, 9)
+                Assert.Equal(256, vs.Sampling_Point)
+                Assert.Equal({"Actual Position", "Actual Velocity", "Actual Iq", "None"}, vs.Functions.Take(4))
+                Assert.Equal({1, 2, 2}, vs.Channels.Take(3))
+                Assert.All(vs.DataArray_1, Sub(v) Assert.Equal(1000.0, v))
+                Assert.All(vs.DataArray_2, Sub(v) Assert.Equal(Math.Round(250 / 0.3, 3), v))
+                Assert.All(vs.DataArray_3, Sub(v) Assert.Equal(-300.0, v))
+
+                ' Get Last Data reads the same capture again, through the other reader.
+                Dim first = File.ReadAllText("DevSCOPE.GRF")
+                File.Delete("DevSCOPE.GRF")
+                Try
+                    main.Scope_GetLastData.PerformClick()
+                Catch ex As ComponentModel.Win32Exception
+                    ' No Visual_Scope.exe in the test's folder.
+                End Try
+                Assert.Equal(first, File.ReadAllText("DevSCOPE.GRF"))
+            End Sub)
+    End Sub
+
+    ' ---------------------------------------------------------------------------------------------
+
+    ''' <summary>Starts the stand-in, then on a thread of its own shows MainForm, connects it by TCP, runs the test, disconnects.</summary>
+    Private Shared Sub Run(port As Integer, presets As String(), test As Action(Of TelneLio.MainForm, Drive))
+        Dim folder = Path.Combine(Path.GetTempPath(), "TelneLio.ChartScope." & port)
+        Directory.CreateDirectory(folder)
+        ' DataBase.db lies beside TelneLio.exe; Application.StartupPath here is the test host's folder, so the
+        ' connection is pointed at the program's file (and the empty one it opened there is removed).
+        Dim pathDb = GetType(TelneLio.SQLiteDB).GetField("Path_DB", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        Dim db = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DataBase.db")
+        Dim stray = CStr(pathDb.GetValue(Nothing))
+        If stray <> db Then
+            pathDb.SetValue(Nothing, db)
+            TelneLio.SQLiteDB.RiavviaConnessione()
+            File.Delete(stray)
+        End If
+        Dim failure As Exception = Nothing
+        Using drive As New Drive(folder, {"--modbus", port.ToString(), "--http", "0", "--can", "0", "--set", "148=1000"}.Concat(presets.SelectMany(Function(p) {"--set", p})).ToArray())
+            Dim t As New Thread(
+                Sub()
+                    Dim before = Directory.GetCurrentDirectory()
+                    Directory.SetCurrentDirectory(folder)
+                    Dim main As TelneLio.MainForm = TelneLio.My.MyProject.Forms.MainForm
+                    Try
+                        main.Show()
+                        Application.DoEvents()
+                        Dim conn = TelneLio.FunctionsAndVariable.ConnPar
+                        conn.TCPCheckBox.Checked = True
+                        conn.M_AddressIPTextBox.Text = "127.0.0.1"
+                        conn.M_PortTextBox.Text = port.ToString()
+                        conn.M_AddressTextBox2.Text = "1"
+                        conn.M_TimeoutTextBox2.Text = "1000"
+                        conn.TCPMainTimer_TextBox.Text = "100"
+                        main.ConnectButton.PerformClick()
+                        Assert.True(TelneLio.ModbusRTU.m_CONNECTED)
+                        Pump(1000)
+                        test(main, drive)
+                    Catch ex As Exception
+                        failure = ex
+                    Finally
+                        main.DisconnectButton.PerformClick()
+                        main.Close()
+                        Directory.SetCurrentDirectory(before)
+                    End Try
+                End Sub)
+            t.SetApartmentState(ApartmentState.STA)
+            t.Start()
+            t.Join()
+        End Using
+        Directory.Delete(folder, True)
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString())
+    End Sub
+
+    ''' <summary>Lets the form's timers and the chart and scope tasks run for a while.</summary>
+    Private Shared Sub Pump(ms As Integer)
+        Dim until = DateTime.Now.AddMilliseconds(ms)
+        While DateTime.Now < until
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+    End Sub
+
+    Private Shared Sub Handler(form As Form, name As String)
+        form.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {Nothing, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Visual_Scope's reader, on a thread of its own with the number format its MainForm_Load sets.</summary>
+    Private Shared Function ReadWithVisualScope(file As String) As Visual_Scope.MainForm
+        Dim vs As Visual_Scope.MainForm = Nothing
+        Dim t As New Thread(
+            Sub()
+                vs = New Visual_Scope.MainForm()
+                vs.Show()
+                vs.Read_V2GRF(file)
+                vs.Close()
+            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        t.Join()
+        Return vs
+    End Function
+
+    ''' <summary>build/DriveStandIn.exe on ports of the test's own; its W lines are kept.</summary>
+    Public Class Drive
+        Implements IDisposable
+
+        Private ReadOnly Writes As New List(Of String)
+        Private ReadOnly Proc As Process
+        Private ReadOnly Ready As New ManualResetEvent(False)
+
+        Public Sub New(folder As String, args As String())
+            Dim dir = AppDomain.CurrentDomain.BaseDirectory
+            While Not File.Exists(Path.Combine(dir, "build", "DriveStandIn.exe"))
+                dir = Path.GetDirectoryName(dir.TrimEnd(Path.DirectorySeparatorChar))
+            End While
+            Dim info As New ProcessStartInfo("mono", """" & Path.Combine(dir, "build", "DriveStandIn.exe") & """ " & String.Join(" ", args)) With {
+                .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True, .WorkingDirectory = folder}
+            Proc = Process.Start(info)
+            AddHandler Proc.OutputDataReceived, Sub(s, e)
+                                                    If e.Data Is Nothing Then Return
+                                                    If e.Data = "ready" Then Ready.Set()
+                                                    SyncLock Writes
+                                                        Writes.Add(e.Data)
+                                                    End SyncLock
+                                                End Sub
+            Proc.BeginOutputReadLine()
+            If Not Ready.WaitOne(20000) Then Throw New Exception("the drive stand-in did not start")
+        End Sub
+
+        Public Function Lines() As List(Of String)
+            SyncLock Writes
+                Return Writes.ToList()
+            End SyncLock
+        End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            If Not Proc.HasExited Then Proc.Kill()
+            Proc.WaitForExit(5000)
+        End Sub
+    End Class
+
+End Class

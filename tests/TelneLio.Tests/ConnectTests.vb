@@ -1,0 +1,321 @@
+Imports System.IO
+Imports System.Threading
+Imports TelneLio
+Imports TelneLio.FunctionsAndVariable
+
+''' <summary>
+''' Connect, identify, poll and disconnect over Modbus TCP, Modbus RTU and CANopen (T2, T4, T5, T25), the Devices
+''' window (T3), Login (T22) and About (T24), against build/DriveStandIn.exe. Each test runs on a thread of its own
+''' with that thread's default MainForm, as ChartScopeTests does.
+''' </summary>
+Public Class ConnectTests
+
+    <Fact>
+    Public Sub ModbusTcpReadsTheIdentityAndPollsFaultsAndStates()
+        OnUiThread(Sub(main, folder)
+                       ' Axis 1 faults bits 0 and 2, axis 2 bit 1; mode 3; NMT state 5.
+                       Using drive As New Drive(folder, "--modbus", "25121", "--set", "669=5", "--set", "719=2", "--set", "670=3", "--set", "706=5")
+                           ConnPar.TCPCheckBox.Checked = True
+                           ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
+                           ConnPar.M_PortTextBox.Text = "25121"
+                           ConnPar.TCPMainTimer_TextBox.Text = "100"
+                           main.ConnectButton.PerformClick()
+                           Assert.True(ModbusRTU.m_CONNECTED)
+                           Assert.Equal({"1.00.0", "1", "517000000", "1", "1"}, {m_Details.FirmwareVersionTextBox.Text, m_Details.VendorIDTextBox.Text,
+                                        m_Details.ProductCodeTextBox.Text, m_Details.RevNoTextBox.Text, m_Details.SerialNoTextBox.Text})
+                           Assert.True(main.WELVINIA550TreeView.Visible)
+                           Assert.Equal("WELVINIA/550", main.WELVINIA550TreeView.Nodes(0).Text)
+
+                           main.WELVINIA550TreeView.SelectedNode = main.WELVINIA550TreeView.Nodes.Find("WELVINIAInformation", True)(0)
+                           Assert.Equal({"1.00.0", "517000000", "1"}, {Info.InfoLabel1.Text, Info.InfoLabel3.Text, Info.InfoLabel5.Text})
+
+                           Assert.True(WaitFor(Function() main.Axis2StatusLabel.Text.StartsWith("[1/1] Fault bit 1")))
+                           Assert.StartsWith("[1/2] Fault bit 0", main.Axis1StatusLabel.Text)
+                           Assert.Equal("3", main.AX1CMMetroTextBox.Text)
+                           Assert.Equal("0x5 - Operational", main.AX1StatusMetroTextBox.Text)
+                           Assert.Contains("[Main Cicle Time:", main.ModbusTextBox.Text)
+
+                           ' At 100 ms a poll, the text turns to the next fault after about two seconds, not every poll.
+                           Dim shown As New List(Of String)
+                           For i = 1 To 40
+                               Pump(100)
+                               If shown.LastOrDefault() <> main.Axis1StatusLabel.Text Then shown.Add(main.Axis1StatusLabel.Text)
+                           Next
+                           Assert.InRange(shown.Count, 1, 3)
+
+                           main.DisconnectButton.PerformClick()
+                           Assert.False(ModbusRTU.m_CONNECTED)
+                           Assert.False(main.WELVINIA550TreeView.Visible)
+                           Assert.Contains("Device DISCONNECTED", main.ModbusTextBox.Text)
+                       End Using
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ModbusRtuOnAPtyPairFindsADuetWithItsSto()
+        OnUiThread(Sub(main, folder)
+                       Dim pc = Path.Combine(folder, "ttyPC"), dev = Path.Combine(folder, "ttyDrive")
+                       Dim socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & pc & " pty,raw,echo=0,link=" & dev) With {.UseShellExecute = False})
+                       Try
+                           Assert.True(SpinWait.SpinUntil(Function() File.Exists(dev), 5000))
+                           Using drive As New Drive(folder, "--modbus", "0", "--serial", dev, "--product", "33620481", "--set", "668=16384")
+                               ConnPar.RTUCheckBox.Checked = True
+                               ConnPar.M_PortComboBox1.Items.Add(pc)
+                               ConnPar.M_PortComboBox1.SelectedItem = pc
+                               ConnPar.MainTimer_TextBox.Text = "100"
+                               main.ConnectButton.PerformClick()
+                               Assert.True(ModbusRTU.m_CONNECTED)
+                               Assert.Equal("33620481", m_Details.ProductCodeTextBox.Text)
+                               Assert.Equal("Duet AD", main.WELVINIATreeView.Nodes(0).Text)
+                               Assert.True(main.WELVINIATreeView.Visible)
+                               Assert.True(WaitFor(Function() main.STOAlertPanel.Visible))
+                               Assert.Equal("STO Active", Axis1Run.StatusLabel.Text)
+
+                               Handler(main, "CtrlD_KeyDown", New KeyEventArgs(Keys.Control Or Keys.D))
+                               Assert.False(ModbusRTU.m_CONNECTED)
+                               Assert.False(main.STOAlertPanel.Visible)
+                           End Using
+                       Finally
+                           socat.Kill()
+                       End Try
+                   End Sub)
+    End Sub
+
+    ''' <summary>No port chosen, and a port that does not exist: each is told by its exception's type.</summary>
+    <Fact>
+    Public Sub ModbusRtuWithoutAUsablePortSaysSo()
+        OnUiThread(Sub(main, folder)
+                       ConnPar.RTUCheckBox.Checked = True
+                       ConnPar.M_PortComboBox1.SelectedIndex = -1
+                       main.ConnectButton.PerformClick()
+                       Assert.Contains("No COM port detected", Messages)
+
+                       Dim none = Path.Combine(folder, "ttyNone")
+                       ConnPar.M_PortComboBox1.Items.Add(none)
+                       ConnPar.M_PortComboBox1.SelectedItem = none
+                       main.ConnectButton.PerformClick()
+                       Assert.Contains("Unable to Open COM PORT", main.ModbusTextBox.Text)
+                       Assert.False(ModbusRTU.m_CONNECTED)
+                   End Sub)
+    End Sub
+
+    ''' <summary>CANopen chosen in the settings window, a WELVINIA Light on node 1; a write above 32767 goes through.</summary>
+    <Fact>
+    Public Sub CanopenThroughTheIxxatInterfaceFindsAWelviniaLight()
+        OnUiThread(Sub(main, folder)
+                       Environment.SetEnvironmentVariable("VCI_CAN_LINK", "127.0.0.1:25123")
+                       Using drive As New Drive(folder, "--modbus", "0", "--can", "25123", "--product", "67175169", "--set", "669=32768", "--set", "706=127")
+                           ConnPar.TCPCheckBox.Checked = True
+                           ConnPar.Show()
+                           ConnPar.CanOpenCheckBox.Checked = True
+                           ConnPar.Hide()
+                           ConnPar.NodeIDSelector.Value = 1
+                           ConnPar.C_MainTimer_TextBox.Text = "100"
+                           Try
+                               main.ConnectButton.PerformClick()
+                               Assert.True(Can_Open.CanCOM_Active)
+                               Assert.Equal("CANOpen connection is ACTIVE", main.ConnStatusLabel.Text)
+                               Assert.Equal("67175169", m_Details.ProductCodeTextBox.Text)
+                               Assert.Equal("WELVINIA Light", main.WELVINIATreeView.Nodes(0).Text)
+                               Assert.True(WaitFor(Function() main.Axis1StatusLabel.Text.StartsWith("[1/1] Fault bit 15")))
+                               Assert.Equal("0x7F - Preoperational", main.AX1StatusMetroTextBox.Text)
+
+                               WriteSingleRegister(211, 40000, main)
+                               Assert.True(SpinWait.SpinUntil(Function() drive.Lines().Contains("W 211 40000"), 3000))
+
+                               main.DisconnectToolStripMenuItem.PerformClick()
+                               Assert.False(Can_Open.CanCOM_Active)
+                               Assert.False(ModbusRTU.m_CONNECTED)
+                           Finally
+                               ' The interface thread is a foreground thread: it must not outlive the test.
+                               If Can_Open.interfaceChangeThread IsNot Nothing Then Can_Open.CAN_CloseAll(main)
+                               ' ConnPar's window now belongs to this thread: later tests' MainForm_Load must not
+                               ' list CAN interfaces through it.
+                               ConnPar.TCPCheckBox.Checked = True
+                           End Try
+                       End Using
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' An unknown product code opens the Devices window: closed without a choice nothing is polled; a choice
+    ''' (WELVINIA Light) sets that model up, with its fault texts.
+    ''' </summary>
+    <Fact>
+    Public Sub UnknownProductCodeAsksForTheModelInTheDevicesWindow()
+        OnUiThread(Sub(main, folder)
+                       Using drive As New Drive(folder, "--modbus", "25124", "--product", "12345", "--set", "669=2")
+                           ConnPar.TCPCheckBox.Checked = True
+                           ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
+                           ConnPar.M_PortTextBox.Text = "25124"
+                           Try
+                               Choose = Sub(d) d.Close()
+                               main.ConnectButton.PerformClick()
+                               Assert.True(ModbusRTU.m_CONNECTED)
+                               Assert.False(main.Timer.Enabled)
+                               main.DisconnectButton.PerformClick()
+
+                               Choose = Sub(d) Handler(d, "WELVINIALightSelectButton_Click", EventArgs.Empty)
+                               main.ConnectButton.PerformClick()
+                               Assert.True(main.Timer.Enabled)
+                               Assert.Equal("WELVINIA Light", main.WELVINIATreeView.Nodes(0).Text)
+                               Assert.Equal("WELVINIALight Fault", DriveFAULTType)
+                               Assert.True(WaitFor(Function() main.Axis1StatusLabel.Text.StartsWith("[1/1] Fault bit 1")))
+                               main.DisconnectButton.PerformClick()
+                           Finally
+                               Choose = Nothing
+                               ' Disconnect undoes the model by product code, which here is the unknown one.
+                               WELVINIALightEnable = False
+                           End Try
+                       End Using
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeviceCatalogueAndAboutOpenFromTheMenus()
+        OnUiThread(Sub(main, folder)
+                       main.DevicesToolStripMenuItem.PerformClick()
+                       Dim catalogue = Application.OpenForms.OfType(Of Devices)().Last()
+                       Assert.Equal({"Duet AD", "Pallet Conveyor", "WELVINIA", "WELVINIA Light"},
+                                    catalogue.DevicesTabControl.TabPages.Cast(Of TabPage)().Select(Function(p) p.Text).OrderBy(Function(t) t, StringComparer.Ordinal))
+                       catalogue.Close()
+
+                       main.AboutToolStripMenuItem.PerformClick()
+                       Assert.Equal("Version: A.05.5b", About.VersionLabel.Text)
+                       Assert.Equal("TelneLio", About.NameAppLabel.Text)
+                       About.AboutCloseButton.PerformClick()
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LoginWithAWrongPasswordStaysLocked()
+        OnUiThread(Sub(main, folder)
+                       main.PasswordButton.PerformClick()
+                       Dim login = Application.OpenForms.OfType(Of LogIn)().Last()
+                       login.PasswordTextBox.Text = "wrongpass1"
+                       Assert.False(Password)
+                       Assert.False(login.UnlockPictureBox.Visible)
+                       Assert.True(ConnPar.M_PortTextBox.ReadOnly)
+                       login.CloseButton.PerformClick()
+                   End Sub)
+    End Sub
+
+    ' ---------------------------------------------------------------------------------------------
+
+    ''' <summary>Message boxes the program shows, noted and closed; Choose answers a Devices window.</summary>
+    Private Shared ReadOnly Messages As New List(Of String)
+    Private Shared Choose As Action(Of Devices)
+
+    ''' <summary>On a thread of its own, in a folder of its own: shows MainForm, runs the test, disconnects.</summary>
+    Private Shared Sub OnUiThread(test As Action(Of MainForm, String))
+        Dim folder = Path.Combine(Path.GetTempPath(), "TelneLio.Connect." & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        ' DataBase.db lies beside TelneLio.exe, not beside the test host that Application.StartupPath names.
+        Dim pathDb = GetType(SQLiteDB).GetField("Path_DB", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        Dim db = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DataBase.db")
+        If CStr(pathDb.GetValue(Nothing)) <> db Then
+            pathDb.SetValue(Nothing, db)
+            SQLiteDB.RiavviaConnessione()
+        End If
+        Messages.Clear()
+        Dim failure As Exception = Nothing
+        Dim t As New Thread(
+            Sub()
+                Dim before = Directory.GetCurrentDirectory()
+                Directory.SetCurrentDirectory(folder)
+                Dim answer As New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+                AddHandler answer.Tick, AddressOf Answer_Tick
+                Dim main As MainForm = Global.TelneLio.My.MyProject.Forms.MainForm
+                Try
+                    main.Show()
+                    Application.DoEvents()
+                    test(main, folder)
+                Catch ex As Exception
+                    failure = ex
+                Finally
+                    If ModbusRTU.m_CONNECTED Then main.DisconnectButton.PerformClick()
+                    answer.Dispose()
+                    main.Close()
+                    Directory.SetCurrentDirectory(before)
+                End Try
+            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        t.Join()
+        Directory.Delete(folder, True)
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString())
+    End Sub
+
+    Private Shared Sub Answer_Tick(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.GetType().FullName.Contains("MessageBox") Then
+                Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
+                f.Close()
+            ElseIf TypeOf f Is Devices AndAlso f.Modal AndAlso Choose IsNot Nothing Then
+                Choose(DirectCast(f, Devices))
+            End If
+        Next
+    End Sub
+
+    Private Shared Sub Pump(ms As Integer)
+        Dim until = DateTime.Now.AddMilliseconds(ms)
+        While DateTime.Now < until
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+    End Sub
+
+    ''' <summary>Lets the poll run until done() holds, for at most five seconds.</summary>
+    Private Shared Function WaitFor(done As Func(Of Boolean)) As Boolean
+        Dim until = DateTime.Now.AddSeconds(5)
+        While Not done() And DateTime.Now < until
+            Pump(50)
+        End While
+        Return done()
+    End Function
+
+    Private Shared Sub Handler(form As Form, name As String, e As EventArgs)
+        form.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {form, e})
+    End Sub
+
+    ''' <summary>build/DriveStandIn.exe on ports of the test's own (HTTP off); its W lines are kept.</summary>
+    Private Class Drive
+        Implements IDisposable
+
+        Private ReadOnly Writes As New List(Of String)
+        Private ReadOnly Proc As Process
+        Private ReadOnly Ready As New ManualResetEvent(False)
+
+        Public Sub New(folder As String, ParamArray args As String())
+            Dim dir = AppDomain.CurrentDomain.BaseDirectory
+            While Not File.Exists(Path.Combine(dir, "build", "DriveStandIn.exe"))
+                dir = Path.GetDirectoryName(dir.TrimEnd(Path.DirectorySeparatorChar))
+            End While
+            Dim info As New ProcessStartInfo("mono", """" & Path.Combine(dir, "build", "DriveStandIn.exe") & """ --http 0 --can 0 " & String.Join(" ", args)) With {
+                .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True, .WorkingDirectory = folder}
+            Proc = Process.Start(info)
+            AddHandler Proc.OutputDataReceived, Sub(s, e)
+                                                    If e.Data Is Nothing Then Return
+                                                    If e.Data = "ready" Then Ready.Set()
+                                                    SyncLock Writes
+                                                        Writes.Add(e.Data)
+                                                    End SyncLock
+                                                End Sub
+            Proc.BeginOutputReadLine()
+            If Not Ready.WaitOne(20000) Then Throw New Exception("the drive stand-in did not start")
+        End Sub
+
+        Public Function Lines() As List(Of String)
+            SyncLock Writes
+                Return Writes.ToList()
+            End SyncLock
+        End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            If Not Proc.HasExited Then Proc.Kill()
+            Proc.WaitForExit(5000)
+        End Sub
+    End Class
+
+End Class

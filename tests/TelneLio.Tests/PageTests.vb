@@ -1,0 +1,459 @@
+Imports System.IO
+Imports System.Threading
+Imports TelneLio
+Imports TelneLio.FunctionsAndVariable
+
+''' <summary>
+''' The drive pages (T6-T15) against build/DriveStandIn.exe, connected over Modbus TCP as a user connects: each page
+''' shows what the stand-in holds, and an edit or a button is checked in the stand-in's W lines. Each test runs on a
+''' thread of its own with that thread's default MainForm. A page the tree lists only in admin mode is opened with
+''' the code its tree node runs (ShowFormInPanel); for the nodes behind the admin check that is the code after the
+''' check, which stays in force (Password is never set).
+''' </summary>
+Public Class PageTests
+
+    <Fact>
+    Public Sub ParametersPagesShowTheDriveValuesAndWriteAnEditedCell()
+        OnPage(26121, Nothing, {"2=48", "139=1000", "180=65436", "181=65535"},
+               Sub(main, drive)
+                   Type = 0
+                   main.ShowFormInPanel(GenericParam, main.SplitContainer1.Panel2)
+                   Assert.Equal("48", CStr(RowOf(GenericParam.ParametersMetroGrid, 2).Cells(3).Value))
+                   RowOf(GenericParam.ParametersMetroGrid, 2).Cells(3).Value = "50"
+                   drive.Expect("W 2 50")
+
+                   ' Axis 1: a signed 32-bit row and a row in thousandths, with the page's own load and write code.
+                   Type = 1
+                   main.ShowFormInPanel(Axis1Param, main.SplitContainer1.Panel2)
+                   Assert.Equal("-100", CStr(RowOf(Axis1Param.ParametersMetroGrid, 180).Cells(3).Value))
+                   Assert.Equal("1", CStr(RowOf(Axis1Param.ParametersMetroGrid, 139).Cells(3).Value))
+                   RowOf(Axis1Param.ParametersMetroGrid, 180).Cells(3).Value = "-300"
+                   drive.Expect("W 180 65236", "W 181 65535")
+                   RowOf(Axis1Param.ParametersMetroGrid, 139).Cells(3).Value = "1.25"
+                   drive.Expect("W 139 1250")
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ControlLoopsShowTheGainsWriteThemAndRunTheCurrentLoopTest()
+        OnPage(26122, Nothing, {"134=120", "139=1000", "154=3392", "155=3", "211=10", "212=50", "213=25"},
+               Sub(main, drive)
+                   Dim loops = Open(main, "ControlLoops1", Axis1Loops)
+                   Assert.Equal({"120", "200000", "1"}, {loops.CurrentLoop_Kp.Text, loops.VelocityLoop_Acceleration.Text, loops.PositionLoop_VelocityFeedForward.Text})
+                   loops.CurrentLoop_Kp.Text = "130"
+                   Enter(loops, "DetectValueChange", loops.CurrentLoop_Kp)
+                   drive.Expect("W 134 130")
+                   loops.PositionLoop_VelocityFeedForward.Text = "1.5"
+                   Enter(loops, "DetectValueChange", loops.PositionLoop_VelocityFeedForward)
+                   drive.Expect("W 139 1500")
+
+                   ' Tuning current mode, the gains, the enable sequence; the scope's end stops the loop.
+                   loops.CurrentLoop_Start.PerformClick()
+                   drive.Expect("W 128 65532", "W 134 130", "W 547 0", "W 546 1", "W 547 1", "W 546 0")
+                   loops.CurrentLoop_Stop.PerformClick()
+                   drive.Expect("W 548 0", "W 546 0", "W 548 1")
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ConversionFactorsComeFromTheDiameterAndAreWritten()
+        OnPage(26123, Nothing, {"148=2500"},
+               Sub(main, drive)
+                   Type = 1
+                   main.ShowFormInPanel(Axis1ConvFactors, main.SplitContainer1.Panel2)
+                   With Axis1ConvFactors
+                       .MTypeMetroComboBox.SelectedItem = "Traditional"
+                       .Radius.Text = "50.5"
+                       .UnitPos_Selection.SelectedIndex = 4
+                       ' 10000 counts a turn over pi * 0.0505 m, in hundredths.
+                       Assert.Equal({"6303166", "100"}, { .PosNumNumericUpDown.Text, .PosDenNumericUpDown.Text})
+                       .CalculateButton.PerformClick()
+                       drive.Expect("W 232 11710", "W 233 96", "W 234 100", "W 235 0")
+                       .AccNumNumericUpDown.Text = "7"
+                       Enter(Axis1ConvFactors, "DetectChange", .AccNumNumericUpDown)
+                       drive.Expect("W 240 7", "W 241 0")
+                   End With
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RunPageShowsTheLiveValuesAndDrivesTheAxis()
+        OnPage(26124, Nothing, {"148=2500", "670=4", "682=1200", "692=12345", "553=800"},
+               Sub(main, drive)
+                   Dim run = Open(main, "Run1", Axis1Run)
+                   Assert.Equal("800", run.SpeedSetPointNumericUpDown.Text)
+                   ' Shown again after another page, as a user goes back to it: its refresh loop starts at each show.
+                   Open(main, "Homing1", AX1Home)
+                   Open(main, "Run1", Axis1Run)
+                   Assert.True(WaitFor(Function() run.MoOp_Display.Text = "Current Mode" And run.ActualPosNumericUpDown.Text = "12345"))
+                   Assert.True(WaitFor(Function() GaugeText(run) = "2345cnt"))
+
+                   run.EnableTile.PerformClick()
+                   drive.Expect("W 546 0", "W 546 1")
+                   run.SpeedSetPointNumericUpDown.Text = "-70000"
+                   Enter(run, "DetectValueChange", run.SpeedSetPointNumericUpDown)
+                   drive.Expect("W 553 61072", "W 554 65534")
+                   run.ModeOfOperationsMetroComboBox.SelectedItem = "Profile_Velocity_Mode"
+                   drive.Expect("W 128 3")
+
+                   ' The gauge's window switches it to degrees: 2345 of 10000 counts is 84 degrees.
+                   run.GetType().GetMethod("GaugeControl1_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(run, {run, EventArgs.Empty})
+                   Dim setup = Application.OpenForms.OfType(Of MechanicalPosSetup).Last()
+                   setup.POSComboBox.SelectedIndex = 1
+                   Assert.True(WaitFor(Function() GaugeText(run) = "84°"))
+                   setup.POSComboBox.SelectedIndex = 0
+                   setup.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HomingPageShowsASignedOffsetWritesItAndStartsHoming()
+        OnPage(26125, Nothing, {"179=1", "180=65436", "181=65535"},
+               Sub(main, drive)
+                   Dim home = Open(main, "Homing1", AX1Home)
+                   Assert.Equal("-100", home.HOffset.Text)
+                   home.HOffset.Text = "-250"
+                   Enter(home, "DetectValueChange", home.HOffset)
+                   drive.Expect("W 180 65286", "W 181 65535")
+                   home.StartButton.PerformClick()
+                   drive.Expect("W 547 0", "W 546 0", "W 128 6", "W 546 1", "W 547 1")
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UserParametersShowAndWriteASignedLimit()
+        OnPage(26126, Nothing, {"354=2000"},
+               Sub(main, drive)
+                   Dim user = Open(main, "M_Param2", AX2UserParam)
+                   Assert.Equal("2000", user.ErrWindowAX1.Text)
+                   user.ErrWindowAX1.Text = "-5"
+                   Enter(user, "DetectNumericUpDownAX1", user.ErrWindowAX1)
+                   drive.Expect("W 354 65531", "W 355 65535")
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Welvinia550InputOutputPageShowsTheFunctionsAndAppliesThem()
+        OnPage(26127, Nothing, {"20=1", "129=1", "132=25"},
+               Sub(main, drive)
+                   main.ShowFormInPanel(WELVINIAInputOutput, main.SplitContainer1.Panel2)
+                   Assert.Equal({"Input Function 1", "25"}, {CStr(WELVINIAInputOutput.DigitalIn1AX1.SelectedItem), WELVINIAInputOutput.AI1_Offset.Text})
+                   WELVINIAInputOutput.InOutApplyButton.PerformClick()
+                   drive.Expect("W 20 1", "W 47 0", "W 129 1", "W 321 0", "W 132 25")
+                   ' Showing the page sets its analog-enable box, which writes the enable as Apply does: 1, not -1.
+                   Assert.DoesNotContain("W 129 65535", drive.Lines())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PalletConveyorSafeZeroAndFilterWriteTheirOwnRegisters()
+        OnPage(26128, "50397442", {"132=25", "324=65526"},
+               Sub(main, drive)
+                   main.ShowFormInPanel(PCInputOutput, main.SplitContainer1.Panel2)
+                   Assert.Equal({"25", "-10"}, {PCInputOutput.AI1_Offset.Text, PCInputOutput.AI2_Offset.Text})
+                   PCInputOutput.AI1_SafeZero.Text = "5"
+                   Enter(PCInputOutput, "DetectValueChange", PCInputOutput.AI1_SafeZero)
+                   PCInputOutput.AI2_Filter.Text = "7"
+                   Enter(PCInputOutput, "DetectValueChange", PCInputOutput.AI2_Filter)
+                   drive.Expect("W 131 5", "W 325 7")
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WelviniaLightPageTakesTheOffsetTheAnalogWindowWrites()
+        OnPage(26129, "67175169", {"20=1", "132=25"},
+               Sub(main, drive)
+                   main.ShowFormInPanel(WELVINIALightInputOutput, main.SplitContainer1.Panel2)
+                   Assert.Equal({"Input Function 1", "25"}, {CStr(WELVINIALightInputOutput.IN0.SelectedItem), WELVINIALightInputOutput.AI_Offset.Text})
+                   Dim offset As New An_Offset With {.A_OffsetCheck1 = 1}
+                   offset.Show()
+                   offset.m_OFFSET.Text = "2530"
+                   offset.ApplyButton.PerformClick()
+                   drive.Expect("W 132 2530")
+                   Assert.Equal("2530", WELVINIALightInputOutput.AI_Offset.Text)
+                   offset.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DuetInputOutputPageShowsAndWritesTheAnalogOffset()
+        OnPage(26130, "33620481", {"645=0", "132=25"},
+               Sub(main, drive)
+                   main.ShowFormInPanel(DuetInputOutput, main.SplitContainer1.Panel2)
+                   Assert.Equal("25", DuetInputOutput.AI_Offset.Text)
+                   DuetInputOutput.AI_Offset.Text = "12"
+                   Enter(DuetInputOutput, "AI_Offset_KeyDown", DuetInputOutput.AI_Offset)
+                   drive.Expect("W 132 12")
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DuetStoInputOutputPageAppliesTheBrakeSettings()
+        OnPage(26131, "33620481", {"645=1", "32=0", "46=0"},
+               Sub(main, drive)
+                   Dim sto = Global.TelneLio.My.MyProject.Forms.Input_OutputDuetSTO
+                   main.ShowFormInPanel(sto, main.SplitContainer1.Panel2)
+                   Assert.Equal("Manual", CStr(sto.Brake.SelectedItem))
+                   sto.Brake.SelectedIndex = 1
+                   sto.BrakePolarity.SelectedIndex = 1
+                   sto.InOutApplyButton.PerformClick()
+                   drive.Expect("W 32 1", "W 46 1")
+                   sto.BrakeCheckBox.Checked = True
+                   drive.Expect("W 535 4")
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InputsPageShowsTheInputsAndWritesAnEditedOne()
+        OnPage(26132, Nothing, {"552=1500"},
+               Sub(main, drive)
+                   Type = 1
+                   main.ShowFormInPanel(Axis1In, main.SplitContainer1.Panel2)
+                   ' Register 552 is the current set-point in mA, shown in A.
+                   Assert.Equal("1.5", CStr(RowOf(Axis1In.InputsMetroGrid, 552).Cells(3).Value))
+                   RowOf(Axis1In.InputsMetroGrid, 552).Cells(3).Value = "2.25"
+                   drive.Expect("W 552 2250")
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OutputStatusAndMotorPagesShowThePolledValues()
+        OnPage(26133, Nothing, {"668=16384", "692=12345", "141=8", "144=85"},
+               Sub(main, drive)
+                   Dim motor = Open(main, "MotorData1", Axis1Data)
+                   Assert.Equal({"8", "85"}, {motor.Poles.Text, motor.Kt.Text})
+                   Type = 1
+                   main.ShowFormInPanel(StatusControlAX1, main.SplitContainer1.Panel2)
+                   Assert.True(WaitFor(Function() StatusControlAX1.s_Bit14_CheckBox.Checked))
+                   main.ShowFormInPanel(Axis1Output, main.SplitContainer1.Panel2)
+                   Assert.True(WaitFor(Function() CStr(RowOf(Axis1Output.DeviceOutMetroGrid1, 692).Cells(3).Value) = "12345"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DumpShowsEveryBlockWithItsNamesAndWritesAnEditedCell()
+        OnPage(26134, Nothing, {"535=5", "1991=256"},
+               Sub(main, drive)
+                   main.ShowFormInPanel(MemoryReg, main.SplitContainer1.Panel2)
+                   MemoryReg.DumpMetroTabPanel.SelectedIndex = 0
+                   MemoryReg.RefreshButton1.PerformClick()
+                   Assert.Equal({"Generic Input 23", "5"}, RowOf(MemoryReg.DumpMetroGrid1, 535).Cells.Cast(Of DataGridViewCell).Skip(2).Select(Function(c) CStr(c.Value)))
+                   Assert.Equal({"Firmware Version", "1000"}, RowOf(MemoryReg.DumpMetroGrid1, 640).Cells.Cast(Of DataGridViewCell).Skip(2).Select(Function(c) CStr(c.Value)))
+                   MemoryReg.DumpMetroTabPanel.SelectedIndex = 3
+                   MemoryReg.RefreshButton4.PerformClick()
+                   Assert.Equal("256", CStr(RowOf(MemoryReg.DumpMetroGrid4, 1991).Cells(3).Value))
+                   MemoryReg.DumpMetroGrid4.ClearSelection()
+                   RowOf(MemoryReg.DumpMetroGrid4, 9980).Selected = True
+                   RowOf(MemoryReg.DumpMetroGrid4, 9980).Cells(3).Value = 78
+                   drive.Expect("W 9980 78")
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FaultHistoryListsTheStoredFaultsNewestLast()
+        ' Slot 0 holds fault bit 2 of 14.12.24 10:30:15, the write index points at it; slot 1 was never written.
+        OnPage(26135, Nothing, {"1500=4", "1502=7695", "1504=3594", "1506=6156", "1508=65535", "1564=0"},
+               Sub(main, drive)
+                   main.FaultHistoryButton.PerformClick()
+                   Dim history = Application.OpenForms.OfType(Of Fault_History).Last()
+                   Dim last = history.ListaFaults.Last()
+                   Assert.Equal({"14.12.24", "10:30:15", "4", "Fault bit 2"}, {last.FaultDate, last.FaultTime, last.FaultValue, last.FaultDescription})
+                   Assert.Equal("EMPTY MEMORY SLOT", history.ListaFaults.First().FaultDescription)
+                   history.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TemperatureWindowShowsThePolledTemperatures()
+        OnPage(26136, Nothing, {"662=3650", "716=35"},
+               Sub(main, drive)
+                   main.TemperatureStripMenuItem.PerformClick()
+                   Dim temperature = Application.OpenForms.OfType(Of Temperature_control).Last()
+                   Assert.True(WaitFor(Function() Generic_Outputs(22) = 3650 And Axis1_Outputs(48) = 35))
+                   ' The window's refresh, which its loop runs every poll period (from a pool thread that first builds a
+                   ' MainForm of its own to read that period: too slow to wait for here).
+                   temperature.GetType().GetMethod("Temperature_Timer_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(temperature, Nothing)
+                   Assert.Equal({"36.5", "35"}, {temperature.DriveTemperature.Text, temperature.MotorTemperature.Text})
+                   temperature.Close()
+               End Sub)
+    End Sub
+
+    ''' <summary>Two registers, low word first, make one 32-bit value; its sign is the high word's top bit.</summary>
+    <Fact>
+    Public Sub TwoWordsJoinIntoOneSignedValue()
+        Assert.Equal(200000L, Build32(3392, 3))
+        Assert.Equal(-100L, SignedValueLong(Build32(65436, 65535)))
+        Assert.Equal(2147483647L, SignedValueLong(Build32(65535, 32767)))
+        Assert.Equal(-2147483648L, SignedValueLong(Build32(0, 32768)))
+        Assert.Equal({32767, -32768, -1}, {SignedValue(32767), SignedValue(32768), SignedValue(65535)})
+    End Sub
+
+    ' ---------------------------------------------------------------------------------------------
+
+    ''' <summary>Selects the tree node, as a click does, and returns the page it shows.</summary>
+    Private Shared Function Open(Of T As Form)(main As MainForm, node As String, page As T) As T
+        main.WELVINIA550TreeView.SelectedNode = main.WELVINIA550TreeView.Nodes.Find(node, True)(0)
+        Assert.True(page.Visible)
+        Return page
+    End Function
+
+    ''' <summary>The text on the Run page's position gauge (a private field of the page).</summary>
+    Private Shared Function GaugeText(run As Run) As String
+        Return run.GetType().GetProperty("POSLabelComponent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(run).Text
+    End Function
+
+    Private Shared Function RowOf(grid As DataGridView, address As Integer) As DataGridViewRow
+        Return grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = CStr(address))
+    End Function
+
+    ''' <summary>The page's own Enter-key handler, as a user pressing Enter in the field runs it.</summary>
+    Private Shared Sub Enter(page As Form, handler As String, field As Control)
+        page.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(page, {field, New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    ''' <summary>
+    ''' On a thread of its own, in a folder of its own: a stand-in (product code and presets), MainForm shown and
+    ''' connected over Modbus TCP, the test, then disconnect.
+    ''' </summary>
+    Private Shared Sub OnPage(port As Integer, product As String, presets As String(), test As Action(Of MainForm, Drive))
+        Dim folder = Path.Combine(Path.GetTempPath(), "TelneLio.Pages." & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        ' DataBase.db lies beside TelneLio.exe, not beside the test host that Application.StartupPath names.
+        Dim pathDb = GetType(SQLiteDB).GetField("Path_DB", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        Dim db = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DataBase.db")
+        If CStr(pathDb.GetValue(Nothing)) <> db Then
+            pathDb.SetValue(Nothing, db)
+            SQLiteDB.RiavviaConnessione()
+        End If
+        Dim args As New List(Of String) From {"--modbus", CStr(port)}
+        If product IsNot Nothing Then args.AddRange({"--product", product})
+        For Each p In presets
+            args.AddRange({"--set", p})
+        Next
+        Dim failure As Exception = Nothing
+        Dim t As New Thread(
+            Sub()
+                Dim before = Directory.GetCurrentDirectory()
+                Directory.SetCurrentDirectory(folder)
+                Dim boxes As New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+                AddHandler boxes.Tick, Sub()
+                                           For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().FullName.Contains("MessageBox")).ToList()
+                                               f.Close()
+                                           Next
+                                       End Sub
+                Dim main As MainForm = Global.TelneLio.My.MyProject.Forms.MainForm
+                Try
+                    Using drive As New Drive(folder, args.ToArray())
+                        main.Show()
+                        Application.DoEvents()
+                        ConnPar.TCPCheckBox.Checked = True
+                        ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
+                        ConnPar.M_PortTextBox.Text = CStr(port)
+                        ConnPar.TCPMainTimer_TextBox.Text = "100"
+                        main.ConnectButton.PerformClick()
+                        Assert.True(ModbusRTU.m_CONNECTED)
+                        Try
+                            test(main, drive)
+                        Finally
+                            ' Hidden, as another page's selection hides it, the page stops its polling loop;
+                            ' the loop's last Invoke is let through before this thread ends.
+                            For Each page As Control In main.SplitContainer1.Panel2.Controls
+                                page.Visible = False
+                            Next
+                            Pump(600)
+                            If ModbusRTU.m_CONNECTED Then main.DisconnectButton.PerformClick()
+                        End Try
+                    End Using
+                Catch ex As Exception
+                    failure = ex
+                Finally
+                    boxes.Dispose()
+                    ' Not Close: closing runs MainForm_Close, whose Application.ExitThread disposes every form this
+                    ' thread showed, the module's pages among them, which later tests show again.
+                    main.Dispose()
+                    Directory.SetCurrentDirectory(before)
+                End Try
+            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        t.Join()
+        Directory.Delete(folder, True)
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString())
+    End Sub
+
+    Private Shared Sub Pump(ms As Integer)
+        Dim until = DateTime.Now.AddMilliseconds(ms)
+        While DateTime.Now < until
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+    End Sub
+
+    ''' <summary>Lets the poll and the pages' timers run until done() holds, for at most five seconds.</summary>
+    Private Shared Function WaitFor(done As Func(Of Boolean)) As Boolean
+        Dim until = DateTime.Now.AddSeconds(5)
+        While Not done() And DateTime.Now < until
+            Pump(50)
+        End While
+        Return done()
+    End Function
+
+    ''' <summary>build/DriveStandIn.exe on a port of the test's own (HTTP and CAN off); its W lines are kept.</summary>
+    Private Class Drive
+        Implements IDisposable
+
+        Private ReadOnly Writes As New List(Of String)
+        Private ReadOnly Proc As Process
+        Private ReadOnly Ready As New ManualResetEvent(False)
+        Private Seen As Integer
+
+        Public Sub New(folder As String, args As String())
+            Dim dir = AppDomain.CurrentDomain.BaseDirectory
+            While Not File.Exists(Path.Combine(dir, "build", "DriveStandIn.exe"))
+                dir = Path.GetDirectoryName(dir.TrimEnd(Path.DirectorySeparatorChar))
+            End While
+            Dim info As New ProcessStartInfo("mono", """" & Path.Combine(dir, "build", "DriveStandIn.exe") & """ --http 0 --can 0 " & String.Join(" ", args)) With {
+                .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True, .WorkingDirectory = folder}
+            Proc = Process.Start(info)
+            AddHandler Proc.OutputDataReceived, Sub(s, e)
+                                                    If e.Data Is Nothing Then Return
+                                                    If e.Data = "ready" Then Ready.Set()
+                                                    SyncLock Writes
+                                                        Writes.Add(e.Data)
+                                                    End SyncLock
+                                                End Sub
+            Proc.BeginOutputReadLine()
+            If Not Ready.WaitOne(20000) Then Throw New Exception("the drive stand-in did not start")
+        End Sub
+
+        Public Function Lines() As List(Of String)
+            SyncLock Writes
+                Return Writes.ToList()
+            End SyncLock
+        End Function
+
+        ''' <summary>Waits until these lines come, in this order, after those an earlier Expect took.</summary>
+        Public Sub Expect(ParamArray wanted As String())
+            Dim until = DateTime.Now.AddSeconds(5)
+            Do
+                Dim got = Lines()
+                Dim k = 0
+                For i = Seen To got.Count - 1
+                    If got(i) = wanted(k) Then k += 1
+                    If k = wanted.Length Then
+                        Seen = i + 1
+                        Return
+                    End If
+                Next
+                Pump(20)
+            Loop While DateTime.Now < until
+            Assert.Fail("expected " & String.Join(" | ", wanted) & " among " & String.Join(" | ", Lines().Skip(Seen)))
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            If Not Proc.HasExited Then Proc.Kill()
+            Proc.WaitForExit(5000)
+        End Sub
+    End Class
+
+End Class
