@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Reflection
-Imports System.Threading
 Imports CanFW_Uploader
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -23,30 +22,7 @@ Module UI
         SyncLock Messages
             Messages.Clear()
         End SyncLock
-        Dim failure As Exception = Nothing
-        Dim t As New Thread(
-            Sub()
-                Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
-                AddHandler timer.Tick, AddressOf Answer
-                timer.Start()
-                Dim main As MainForm = CanFW_Uploader.My.MyProject.Forms.MainForm
-                Try
-                    main.Show()
-                    Application.DoEvents()
-                    test(main)
-                Catch ex As Exception
-                    failure = ex
-                Finally
-                    timer.Stop()
-                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                        f.Close()
-                    Next
-                End Try
-            End Sub)
-        t.SetApartmentState(ApartmentState.STA)
-        t.Start()
-        t.Join()
-        If failure IsNot Nothing Then Throw New Exception(failure.ToString())
+        RunMain(Function() CanFW_Uploader.My.MyProject.Forms.MainForm, AddressOf Answer, test)
     End Sub
 
     ''' <summary>Fills in and confirms an open file dialog, closes a message box after noting its text.</summary>
@@ -65,17 +41,6 @@ Module UI
         Next
     End Sub
 
-    ''' <summary>Lets the forms' timers and handlers run until done() holds or the time is up.</summary>
-    Public Function WaitFor(done As Func(Of Boolean), seconds As Double) As Boolean
-        Dim limit = Date.Now.AddSeconds(seconds)
-        While Date.Now < limit
-            Application.DoEvents()
-            If done() Then Return True
-            Thread.Sleep(10)
-        End While
-        Return done()
-    End Function
-
     Public Function Shown(text As String) As Boolean
         SyncLock Messages
             Return Messages.Any(Function(m) m.Contains(text))
@@ -92,33 +57,11 @@ Module UI
         IO.File.WriteAllBytes(file, data)
         Return file
     End Function
+
+    ''' <summary>build/DriveStandIn.exe as one CAN node on a link port of the test's own (no Modbus, no HTTP), in a folder of the node's own.</summary>
+    Public Function CanNode(port As Integer, node As Integer, ParamArray more() As String) As StandIn
+        Dim folder = Path.Combine(Dir, "node" & node)
+        Directory.CreateDirectory(folder)
+        Return New StandIn(folder, {"--can", CStr(port), "--modbus", "0", "--http", "0", "--node", CStr(node)}.Concat(more).ToArray())
+    End Function
 End Module
-
-''' <summary>build/DriveStandIn.exe as one CAN node on a link port of the test's own (no Modbus, no HTTP).</summary>
-Class StandIn
-    Implements IDisposable
-
-    Public ReadOnly Received As String
-    Private ReadOnly Proc As Process
-    Private ReadOnly Ready As New ManualResetEvent(False)
-
-    Public Sub New(port As Integer, node As Integer, ParamArray more() As String)
-        Dim root = AppDomain.CurrentDomain.BaseDirectory
-        While Not File.Exists(Path.Combine(root, "build", "DriveStandIn.exe"))
-            root = Path.GetDirectoryName(root.TrimEnd(Path.DirectorySeparatorChar))
-        End While
-        Received = Path.Combine(UI.Dir, "received" & node & ".bin")
-        File.Delete(Received)
-        Proc = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" --can {1} --modbus 0 --http 0 --node {2} --received ""{3}"" {4}",
-            Path.Combine(root, "build", "DriveStandIn.exe"), port, node, Received, String.Join(" ", more))) With {
-            .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
-        AddHandler Proc.OutputDataReceived, Sub(s, e) If e.Data = "ready" Then Ready.Set()
-        Proc.BeginOutputReadLine()
-        If Not Ready.WaitOne(20000) Then Throw New Exception("the drive stand-in did not start")
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        If Not Proc.HasExited Then Proc.Kill()
-        Proc.WaitForExit(5000)
-    End Sub
-End Class

@@ -138,9 +138,8 @@ Public Class DriveTests
         Dim fw = Path.Combine(dir, "fw.bin")
         File.WriteAllBytes(fw, Image(256 * 6))
         Dim pc = Path.Combine(dir, "ttyPC"), dev = Path.Combine(dir, "ttyDrive")
-        Dim socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & pc & " pty,raw,echo=0,link=" & dev) With {.UseShellExecute = False})
+        Dim socat = StandIn.PtyPair(pc, dev, 10)
         Try
-            Assert.True(WaitFor(Function() File.Exists(pc) AndAlso File.Exists(dev), 10))
             Using drive As New StandIn(dir, "--modbus", "0", "--http", "0", "--can", "0", "--serial", dev)
                 Reset(fw)
                 Dim frm As New Upload

@@ -1,11 +1,10 @@
 Imports System.IO
-Imports System.Diagnostics
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' Drives the program as a user does: answers its modal dialogs (a file dialog gets the next path,
-''' a message box is noted and closed), pumps its timers, and runs the drive stand-in.
+''' a message box is noted and closed).
 ''' </summary>
 Module Ui
     Public ReadOnly Paths As New Queue(Of String)
@@ -40,17 +39,6 @@ Module Ui
         Next
     End Sub
 
-    ''' <summary>Lets the forms' timers and handlers run until done() holds or the time is up.</summary>
-    Public Function WaitFor(done As Func(Of Boolean), seconds As Double) As Boolean
-        Dim limit = Date.Now.AddSeconds(seconds)
-        While Date.Now < limit
-            Application.DoEvents()
-            If done() Then Return True
-            Threading.Thread.Sleep(10)
-        End While
-        Return done()
-    End Function
-
     Public Function OpenForm(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T).LastOrDefault()
     End Function
@@ -76,44 +64,3 @@ Module Ui
         Return data
     End Function
 End Module
-
-''' <summary>build/DriveStandIn.exe, started on ports of the test's own; its W lines are kept.</summary>
-Class StandIn
-    Implements IDisposable
-
-    Public ReadOnly Writes As New List(Of String)
-    Public ReadOnly Received As String
-    Private ReadOnly Proc As Process
-    Private ReadOnly Ready As New Threading.ManualResetEvent(False)
-
-    Public Sub New(folder As String, ParamArray args() As String)
-        Dim dir = AppDomain.CurrentDomain.BaseDirectory
-        While Not File.Exists(Path.Combine(dir, "build", "DriveStandIn.exe"))
-            dir = Path.GetDirectoryName(dir.TrimEnd(Path.DirectorySeparatorChar))
-        End While
-        Received = Path.Combine(folder, "received.bin")
-        Dim info As New ProcessStartInfo("mono", """" & Path.Combine(dir, "build", "DriveStandIn.exe") & """ --received """ & Received & """ " & String.Join(" ", args)) With {
-            .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True, .WorkingDirectory = folder}
-        Proc = Process.Start(info)
-        AddHandler Proc.OutputDataReceived, Sub(s, e)
-                                                If e.Data Is Nothing Then Return
-                                                If e.Data = "ready" Then Ready.Set()
-                                                SyncLock Writes
-                                                    Writes.Add(e.Data)
-                                                End SyncLock
-                                            End Sub
-        Proc.BeginOutputReadLine()
-        If Not Ready.WaitOne(20000) Then Throw New Exception("the drive stand-in did not start")
-    End Sub
-
-    Public Function Lines() As List(Of String)
-        SyncLock Writes
-            Return Writes.ToList()
-        End SyncLock
-    End Function
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        If Not Proc.HasExited Then Proc.Kill()
-        Proc.WaitForExit(5000)
-    End Sub
-End Class

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Threading
 
 ' The tests share the program's modules (the link, the drive state), so they run one after another.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -121,63 +120,41 @@ Public Class ChartScopeTests
     ' ---------------------------------------------------------------------------------------------
 
     ''' <summary>Starts the stand-in, then on a thread of its own shows MainForm, connects it by TCP, runs the test, disconnects.</summary>
-    Private Shared Sub Run(port As Integer, presets As String(), test As Action(Of TelneLio.MainForm, Drive))
+    Private Shared Sub Run(port As Integer, presets As String(), test As Action(Of TelneLio.MainForm, StandIn))
         Dim folder = Path.Combine(Path.GetTempPath(), "TelneLio.ChartScope." & port)
         Directory.CreateDirectory(folder)
-        ' DataBase.db lies beside TelneLio.exe; Application.StartupPath here is the test host's folder, so the
-        ' connection is pointed at the program's file (and the empty one it opened there is removed).
-        Dim pathDb = GetType(TelneLio.SQLiteDB).GetField("Path_DB", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
-        Dim db = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DataBase.db")
-        Dim stray = CStr(pathDb.GetValue(Nothing))
-        If stray <> db Then
-            pathDb.SetValue(Nothing, db)
-            TelneLio.SQLiteDB.RiavviaConnessione()
-            File.Delete(stray)
-        End If
-        Dim failure As Exception = Nothing
-        Using drive As New Drive(folder, {"--modbus", port.ToString(), "--http", "0", "--can", "0", "--set", "148=1000"}.Concat(presets.SelectMany(Function(p) {"--set", p})).ToArray())
-            Dim t As New Thread(
-                Sub()
-                    Dim before = Directory.GetCurrentDirectory()
-                    Directory.SetCurrentDirectory(folder)
-                    Dim main As TelneLio.MainForm = TelneLio.My.MyProject.Forms.MainForm
-                    Try
-                        main.Show()
-                        Application.DoEvents()
-                        Dim conn = TelneLio.FunctionsAndVariable.ConnPar
-                        conn.TCPCheckBox.Checked = True
-                        conn.M_AddressIPTextBox.Text = "127.0.0.1"
-                        conn.M_PortTextBox.Text = port.ToString()
-                        conn.M_AddressTextBox2.Text = "1"
-                        conn.M_TimeoutTextBox2.Text = "1000"
-                        conn.TCPMainTimer_TextBox.Text = "100"
-                        main.ConnectButton.PerformClick()
-                        Assert.True(TelneLio.ModbusRTU.m_CONNECTED)
-                        Pump(1000)
-                        test(main, drive)
-                    Catch ex As Exception
-                        failure = ex
-                    Finally
-                        main.DisconnectButton.PerformClick()
-                        main.Close()
-                        Directory.SetCurrentDirectory(before)
-                    End Try
-                End Sub)
-            t.SetApartmentState(ApartmentState.STA)
-            t.Start()
-            t.Join()
-        End Using
-        Directory.Delete(folder, True)
-        If failure IsNot Nothing Then Throw New Exception(failure.ToString())
-    End Sub
-
-    ''' <summary>Lets the form's timers and the chart and scope tasks run for a while.</summary>
-    Private Shared Sub Pump(ms As Integer)
-        Dim until = DateTime.Now.AddMilliseconds(ms)
-        While DateTime.Now < until
-            Application.DoEvents()
-            Thread.Sleep(10)
-        End While
+        ProgramDb.Use()
+        Try
+            Using drive As New StandIn(folder, {"--modbus", port.ToString(), "--http", "0", "--can", "0", "--set", "148=1000"}.Concat(presets.SelectMany(Function(p) {"--set", p})).ToArray())
+                OnSta(
+                    Sub()
+                        Dim before = Directory.GetCurrentDirectory()
+                        Directory.SetCurrentDirectory(folder)
+                        Dim main As TelneLio.MainForm = TelneLio.My.MyProject.Forms.MainForm
+                        Try
+                            main.Show()
+                            Application.DoEvents()
+                            Dim conn = TelneLio.FunctionsAndVariable.ConnPar
+                            conn.TCPCheckBox.Checked = True
+                            conn.M_AddressIPTextBox.Text = "127.0.0.1"
+                            conn.M_PortTextBox.Text = port.ToString()
+                            conn.M_AddressTextBox2.Text = "1"
+                            conn.M_TimeoutTextBox2.Text = "1000"
+                            conn.TCPMainTimer_TextBox.Text = "100"
+                            main.ConnectButton.PerformClick()
+                            Assert.True(TelneLio.ModbusRTU.m_CONNECTED)
+                            Pump(1000)
+                            test(main, drive)
+                        Finally
+                            main.DisconnectButton.PerformClick()
+                            main.Close()
+                            Directory.SetCurrentDirectory(before)
+                        End Try
+                    End Sub)
+            End Using
+        Finally
+            Directory.Delete(folder, True)
+        End Try
     End Sub
 
     Private Shared Sub Handler(form As Form, name As String)
@@ -187,56 +164,14 @@ Public Class ChartScopeTests
     ''' <summary>Visual_Scope's reader, on a thread of its own with the number format its MainForm_Load sets.</summary>
     Private Shared Function ReadWithVisualScope(file As String) As Visual_Scope.MainForm
         Dim vs As Visual_Scope.MainForm = Nothing
-        Dim t As New Thread(
+        OnSta(
             Sub()
                 vs = New Visual_Scope.MainForm()
                 vs.Show()
                 vs.Read_V2GRF(file)
                 vs.Close()
             End Sub)
-        t.SetApartmentState(ApartmentState.STA)
-        t.Start()
-        t.Join()
         Return vs
     End Function
-
-    ''' <summary>build/DriveStandIn.exe on ports of the test's own; its W lines are kept.</summary>
-    Public Class Drive
-        Implements IDisposable
-
-        Private ReadOnly Writes As New List(Of String)
-        Private ReadOnly Proc As Process
-        Private ReadOnly Ready As New ManualResetEvent(False)
-
-        Public Sub New(folder As String, args As String())
-            Dim dir = AppDomain.CurrentDomain.BaseDirectory
-            While Not File.Exists(Path.Combine(dir, "build", "DriveStandIn.exe"))
-                dir = Path.GetDirectoryName(dir.TrimEnd(Path.DirectorySeparatorChar))
-            End While
-            Dim info As New ProcessStartInfo("mono", """" & Path.Combine(dir, "build", "DriveStandIn.exe") & """ " & String.Join(" ", args)) With {
-                .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True, .WorkingDirectory = folder}
-            Proc = Process.Start(info)
-            AddHandler Proc.OutputDataReceived, Sub(s, e)
-                                                    If e.Data Is Nothing Then Return
-                                                    If e.Data = "ready" Then Ready.Set()
-                                                    SyncLock Writes
-                                                        Writes.Add(e.Data)
-                                                    End SyncLock
-                                                End Sub
-            Proc.BeginOutputReadLine()
-            If Not Ready.WaitOne(20000) Then Throw New Exception("the drive stand-in did not start")
-        End Sub
-
-        Public Function Lines() As List(Of String)
-            SyncLock Writes
-                Return Writes.ToList()
-            End SyncLock
-        End Function
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            If Not Proc.HasExited Then Proc.Kill()
-            Proc.WaitForExit(5000)
-        End Sub
-    End Class
 
 End Class

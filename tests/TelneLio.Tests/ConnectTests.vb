@@ -14,7 +14,7 @@ Public Class ConnectTests
     Public Sub ModbusTcpReadsTheIdentityAndPollsFaultsAndStates()
         OnUiThread(Sub(main, folder)
                        ' Axis 1 faults bits 0 and 2, axis 2 bit 1; mode 3; NMT state 5.
-                       Using drive As New Drive(folder, "--modbus", "25121", "--set", "669=5", "--set", "719=2", "--set", "670=3", "--set", "706=5")
+                       Using drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25121", "--set", "669=5", "--set", "719=2", "--set", "670=3", "--set", "706=5")
                            ConnPar.TCPCheckBox.Checked = True
                            ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
                            ConnPar.M_PortTextBox.Text = "25121"
@@ -29,7 +29,7 @@ Public Class ConnectTests
                            main.WELVINIA550TreeView.SelectedNode = main.WELVINIA550TreeView.Nodes.Find("WELVINIAInformation", True)(0)
                            Assert.Equal({"1.00.0", "517000000", "1"}, {Info.InfoLabel1.Text, Info.InfoLabel3.Text, Info.InfoLabel5.Text})
 
-                           Assert.True(WaitFor(Function() main.Axis2StatusLabel.Text.StartsWith("[1/1] Fault bit 1")))
+                           Assert.True(WaitFor(Function() main.Axis2StatusLabel.Text.StartsWith("[1/1] Fault bit 1"), 5))
                            Assert.StartsWith("[1/2] Fault bit 0", main.Axis1StatusLabel.Text)
                            Assert.Equal("3", main.AX1CMMetroTextBox.Text)
                            Assert.Equal("0x5 - Operational", main.AX1StatusMetroTextBox.Text)
@@ -55,10 +55,9 @@ Public Class ConnectTests
     Public Sub ModbusRtuOnAPtyPairFindsADuetWithItsSto()
         OnUiThread(Sub(main, folder)
                        Dim pc = Path.Combine(folder, "ttyPC"), dev = Path.Combine(folder, "ttyDrive")
-                       Dim socat = Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & pc & " pty,raw,echo=0,link=" & dev) With {.UseShellExecute = False})
+                       Dim socat = StandIn.PtyPair(pc, dev, 5)
                        Try
-                           Assert.True(SpinWait.SpinUntil(Function() File.Exists(dev), 5000))
-                           Using drive As New Drive(folder, "--modbus", "0", "--serial", dev, "--product", "33620481", "--set", "668=16384")
+                           Using drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "0", "--serial", dev, "--product", "33620481", "--set", "668=16384")
                                ConnPar.RTUCheckBox.Checked = True
                                ConnPar.M_PortComboBox1.Items.Add(pc)
                                ConnPar.M_PortComboBox1.SelectedItem = pc
@@ -68,7 +67,7 @@ Public Class ConnectTests
                                Assert.Equal("33620481", m_Details.ProductCodeTextBox.Text)
                                Assert.Equal("Duet AD", main.WELVINIATreeView.Nodes(0).Text)
                                Assert.True(main.WELVINIATreeView.Visible)
-                               Assert.True(WaitFor(Function() main.STOAlertPanel.Visible))
+                               Assert.True(WaitFor(Function() main.STOAlertPanel.Visible, 5))
                                Assert.Equal("STO Active", Axis1Run.StatusLabel.Text)
 
                                Handler(main, "CtrlD_KeyDown", New KeyEventArgs(Keys.Control Or Keys.D))
@@ -104,7 +103,7 @@ Public Class ConnectTests
     Public Sub CanopenThroughTheIxxatInterfaceFindsAWelviniaLight()
         OnUiThread(Sub(main, folder)
                        Environment.SetEnvironmentVariable("VCI_CAN_LINK", "127.0.0.1:25123")
-                       Using drive As New Drive(folder, "--modbus", "0", "--can", "25123", "--product", "67175169", "--set", "669=32768", "--set", "706=127")
+                       Using drive As New StandIn(folder, "--http", "0", "--modbus", "0", "--can", "25123", "--product", "67175169", "--set", "669=32768", "--set", "706=127")
                            ConnPar.TCPCheckBox.Checked = True
                            ConnPar.Show()
                            ConnPar.CanOpenCheckBox.Checked = True
@@ -117,7 +116,7 @@ Public Class ConnectTests
                                Assert.Equal("CANOpen connection is ACTIVE", main.ConnStatusLabel.Text)
                                Assert.Equal("67175169", m_Details.ProductCodeTextBox.Text)
                                Assert.Equal("WELVINIA Light", main.WELVINIATreeView.Nodes(0).Text)
-                               Assert.True(WaitFor(Function() main.Axis1StatusLabel.Text.StartsWith("[1/1] Fault bit 15")))
+                               Assert.True(WaitFor(Function() main.Axis1StatusLabel.Text.StartsWith("[1/1] Fault bit 15"), 5))
                                Assert.Equal("0x7F - Preoperational", main.AX1StatusMetroTextBox.Text)
 
                                WriteSingleRegister(211, 40000, main)
@@ -144,7 +143,7 @@ Public Class ConnectTests
     <Fact>
     Public Sub UnknownProductCodeAsksForTheModelInTheDevicesWindow()
         OnUiThread(Sub(main, folder)
-                       Using drive As New Drive(folder, "--modbus", "25124", "--product", "12345", "--set", "669=2")
+                       Using drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25124", "--product", "12345", "--set", "669=2")
                            ConnPar.TCPCheckBox.Checked = True
                            ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
                            ConnPar.M_PortTextBox.Text = "25124"
@@ -160,7 +159,7 @@ Public Class ConnectTests
                                Assert.True(main.Timer.Enabled)
                                Assert.Equal("WELVINIA Light", main.WELVINIATreeView.Nodes(0).Text)
                                Assert.Equal("WELVINIALight Fault", DriveFAULTType)
-                               Assert.True(WaitFor(Function() main.Axis1StatusLabel.Text.StartsWith("[1/1] Fault bit 1")))
+                               Assert.True(WaitFor(Function() main.Axis1StatusLabel.Text.StartsWith("[1/1] Fault bit 1"), 5))
                                main.DisconnectButton.PerformClick()
                            Finally
                                Choose = Nothing
@@ -210,40 +209,30 @@ Public Class ConnectTests
     Private Shared Sub OnUiThread(test As Action(Of MainForm, String))
         Dim folder = Path.Combine(Path.GetTempPath(), "TelneLio.Connect." & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
-        ' DataBase.db lies beside TelneLio.exe, not beside the test host that Application.StartupPath names.
-        Dim pathDb = GetType(SQLiteDB).GetField("Path_DB", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
-        Dim db = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DataBase.db")
-        If CStr(pathDb.GetValue(Nothing)) <> db Then
-            pathDb.SetValue(Nothing, db)
-            SQLiteDB.RiavviaConnessione()
-        End If
+        ProgramDb.Use()
         Messages.Clear()
-        Dim failure As Exception = Nothing
-        Dim t As New Thread(
-            Sub()
-                Dim before = Directory.GetCurrentDirectory()
-                Directory.SetCurrentDirectory(folder)
-                Dim answer As New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
-                AddHandler answer.Tick, AddressOf Answer_Tick
-                Dim main As MainForm = Global.TelneLio.My.MyProject.Forms.MainForm
-                Try
-                    main.Show()
-                    Application.DoEvents()
-                    test(main, folder)
-                Catch ex As Exception
-                    failure = ex
-                Finally
-                    If ModbusRTU.m_CONNECTED Then main.DisconnectButton.PerformClick()
-                    answer.Dispose()
-                    main.Close()
-                    Directory.SetCurrentDirectory(before)
-                End Try
-            End Sub)
-        t.SetApartmentState(ApartmentState.STA)
-        t.Start()
-        t.Join()
-        Directory.Delete(folder, True)
-        If failure IsNot Nothing Then Throw New Exception(failure.ToString())
+        Try
+            OnSta(
+                Sub()
+                    Dim before = Directory.GetCurrentDirectory()
+                    Directory.SetCurrentDirectory(folder)
+                    Dim answer As New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+                    AddHandler answer.Tick, AddressOf Answer_Tick
+                    Dim main As MainForm = Global.TelneLio.My.MyProject.Forms.MainForm
+                    Try
+                        main.Show()
+                        Application.DoEvents()
+                        test(main, folder)
+                    Finally
+                        If ModbusRTU.m_CONNECTED Then main.DisconnectButton.PerformClick()
+                        answer.Dispose()
+                        main.Close()
+                        Directory.SetCurrentDirectory(before)
+                    End Try
+                End Sub)
+        Finally
+            Directory.Delete(folder, True)
+        End Try
     End Sub
 
     Private Shared Sub Answer_Tick(sender As Object, e As EventArgs)
@@ -258,64 +247,8 @@ Public Class ConnectTests
         Next
     End Sub
 
-    Private Shared Sub Pump(ms As Integer)
-        Dim until = DateTime.Now.AddMilliseconds(ms)
-        While DateTime.Now < until
-            Application.DoEvents()
-            Thread.Sleep(10)
-        End While
-    End Sub
-
-    ''' <summary>Lets the poll run until done() holds, for at most five seconds.</summary>
-    Private Shared Function WaitFor(done As Func(Of Boolean)) As Boolean
-        Dim until = DateTime.Now.AddSeconds(5)
-        While Not done() And DateTime.Now < until
-            Pump(50)
-        End While
-        Return done()
-    End Function
-
     Private Shared Sub Handler(form As Form, name As String, e As EventArgs)
         form.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {form, e})
     End Sub
-
-    ''' <summary>build/DriveStandIn.exe on ports of the test's own (HTTP off); its W lines are kept.</summary>
-    Private Class Drive
-        Implements IDisposable
-
-        Private ReadOnly Writes As New List(Of String)
-        Private ReadOnly Proc As Process
-        Private ReadOnly Ready As New ManualResetEvent(False)
-
-        Public Sub New(folder As String, ParamArray args As String())
-            Dim dir = AppDomain.CurrentDomain.BaseDirectory
-            While Not File.Exists(Path.Combine(dir, "build", "DriveStandIn.exe"))
-                dir = Path.GetDirectoryName(dir.TrimEnd(Path.DirectorySeparatorChar))
-            End While
-            Dim info As New ProcessStartInfo("mono", """" & Path.Combine(dir, "build", "DriveStandIn.exe") & """ --http 0 --can 0 " & String.Join(" ", args)) With {
-                .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True, .WorkingDirectory = folder}
-            Proc = Process.Start(info)
-            AddHandler Proc.OutputDataReceived, Sub(s, e)
-                                                    If e.Data Is Nothing Then Return
-                                                    If e.Data = "ready" Then Ready.Set()
-                                                    SyncLock Writes
-                                                        Writes.Add(e.Data)
-                                                    End SyncLock
-                                                End Sub
-            Proc.BeginOutputReadLine()
-            If Not Ready.WaitOne(20000) Then Throw New Exception("the drive stand-in did not start")
-        End Sub
-
-        Public Function Lines() As List(Of String)
-            SyncLock Writes
-                Return Writes.ToList()
-            End SyncLock
-        End Function
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            If Not Proc.HasExited Then Proc.Kill()
-            Proc.WaitForExit(5000)
-        End Sub
-    End Class
 
 End Class

@@ -21,7 +21,7 @@ Public Class FileCommandTests
                    Sub(main, drive, folder)
                        main.SaveButton.PerformClick()
                        SaveWindow.SaveToEEPROMButton.PerformClick()
-                       Assert.True(Pump(Function() SaveWindow.SaveDataLabel.Text = "Parameters Saved", 8000))
+                       Assert.True(WaitFor(Function() SaveWindow.SaveDataLabel.Text = "Parameters Saved", 8))
                        Assert.Equal({"W 514 0", "W 514 1"}, drive.Lines().Where(Function(l) l.StartsWith("W 514")))
 
                        Dim prm = Path.Combine(folder, "drive.prm")
@@ -34,11 +34,11 @@ Public Class FileCommandTests
 
                        WriteSingleRegister(5, 1, main)
                        WriteSingleRegister(400, 2, main)
-                       Assert.True(Pump(Function() drive.Lines().Contains("W 400 2"), 3000))
+                       Assert.True(WaitFor(Function() drive.Lines().Contains("W 400 2"), 3))
                        Dim before = drive.Lines().Count
                        Files.Enqueue(prm)
                        SaveWindow.LoadfromFileButton.PerformClick()
-                       Assert.True(Pump(Function() drive.Lines().Count >= before + 512, 5000))
+                       Assert.True(WaitFor(Function() drive.Lines().Count >= before + 512, 5))
                        ' Axis 1, axis 2, then the generic block, each from its own section of the file.
                        Dim expected = Enumerable.Range(128, 384).Concat(Enumerable.Range(0, 128)).Select(Function(r) "W " & r & " " & lines(r + 1).Split("="c, " "c)(1))
                        Assert.Equal(expected, drive.Lines().Skip(before).Where(Function(l) l.StartsWith("W ")).Take(512))
@@ -46,7 +46,7 @@ Public Class FileCommandTests
 
                        ' One poll loop goes on afterwards, at the interval set (no second form polls in between).
                        main.ModbusTextBox.Clear()
-                       Pump(Function() False, 2500)
+                       Pump(2500)
                        Dim cycles = main.ModbusTextBox.Lines.Where(Function(l) l.StartsWith("[Main Cicle Time:")).Skip(1).Select(Function(l) CInt(l.Split(" "c)(3))).ToList()
                        Assert.True(cycles.Count >= 4)
                        Assert.All(cycles, Sub(ms) Assert.InRange(ms, 250, 999))
@@ -58,8 +58,8 @@ Public Class FileCommandTests
                        before = drive.Lines().Count
                        Files.Enqueue(cross)
                        SaveWindow.LoadfromFileButton.PerformClick()
-                       Assert.True(Pump(Function() drive.Lines().Count >= before + 384, 5000))
-                       Pump(Function() False, 300)
+                       Assert.True(WaitFor(Function() drive.Lines().Count >= before + 384, 5))
+                       Pump(300)
                        Dim written = drive.Lines().Skip(before).Where(Function(l) l.StartsWith("W ")).ToList()
                        Assert.Equal(Enumerable.Range(128, 192).Select(Function(r) "W " & r & " " & (r + 192 + 1000)).Concat(
                                     Enumerable.Range(320, 192).Select(Function(r) "W " & r & " " & (r - 192 + 1000))), written.Where(Function(l) CInt(l.Split(" "c)(1)) < 512))
@@ -87,7 +87,7 @@ Public Class FileCommandTests
                        Assert.Equal(1023UI, Firmware_Ver)
                        Assert.Equal({1234, 500}, {Generic_Parameters(5), Axis1_Parameters(34)})
                        main.WELVINIA550TreeView.SelectedNode = main.WELVINIA550TreeView.Nodes.Find("M_Param1", True)(0)
-                       Pump(Function() False, 300)
+                       Pump(300)
                        Assert.Equal("500", AX1UserParam.ErrWindowAX1.Text)
 
                        Dim reader = Application.OpenForms.OfType(Of OfflinePRMReader)().Last()
@@ -110,16 +110,16 @@ Public Class FileCommandTests
         OnUiThread(28032, "517000000", {},
                    Sub(main, drive, folder)
                        main.StopAxisButton.PerformClick()
-                       Assert.True(Pump(Function() drive.Lines().Contains("W 596 0"), 3000))
+                       Assert.True(WaitFor(Function() drive.Lines().Contains("W 596 0"), 3))
                        Assert.Contains("W 546 0", drive.Lines())
 
                        Assert.False(main.RestoreDefaultParametersToolStripMenuItem.Enabled)
                        main.RestoreDefaultParametersToolStripMenuItem.PerformClick()
 
                        main.StartBootloaderStripMenuItem.PerformClick()
-                       Assert.True(Pump(Function() drive.Lines().Contains("W 517 1"), 3000))
+                       Assert.True(WaitFor(Function() drive.Lines().Contains("W 517 1"), 3))
                        main.ResetDriveStripMenuItem.PerformClick()
-                       Assert.True(Pump(Function() drive.Lines().Contains("W 516 1"), 3000))
+                       Assert.True(WaitFor(Function() drive.Lines().Contains("W 516 1"), 3))
                        Assert.False(ModbusRTU.m_CONNECTED)
                        Assert.Contains("Drive RESET", Messages)
                        Assert.DoesNotContain(drive.Lines(), Function(l) l.StartsWith("W 515 "))
@@ -133,8 +133,8 @@ Public Class FileCommandTests
                    Sub(main, drive, folder)
                        Dim before = drive.Lines().Count
                        main.StopAxisButton.PerformClick()
-                       Assert.True(Pump(Function() drive.Lines().Contains("W 546 0"), 3000))
-                       Pump(Function() False, 300)
+                       Assert.True(WaitFor(Function() drive.Lines().Contains("W 546 0"), 3))
+                       Pump(300)
                        Assert.Equal({"W 546 0"}, drive.Lines().Skip(before))
                    End Sub)
     End Sub
@@ -145,7 +145,7 @@ Public Class FileCommandTests
         OnUiThread(28034, "517000000", {"270=2", "272=8208", "273=24640", "274=8", "275=24672"},
                    Sub(main, drive, folder)
                        main.RealTime_Charts.SelectedTab = main.CanOpenTabPage
-                       Pump(Function() False, 200)
+                       Pump(200)
                        Assert.Equal({"0x6040", "0x20", "0x10"}, main.AX1RPDO1ListView.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))
                        main.RPDO1AX1RemoveButton.PerformClick()
                        Entries.Enqueue({"6060", "0", "8"})
@@ -171,7 +171,7 @@ Public Class FileCommandTests
         OnUiThread(28035, "33620483", {"270=1", "272=8208", "273=24640"},
                    Sub(main, drive, folder)
                        main.RealTime_Charts.SelectedTab = main.EtherCATTabPage
-                       Pump(Function() False, 200)
+                       Pump(200)
                        Assert.Equal(1, main.EthAX1RPDO1ListView.Items.Count)
                        Entries.Enqueue({"60FF", "1", "20"})
                        main.EthRPDO1AX1ApplyButton.PerformClick()
@@ -218,59 +218,49 @@ Public Class FileCommandTests
     ''' On a thread of its own, in a folder of its own: starts the stand-in (unless port is 0), shows MainForm,
     ''' connects by TCP, runs the test, disconnects.
     ''' </summary>
-    Private Shared Sub OnUiThread(port As Integer, product As String, presets As String(), test As Action(Of MainForm, Drive, String))
+    Private Shared Sub OnUiThread(port As Integer, product As String, presets As String(), test As Action(Of MainForm, StandIn, String))
         Dim folder = Path.Combine(Path.GetTempPath(), "TelneLio.Files." & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
-        ' DataBase.db lies beside TelneLio.exe, not beside the test host that Application.StartupPath names.
-        Dim pathDb = GetType(SQLiteDB).GetField("Path_DB", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
-        Dim db = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DataBase.db")
-        If CStr(pathDb.GetValue(Nothing)) <> db Then
-            pathDb.SetValue(Nothing, db)
-            SQLiteDB.RiavviaConnessione()
-        End If
+        ProgramDb.Use()
         Files.Clear()
         Entries.Clear()
         Messages.Clear()
         Destinations = {0, 1, 2}
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WELVINIAParameterFileModel.prm"), Path.Combine(folder, "WELVINIAParameterFileModel.prm"))
-        Dim failure As Exception = Nothing
-        Dim drive = If(port = 0, Nothing, New Drive(folder, {"--modbus", port.ToString(), "--product", product, "--set", "148=1000", "--set", "340=1000"}.Concat(presets.SelectMany(Function(p) {"--set", p})).ToArray()))
-        Dim t As New Thread(
-            Sub()
-                Dim before = Directory.GetCurrentDirectory()
-                Directory.SetCurrentDirectory(folder)
-                Dim answer As New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
-                AddHandler answer.Tick, AddressOf Answer_Tick
-                Dim main As MainForm = Global.TelneLio.My.MyProject.Forms.MainForm
-                Try
-                    main.Show()
-                    Application.DoEvents()
-                    If port <> 0 Then
-                        ConnPar.TCPCheckBox.Checked = True
-                        ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
-                        ConnPar.M_PortTextBox.Text = port.ToString()
-                        ConnPar.M_AddressTextBox2.Text = "1"
-                        ConnPar.M_TimeoutTextBox2.Text = "1000"
-                        ConnPar.TCPMainTimer_TextBox.Text = "300"
-                        main.ConnectButton.PerformClick()
-                        Assert.True(ModbusRTU.m_CONNECTED)
-                    End If
-                    test(main, drive, folder)
-                Catch ex As Exception
-                    failure = ex
-                Finally
-                    If ModbusRTU.m_CONNECTED Or OfflineActive Then main.DisconnectButton.PerformClick()
-                    answer.Dispose()
-                    main.Close()
-                    Directory.SetCurrentDirectory(before)
-                End Try
-            End Sub)
-        t.SetApartmentState(ApartmentState.STA)
-        t.Start()
-        t.Join()
-        If drive IsNot Nothing Then drive.Dispose()
-        Directory.Delete(folder, True)
-        If failure IsNot Nothing Then Throw New Exception(failure.ToString())
+        Dim drive = If(port = 0, Nothing, New StandIn(folder, {"--http", "0", "--can", "0", "--modbus", port.ToString(), "--product", product, "--set", "148=1000", "--set", "340=1000"}.Concat(presets.SelectMany(Function(p) {"--set", p})).ToArray()))
+        Try
+            OnSta(
+                Sub()
+                    Dim before = Directory.GetCurrentDirectory()
+                    Directory.SetCurrentDirectory(folder)
+                    Dim answer As New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+                    AddHandler answer.Tick, AddressOf Answer_Tick
+                    Dim main As MainForm = Global.TelneLio.My.MyProject.Forms.MainForm
+                    Try
+                        main.Show()
+                        Application.DoEvents()
+                        If port <> 0 Then
+                            ConnPar.TCPCheckBox.Checked = True
+                            ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
+                            ConnPar.M_PortTextBox.Text = port.ToString()
+                            ConnPar.M_AddressTextBox2.Text = "1"
+                            ConnPar.M_TimeoutTextBox2.Text = "1000"
+                            ConnPar.TCPMainTimer_TextBox.Text = "300"
+                            main.ConnectButton.PerformClick()
+                            Assert.True(ModbusRTU.m_CONNECTED)
+                        End If
+                        test(main, drive, folder)
+                    Finally
+                        If ModbusRTU.m_CONNECTED Or OfflineActive Then main.DisconnectButton.PerformClick()
+                        answer.Dispose()
+                        main.Close()
+                        Directory.SetCurrentDirectory(before)
+                    End Try
+                End Sub)
+        Finally
+            If drive IsNot Nothing Then drive.Dispose()
+            Directory.Delete(folder, True)
+        End Try
     End Sub
 
     ''' <summary>Answers the modal windows as a user does: file dialogs, message boxes (Yes where asked), the two dialogs.</summary>
@@ -306,22 +296,11 @@ Public Class FileCommandTests
         Next
     End Sub
 
-    ''' <summary>Lets the form's timers and dialogs run until done() holds or the time is up.</summary>
-    Private Shared Function Pump(done As Func(Of Boolean), ms As Integer) As Boolean
-        Dim until = DateTime.Now.AddMilliseconds(ms)
-        While DateTime.Now < until
-            Application.DoEvents()
-            If done() Then Return True
-            Thread.Sleep(10)
-        End While
-        Return done()
-    End Function
-
     ''' <summary>Clicks an Apply button; the 52 registers of the PDO block it writes at start, from the stand-in's W lines.</summary>
-    Private Shared Function Applied(drive As Drive, start As Integer, apply As Button) As Integer()
+    Private Shared Function Applied(drive As StandIn, start As Integer, apply As Button) As Integer()
         Dim from = drive.Lines().Count
         apply.PerformClick()
-        Assert.True(Pump(Function() drive.Lines().Skip(from).Any(Function(l) l.StartsWith("W " & (start + 51) & " ")), 3000))
+        Assert.True(WaitFor(Function() drive.Lines().Skip(from).Any(Function(l) l.StartsWith("W " & (start + 51) & " ")), 3))
         Dim w = drive.Lines().Skip(from).SkipWhile(Function(l) Not l.StartsWith("W " & start & " ")).Take(52).ToList()
         Assert.Equal(Enumerable.Range(start, 52), w.Select(Function(l) CInt(l.Split(" "c)(1))))
         Return w.Select(Function(l) CInt(l.Split(" "c)(2))).ToArray()
@@ -341,46 +320,5 @@ Public Class FileCommandTests
         Next
         Return found
     End Function
-
-    ''' <summary>build/DriveStandIn.exe on ports of the test's own (HTTP and CAN off); its W lines are kept.</summary>
-    Private Class Drive
-        Implements IDisposable
-
-        Public ReadOnly Exe As String
-        Private ReadOnly Writes As New List(Of String)
-        Private ReadOnly Proc As Process
-        Private ReadOnly Ready As New ManualResetEvent(False)
-
-        Public Sub New(folder As String, args As String())
-            Dim dir = AppDomain.CurrentDomain.BaseDirectory
-            While Not File.Exists(Path.Combine(dir, "build", "DriveStandIn.exe"))
-                dir = Path.GetDirectoryName(dir.TrimEnd(Path.DirectorySeparatorChar))
-            End While
-            Exe = Path.Combine(dir, "build", "DriveStandIn.exe")
-            Dim info As New ProcessStartInfo("mono", """" & Exe & """ --http 0 --can 0 " & String.Join(" ", args)) With {
-                .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True, .WorkingDirectory = folder}
-            Proc = Process.Start(info)
-            AddHandler Proc.OutputDataReceived, Sub(s, e)
-                                                    If e.Data Is Nothing Then Return
-                                                    If e.Data = "ready" Then Ready.Set()
-                                                    SyncLock Writes
-                                                        Writes.Add(e.Data)
-                                                    End SyncLock
-                                                End Sub
-            Proc.BeginOutputReadLine()
-            If Not Ready.WaitOne(20000) Then Throw New Exception("the drive stand-in did not start")
-        End Sub
-
-        Public Function Lines() As List(Of String)
-            SyncLock Writes
-                Return Writes.ToList()
-            End SyncLock
-        End Function
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            If Not Proc.HasExited Then Proc.Kill()
-            Proc.WaitForExit(5000)
-        End Sub
-    End Class
 
 End Class

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Threading
 Imports TelneLio
 Imports TelneLio.FunctionsAndVariable
 
@@ -85,8 +84,8 @@ Public Class PageTests
                    ' Shown again after another page, as a user goes back to it: its refresh loop starts at each show.
                    Open(main, "Homing1", AX1Home)
                    Open(main, "Run1", Axis1Run)
-                   Assert.True(WaitFor(Function() run.MoOp_Display.Text = "Current Mode" And run.ActualPosNumericUpDown.Text = "12345"))
-                   Assert.True(WaitFor(Function() GaugeText(run) = "2345cnt"))
+                   Assert.True(WaitFor(Function() run.MoOp_Display.Text = "Current Mode" And run.ActualPosNumericUpDown.Text = "12345", 5))
+                   Assert.True(WaitFor(Function() GaugeText(run) = "2345cnt", 5))
 
                    run.EnableTile.PerformClick()
                    drive.Expect("W 546 0", "W 546 1")
@@ -100,7 +99,7 @@ Public Class PageTests
                    run.GetType().GetMethod("GaugeControl1_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(run, {run, EventArgs.Empty})
                    Dim setup = Application.OpenForms.OfType(Of MechanicalPosSetup).Last()
                    setup.POSComboBox.SelectedIndex = 1
-                   Assert.True(WaitFor(Function() GaugeText(run) = "84°"))
+                   Assert.True(WaitFor(Function() GaugeText(run) = "84°", 5))
                    setup.POSComboBox.SelectedIndex = 0
                    setup.Close()
                End Sub)
@@ -224,9 +223,9 @@ Public Class PageTests
                    Assert.Equal({"8", "85"}, {motor.Poles.Text, motor.Kt.Text})
                    Type = 1
                    main.ShowFormInPanel(StatusControlAX1, main.SplitContainer1.Panel2)
-                   Assert.True(WaitFor(Function() StatusControlAX1.s_Bit14_CheckBox.Checked))
+                   Assert.True(WaitFor(Function() StatusControlAX1.s_Bit14_CheckBox.Checked, 5))
                    main.ShowFormInPanel(Axis1Output, main.SplitContainer1.Panel2)
-                   Assert.True(WaitFor(Function() CStr(RowOf(Axis1Output.DeviceOutMetroGrid1, 692).Cells(3).Value) = "12345"))
+                   Assert.True(WaitFor(Function() CStr(RowOf(Axis1Output.DeviceOutMetroGrid1, 692).Cells(3).Value) = "12345", 5))
                End Sub)
     End Sub
 
@@ -269,7 +268,7 @@ Public Class PageTests
                Sub(main, drive)
                    main.TemperatureStripMenuItem.PerformClick()
                    Dim temperature = Application.OpenForms.OfType(Of Temperature_control).Last()
-                   Assert.True(WaitFor(Function() Generic_Outputs(22) = 3650 And Axis1_Outputs(48) = 35))
+                   Assert.True(WaitFor(Function() Generic_Outputs(22) = 3650 And Axis1_Outputs(48) = 35, 5))
                    ' The window's refresh, which its loop runs every poll period (from a pool thread that first builds a
                    ' MainForm of its own to read that period: too slow to wait for here).
                    temperature.GetType().GetMethod("Temperature_Timer_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(temperature, Nothing)
@@ -318,119 +317,68 @@ Public Class PageTests
     Private Shared Sub OnPage(port As Integer, product As String, presets As String(), test As Action(Of MainForm, Drive))
         Dim folder = Path.Combine(Path.GetTempPath(), "TelneLio.Pages." & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
-        ' DataBase.db lies beside TelneLio.exe, not beside the test host that Application.StartupPath names.
-        Dim pathDb = GetType(SQLiteDB).GetField("Path_DB", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
-        Dim db = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DataBase.db")
-        If CStr(pathDb.GetValue(Nothing)) <> db Then
-            pathDb.SetValue(Nothing, db)
-            SQLiteDB.RiavviaConnessione()
-        End If
-        Dim args As New List(Of String) From {"--modbus", CStr(port)}
+        ProgramDb.Use()
+        Dim args As New List(Of String) From {"--http", "0", "--can", "0", "--modbus", CStr(port)}
         If product IsNot Nothing Then args.AddRange({"--product", product})
         For Each p In presets
             args.AddRange({"--set", p})
         Next
-        Dim failure As Exception = Nothing
-        Dim t As New Thread(
-            Sub()
-                Dim before = Directory.GetCurrentDirectory()
-                Directory.SetCurrentDirectory(folder)
-                Dim boxes As New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
-                AddHandler boxes.Tick, Sub()
-                                           For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().FullName.Contains("MessageBox")).ToList()
-                                               f.Close()
-                                           Next
-                                       End Sub
-                Dim main As MainForm = Global.TelneLio.My.MyProject.Forms.MainForm
-                Try
-                    Using drive As New Drive(folder, args.ToArray())
-                        main.Show()
-                        Application.DoEvents()
-                        ConnPar.TCPCheckBox.Checked = True
-                        ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
-                        ConnPar.M_PortTextBox.Text = CStr(port)
-                        ConnPar.TCPMainTimer_TextBox.Text = "100"
-                        main.ConnectButton.PerformClick()
-                        Assert.True(ModbusRTU.m_CONNECTED)
-                        Try
-                            test(main, drive)
-                        Finally
-                            ' Hidden, as another page's selection hides it, the page stops its polling loop;
-                            ' the loop's last Invoke is let through before this thread ends.
-                            For Each page As Control In main.SplitContainer1.Panel2.Controls
-                                page.Visible = False
-                            Next
-                            Pump(600)
-                            If ModbusRTU.m_CONNECTED Then main.DisconnectButton.PerformClick()
-                        End Try
-                    End Using
-                Catch ex As Exception
-                    failure = ex
-                Finally
-                    boxes.Dispose()
-                    ' Not Close: closing runs MainForm_Close, whose Application.ExitThread disposes every form this
-                    ' thread showed, the module's pages among them, which later tests show again.
-                    main.Dispose()
-                    Directory.SetCurrentDirectory(before)
-                End Try
-            End Sub)
-        t.SetApartmentState(ApartmentState.STA)
-        t.Start()
-        t.Join()
-        Directory.Delete(folder, True)
-        If failure IsNot Nothing Then Throw New Exception(failure.ToString())
+        Try
+            OnSta(
+                Sub()
+                    Dim before = Directory.GetCurrentDirectory()
+                    Directory.SetCurrentDirectory(folder)
+                    Dim boxes As New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+                    AddHandler boxes.Tick, Sub()
+                                               For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().FullName.Contains("MessageBox")).ToList()
+                                                   f.Close()
+                                               Next
+                                           End Sub
+                    Dim main As MainForm = Global.TelneLio.My.MyProject.Forms.MainForm
+                    Try
+                        Using drive As New Drive(folder, args.ToArray())
+                            main.Show()
+                            Application.DoEvents()
+                            ConnPar.TCPCheckBox.Checked = True
+                            ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
+                            ConnPar.M_PortTextBox.Text = CStr(port)
+                            ConnPar.TCPMainTimer_TextBox.Text = "100"
+                            main.ConnectButton.PerformClick()
+                            Assert.True(ModbusRTU.m_CONNECTED)
+                            Try
+                                test(main, drive)
+                            Finally
+                                ' Hidden, as another page's selection hides it, the page stops its polling loop;
+                                ' the loop's last Invoke is let through before this thread ends.
+                                For Each page As Control In main.SplitContainer1.Panel2.Controls
+                                    page.Visible = False
+                                Next
+                                Pump(600)
+                                If ModbusRTU.m_CONNECTED Then main.DisconnectButton.PerformClick()
+                            End Try
+                        End Using
+                    Finally
+                        boxes.Dispose()
+                        ' Not Close: closing runs MainForm_Close, whose Application.ExitThread disposes every form this
+                        ' thread showed, the module's pages among them, which later tests show again.
+                        main.Dispose()
+                        Directory.SetCurrentDirectory(before)
+                    End Try
+                End Sub)
+        Finally
+            Directory.Delete(folder, True)
+        End Try
     End Sub
 
-    Private Shared Sub Pump(ms As Integer)
-        Dim until = DateTime.Now.AddMilliseconds(ms)
-        While DateTime.Now < until
-            Application.DoEvents()
-            Thread.Sleep(10)
-        End While
-    End Sub
-
-    ''' <summary>Lets the poll and the pages' timers run until done() holds, for at most five seconds.</summary>
-    Private Shared Function WaitFor(done As Func(Of Boolean)) As Boolean
-        Dim until = DateTime.Now.AddSeconds(5)
-        While Not done() And DateTime.Now < until
-            Pump(50)
-        End While
-        Return done()
-    End Function
-
-    ''' <summary>build/DriveStandIn.exe on a port of the test's own (HTTP and CAN off); its W lines are kept.</summary>
+    ''' <summary>The stand-in, whose W lines a test expects in order.</summary>
     Private Class Drive
-        Implements IDisposable
+        Inherits StandIn
 
-        Private ReadOnly Writes As New List(Of String)
-        Private ReadOnly Proc As Process
-        Private ReadOnly Ready As New ManualResetEvent(False)
         Private Seen As Integer
 
         Public Sub New(folder As String, args As String())
-            Dim dir = AppDomain.CurrentDomain.BaseDirectory
-            While Not File.Exists(Path.Combine(dir, "build", "DriveStandIn.exe"))
-                dir = Path.GetDirectoryName(dir.TrimEnd(Path.DirectorySeparatorChar))
-            End While
-            Dim info As New ProcessStartInfo("mono", """" & Path.Combine(dir, "build", "DriveStandIn.exe") & """ --http 0 --can 0 " & String.Join(" ", args)) With {
-                .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True, .WorkingDirectory = folder}
-            Proc = Process.Start(info)
-            AddHandler Proc.OutputDataReceived, Sub(s, e)
-                                                    If e.Data Is Nothing Then Return
-                                                    If e.Data = "ready" Then Ready.Set()
-                                                    SyncLock Writes
-                                                        Writes.Add(e.Data)
-                                                    End SyncLock
-                                                End Sub
-            Proc.BeginOutputReadLine()
-            If Not Ready.WaitOne(20000) Then Throw New Exception("the drive stand-in did not start")
+            MyBase.New(folder, args)
         End Sub
-
-        Public Function Lines() As List(Of String)
-            SyncLock Writes
-                Return Writes.ToList()
-            End SyncLock
-        End Function
 
         ''' <summary>Waits until these lines come, in this order, after those an earlier Expect took.</summary>
         Public Sub Expect(ParamArray wanted As String())
@@ -448,11 +396,6 @@ Public Class PageTests
                 Pump(20)
             Loop While DateTime.Now < until
             Assert.Fail("expected " & String.Join(" | ", wanted) & " among " & String.Join(" | ", Lines().Skip(Seen)))
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            If Not Proc.HasExited Then Proc.Kill()
-            Proc.WaitForExit(5000)
         End Sub
     End Class
 

@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Reflection
-Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -17,30 +16,7 @@ Module UI
     Public ReadOnly Messages As New List(Of String)
 
     Public Sub Run(test As Action(Of Visual_Scope.MainForm))
-        Dim failure As Exception = Nothing
-        Dim t As New Thread(
-            Sub()
-                Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
-                AddHandler timer.Tick, AddressOf Answer
-                timer.Start()
-                Dim main As Visual_Scope.MainForm = Visual_Scope.My.MyProject.Forms.MainForm
-                Try
-                    main.Show()
-                    Application.DoEvents()
-                    test(main)
-                Catch ex As Exception
-                    failure = ex
-                Finally
-                    timer.Stop()
-                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                        f.Close()
-                    Next
-                End Try
-            End Sub)
-        t.SetApartmentState(ApartmentState.STA)
-        t.Start()
-        t.Join()
-        If failure IsNot Nothing Then Throw New Exception(failure.ToString())
+        RunMain(Function() Visual_Scope.My.MyProject.Forms.MainForm, AddressOf Answer, test)
     End Sub
 
     ''' <summary>Fills in and confirms an open file dialog, closes a message box after noting its text.</summary>
