@@ -61,6 +61,7 @@ Module Program
         ' Identity as TelneLio reads it (ModbusRTU.vb, Can_Open.vb): 640 firmware version (shown as
         ' 1.00.0), 641/642 vendor id, 643/644 product code low word then high word, 645/646 revision,
         ' 647/648 serial number, 666 bootloader version. 1993 is the scope's sample period in µs.
+        ' 148/149 and 340/341: encoder lines per turn of axis 1 and axis 2 (TelneLio divides by them).
         Memory(640) = 1000
         Memory(641) = 1
         Memory(643) = CInt(ProductCode And &HFFFF)
@@ -69,6 +70,8 @@ Module Program
         Memory(647) = 1
         Memory(666) = 1000
         Memory(1993) = 100
+        Memory(148) = 1000
+        Memory(340) = 1000
         For Each s As String In sets
             Dim parts() As String = s.Split("="c)
             Memory(CInt(parts(0))) = CInt(parts(1)) And &HFFFF
