@@ -69,6 +69,7 @@ Public Class ChartSettings
                     'METTERE SUBITO A FALSE QUANDO VIENE CLICKATO -> ALTRIMENTI RESTA ATTIVO E CREA ECCEZIONE
                     MainForm.Charts_TimerAX2.Enabled = False
                     MainForm.Charts_TimerAX2.Interval = Convert.ToInt32(SamplingTime_Chart.Value)
+                    MainForm.AX2_ChartDelay = Convert.ToInt32(SamplingTime_Chart.Value)
                     Axis2Run.Gauge_Timer.Interval = Convert.ToInt32(SamplingTime_Chart.Value)
                     ClearChartAX2()
                     MainForm.Charts_TimerAX2.Enabled = True

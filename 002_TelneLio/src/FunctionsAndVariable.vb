@@ -877,8 +877,8 @@ Module FunctionsAndVariable
                     Add_TreeNode("WELVINIA5/50", "Dump", "Dump", MainForm.WELVINIA550TreeView, 4)
                     Add_TreeNode("WELVINIA5/50", "Input/Output", "Input/Output", MainForm.WELVINIA550TreeView, 5)
                 End If
-            ElseIf DUETEnable Then
-                ' Same rule for the single-axis Duet tree, with a threshold of 15.
+            ElseIf DUETEnable Or WELVINIALightEnable Then
+                ' Same rule for the single-axis tree (Duet, WELVINIA Light), with a threshold of 15.
                 If MainForm.WELVINIATreeView.GetNodeCount(True) < MaxCurrentAddress Then
                     Add_TreeNode("WELVINIAInformation", "DeviceParameters", "Device Parameters", MainForm.WELVINIATreeView, 2)
                     Add_TreeNode("WELVINIAInformation", "DeviceInput", "Device Input", MainForm.WELVINIATreeView, 3)
@@ -916,12 +916,12 @@ Module FunctionsAndVariable
             Axis2Data.Inductance.ReadOnly = True
             Axis2Data.Kt.ReadOnly = True
             If PALLETEnable Or WELVINIA550Enable Then
-                ' Removal uses the same thresholds with >. Remove_Node needs every node it removes
-                ' to be present.
+                ' Removal uses the same thresholds with >. Remove_Node skips a node that is not
+                ' present.
                 If MainForm.WELVINIA550TreeView.GetNodeCount(True) > MotorInductanceAddress Then
                     Remove_Node(MainForm.WELVINIA550TreeView)
                 End If
-            ElseIf DUETEnable Then
+            ElseIf DUETEnable Or WELVINIALightEnable Then
                 If MainForm.WELVINIATreeView.GetNodeCount(True) > MaxCurrentAddress Then
                     Remove_Node(MainForm.WELVINIATreeView)
                 End If

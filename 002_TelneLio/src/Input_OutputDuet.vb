@@ -14,6 +14,7 @@ Public Class Input_OutputDuet
 
     ' Enter writes the offset typed in the field.
     Private Sub AI_Offset_KeyDown(sender As Object, e As KeyEventArgs) Handles AI_Offset.KeyDown
+        On Error Resume Next
         If e.KeyCode = Keys.Enter And m_CONNECTED Then
             WriteSingleRegister(AI_Offset.TabIndex, CInt(CDbl(AI_Offset.Text)), MainForm)
         End If

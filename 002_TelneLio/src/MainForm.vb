@@ -67,7 +67,7 @@ Partial Public Class MainForm
     ''' run untouched.
     ''' </summary>
     Public AX2_ChartTaskCts As CancellationTokenSource
-    Public AX2_ChartDelay As Integer
+    Public AX2_ChartDelay As Integer = 100
     ''' <summary>
     ''' The same single-use rule applies to the CANopen task. A cancelled source stays cancelled and
     ''' must be replaced before the task is started again.

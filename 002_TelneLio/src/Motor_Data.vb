@@ -21,6 +21,7 @@ Public Class Motor_Data
 
     ' Enter in an editable field writes its value to the drive.
     Private Sub Field_KeyDown(sender As Object, e As KeyEventArgs) Handles Poles.KeyDown, Resistance.KeyDown, Inductance.KeyDown, Kt.KeyDown, PosFeedbackPhase.KeyDown
+        On Error Resume Next
         If e.KeyCode = Keys.Enter And m_CONNECTED And Not sender.ReadOnly Then
             If Type = 2 Then
                 WriteSingleRegister(Axis2AddressPar + sender.TabIndex, CDec(sender.Text) * Axis2_ParametersScaler(sender.TabIndex), MainForm)

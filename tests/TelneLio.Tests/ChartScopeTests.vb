@@ -57,6 +57,8 @@ Public Class ChartScopeTests
                 Handler(main, "RealTimeValue_ChartAX2_Click")
                 Assert.Equal("Actual Speed", max2.ChartControl1.Series(0).Name)
                 Assert.Equal("Speed Demand", max2.ChartControl1.Series(1).Name)
+                ' Its refresh waits the axis 2 interval between passes (no wait would flood this thread).
+                Assert.Equal(main.Charts_TimerAX2.Interval, main.AX2_ChartDelay)
                 max2.StartButton.PerformClick()
                 Pump(500)
                 Assert.Equal(stopped, main.RealTimeValue_Chart.Series(0).Points.Count)
@@ -125,7 +127,7 @@ Public Class ChartScopeTests
         Directory.CreateDirectory(folder)
         ProgramDb.Use()
         Try
-            Using drive As New StandIn(folder, {"--modbus", port.ToString(), "--http", "0", "--can", "0", "--set", "148=1000"}.Concat(presets.SelectMany(Function(p) {"--set", p})).ToArray())
+            Using drive As New StandIn(folder, {"--modbus", port.ToString(), "--http", "0", "--can", "0"}.Concat(presets.SelectMany(Function(p) {"--set", p})).ToArray())
                 OnSta(
                     Sub()
                         Dim before = Directory.GetCurrentDirectory()

@@ -227,7 +227,7 @@ Public Class FileCommandTests
         Messages.Clear()
         Destinations = {0, 1, 2}
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WELVINIAParameterFileModel.prm"), Path.Combine(folder, "WELVINIAParameterFileModel.prm"))
-        Dim drive = If(port = 0, Nothing, New StandIn(folder, {"--http", "0", "--can", "0", "--modbus", port.ToString(), "--product", product, "--set", "148=1000", "--set", "340=1000"}.Concat(presets.SelectMany(Function(p) {"--set", p})).ToArray()))
+        Dim drive = If(port = 0, Nothing, New StandIn(folder, {"--http", "0", "--can", "0", "--modbus", port.ToString(), "--product", product}.Concat(presets.SelectMany(Function(p) {"--set", p})).ToArray()))
         Try
             OnSta(
                 Sub()

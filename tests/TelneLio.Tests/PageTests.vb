@@ -180,6 +180,9 @@ Public Class PageTests
                Sub(main, drive)
                    main.ShowFormInPanel(DuetInputOutput, main.SplitContainer1.Panel2)
                    Assert.Equal("25", DuetInputOutput.AI_Offset.Text)
+                   ' An emptied field writes nothing and leaves the program running.
+                   DuetInputOutput.AI_Offset.Text = ""
+                   Enter(DuetInputOutput, "AI_Offset_KeyDown", DuetInputOutput.AI_Offset)
                    DuetInputOutput.AI_Offset.Text = "12"
                    Enter(DuetInputOutput, "AI_Offset_KeyDown", DuetInputOutput.AI_Offset)
                    drive.Expect("W 132 12")
