@@ -231,8 +231,8 @@ AnErrorHasOccured:
 
             'Fill the ListBox with the interface name
             ConnPar.FillListBoxWithInterFaces()
-            ' Index 1 maps to 250 kbit in GetSelectedBaudRate; a bit rate read from the saved settings stays.
-            If ConnPar.ListBoxBaudrate.SelectedIndex < 0 Then ConnPar.ListBoxBaudrate.SelectedIndex = 1
+            ' Index 1 maps to 250 kbit in GetSelectedBaudRate.
+            ConnPar.ListBoxBaudrate.SelectedIndex = 1
             If ConnPar.ListViewAvailInterfaces.Items.Count > 0 Then
                 ConnPar.ListViewAvailInterfaces.Items.Item(0).Selected = True
             End If

@@ -61,7 +61,6 @@ Public Class Connection_Parameters
         writer.WriteLine(M_AddressTextBox2.Text)
         writer.WriteLine(M_TimeoutTextBox2.Text)
         writer.WriteLine(TCPMainTimer_TextBox.Text)
-        writer.WriteLine(ListBoxBaudrate.SelectedIndex)
         writer.WriteLine(NodeIDSelector.Value)
         writer.WriteLine(C_MainTimer_TextBox.Text)
         writer.Close()
@@ -71,14 +70,11 @@ Public Class Connection_Parameters
     Public Sub Read_MemoryFile()
         If Not File.Exists(MemoryFile) Then Exit Sub
         Dim lines As String() = File.ReadAllLines(MemoryFile)
-        If lines.Length < 16 Then Exit Sub
+        If lines.Length < 15 Then Exit Sub
 
         RTUCheckBox.Checked = CBool(lines(0))
         TCPCheckBox.Checked = CBool(lines(1))
         CanOpenCheckBox.Checked = CBool(lines(2))
-        If lines(3) <> "" And Not M_PortComboBox1.Items.Contains(lines(3)) Then
-            M_PortComboBox1.Items.Add(lines(3))
-        End If
         M_PortComboBox1.SelectedItem = lines(3)
         M_AddressTextBox1.Text = lines(4)
         M_BaudRateComboBox.SelectedItem = lines(5)
@@ -89,17 +85,8 @@ Public Class Connection_Parameters
         M_AddressTextBox2.Text = lines(10)
         M_TimeoutTextBox2.Text = lines(11)
         TCPMainTimer_TextBox.Text = lines(12)
-        ListBoxBaudrate.SelectedIndex = CInt(lines(13))
-        NodeIDSelector.Value = CDec(lines(14))
-        C_MainTimer_TextBox.Text = lines(15)
-    End Sub
-
-    ''' <summary> A port typed in the box joins the list, so SelectedItem carries it to ConnectRTU. </summary>
-    Private Sub M_PortComboBox1_Validated(sender As Object, e As EventArgs) Handles M_PortComboBox1.Validated
-        If M_PortComboBox1.Text <> "" And Not M_PortComboBox1.Items.Contains(M_PortComboBox1.Text) Then
-            M_PortComboBox1.Items.Add(M_PortComboBox1.Text)
-        End If
-        M_PortComboBox1.SelectedItem = M_PortComboBox1.Text
+        NodeIDSelector.Value = CDec(lines(13))
+        C_MainTimer_TextBox.Text = lines(14)
     End Sub
 
     ''' <summary>

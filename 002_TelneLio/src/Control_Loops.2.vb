@@ -128,7 +128,7 @@ Control_Loops_Err_Load_Handler:
                             WriteMultipleRegisters(m_BaseAddress + txt.TabIndex, dbArr, MainForm)
                             RefreshArray_Parameters32Bit(txt.TabIndex, dbArr)
                         ElseIf txt.TabIndex = &H85 Or txt.TabIndex = 11 Then
-                            dbArr(0) = (CInt(txt.Text) And 65535) * Axis2_ParametersScaler(txt.TabIndex)
+                            dbArr(0) = CDec(txt.Text) * Axis2_ParametersScaler(txt.TabIndex)
                             WriteSingleRegister(m_BaseAddress + txt.TabIndex, Convert.ToInt16(dbArr(0)), MainForm)
                             Axis2_Parameters(txt.TabIndex) = dbArr(0)
                         ElseIf txt.TabIndex = 13 Then

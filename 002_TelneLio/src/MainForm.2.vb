@@ -41,10 +41,10 @@ Partial Public Class MainForm
         EnScope = False
 
         Dim ConfigFile As String = "Admin.txt"
-        Dim lines As String = If(IO.File.Exists(ConfigFile), My.Computer.FileSystem.ReadAllText(ConfigFile), "")
+        Dim lines As String = My.Computer.FileSystem.ReadAllText(ConfigFile)
 
         ' Only the exact file text unlocks admin mode; a trailing newline or space fails the
-        ' match. A missing file reads as empty. Both branches call AdvancedParam_Unlock, and Password
+        ' match. A missing file throws here. Both branches call AdvancedParam_Unlock, and Password
         ' decides what it unlocks.
         If lines = "MPCadmin" Then
             Password = True

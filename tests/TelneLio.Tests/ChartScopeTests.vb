@@ -125,6 +125,7 @@ Public Class ChartScopeTests
     Private Shared Sub Run(port As Integer, presets As String(), test As Action(Of TelneLio.MainForm, StandIn))
         Dim folder = Path.Combine(Path.GetTempPath(), "TelneLio.ChartScope." & port)
         Directory.CreateDirectory(folder)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Admin.txt"), Path.Combine(folder, "Admin.txt"), True)
         ProgramDb.Use()
         Try
             Using drive As New StandIn(folder, {"--modbus", port.ToString(), "--http", "0", "--can", "0"}.Concat(presets.SelectMany(Function(p) {"--set", p})).ToArray())

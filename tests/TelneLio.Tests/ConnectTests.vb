@@ -209,6 +209,7 @@ Public Class ConnectTests
     Private Shared Sub OnUiThread(test As Action(Of MainForm, String))
         Dim folder = Path.Combine(Path.GetTempPath(), "TelneLio.Connect." & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Admin.txt"), Path.Combine(folder, "Admin.txt"))
         ProgramDb.Use()
         Messages.Clear()
         Try

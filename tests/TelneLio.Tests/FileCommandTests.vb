@@ -221,6 +221,7 @@ Public Class FileCommandTests
     Private Shared Sub OnUiThread(port As Integer, product As String, presets As String(), test As Action(Of MainForm, StandIn, String))
         Dim folder = Path.Combine(Path.GetTempPath(), "TelneLio.Files." & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Admin.txt"), Path.Combine(folder, "Admin.txt"))
         ProgramDb.Use()
         Files.Clear()
         Entries.Clear()

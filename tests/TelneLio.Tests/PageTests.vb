@@ -45,6 +45,11 @@ Public Class PageTests
                    loops.PositionLoop_VelocityFeedForward.Text = "1.5"
                    Enter(loops, "DetectValueChange", loops.PositionLoop_VelocityFeedForward)
                    drive.Expect("W 139 1500")
+                   Dim loops2 = Open(main, "ControlLoops2", Axis2Loops)
+                   loops2.PositionLoop_VelocityFeedForward.Text = "2.5"
+                   Enter(loops2, "DetectValueChange", loops2.PositionLoop_VelocityFeedForward)
+                   drive.Expect("W 331 2500")
+                   loops = Open(main, "ControlLoops1", Axis1Loops)
 
                    ' Tuning current mode, the gains, the enable sequence; the scope's end stops the loop.
                    loops.CurrentLoop_Start.PerformClick()
@@ -320,6 +325,7 @@ Public Class PageTests
     Private Shared Sub OnPage(port As Integer, product As String, presets As String(), test As Action(Of MainForm, Drive))
         Dim folder = Path.Combine(Path.GetTempPath(), "TelneLio.Pages." & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Admin.txt"), Path.Combine(folder, "Admin.txt"))
         ProgramDb.Use()
         Dim args As New List(Of String) From {"--http", "0", "--can", "0", "--modbus", CStr(port)}
         If product IsNot Nothing Then args.AddRange({"--product", product})
