@@ -10,7 +10,7 @@ Module Function_Parameters
     ''' </summary>
     Public Function MacAddrFilter_Sel(ByVal SelMAC As String) As String
         Select Case SelMAC
-            Case "Motor Power Co."
+            Case "PelbeTro Co."
                 MacAddrFilter_Sel = "54-7F-54"
         End Select
     End Function

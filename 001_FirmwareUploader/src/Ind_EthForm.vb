@@ -354,6 +354,7 @@ Public Class Ind_EthForm
 
             Else
                 TextBox.AppendText(Environment.NewLine & "> Device not connected")
+                G_Index = 0
                 Exit Sub
             End If
 

@@ -52,7 +52,15 @@ Public Class DriveTests
         Using drive As New StandIn(dir, "--modbus", ModbusPort, "--http", "0", "--can", "0")
             Reset(fw)
             Dim frm = EthForm(Function(f) f.ModbusTCPTabPage)
+            ' First a range whose second drive does not answer, then the one drive again.
+            frm.Last_IP.Text = "127.0.0.2"
+            frm.ManualSelButton.PerformClick()
             frm.FileSel.PerformClick()
+            frm.Start.PerformClick()
+            Assert.True(WaitFor(Function() File.Exists(drive.Received) AndAlso frm.TextBox.Text.Contains("Device not connected"), 30))
+            File.Delete(drive.Received)
+            frm.Last_IP.Text = "127.0.0.1"
+            frm.ManualSelButton.PerformClick()
             frm.Start.PerformClick()
             Assert.True(WaitFor(Function() File.Exists(drive.Received), 30))
             Assert.Equal(File.ReadAllBytes(fw), File.ReadAllBytes(drive.Received))
