@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports CanFW_Uploader
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
@@ -34,7 +33,7 @@ Module UI
                 f.Controls.OfType(Of Button).First(Function(b) b.Text = "Open").PerformClick()
             ElseIf kind.Contains("MessageBox") Then
                 SyncLock Messages
-                    Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)))
+                    Messages.Add(MessageText(f))
                 End SyncLock
                 f.Invoke(New Action(AddressOf f.Close))
             End If

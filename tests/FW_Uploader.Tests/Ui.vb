@@ -32,8 +32,7 @@ Module Ui
                     f.Controls.OfType(Of Button).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
                 End If
             ElseIf kind.Contains("MessageBox") OrElse kind.Contains("ExceptionDialog") Then
-                Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
+                Messages.Add(MessageText(f))
                 f.Close()
             End If
         Next

@@ -55,6 +55,12 @@ Module UiThread
         Return done()
     End Function
 
+    ''' <summary>The text a message box shows (Mono keeps it in a private field); another window's title.</summary>
+    Public Function MessageText(f As Form) As String
+        Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return If(text Is Nothing, f.Text, CStr(text.GetValue(f)))
+    End Function
+
     ''' <summary>Lets the forms' timers and handlers run for ms milliseconds.</summary>
     Public Sub Pump(ms As Integer)
         WaitFor(Function() False, ms / 1000)

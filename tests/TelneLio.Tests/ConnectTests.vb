@@ -239,8 +239,7 @@ Public Class ConnectTests
     Private Shared Sub Answer_Tick(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().FullName.Contains("MessageBox") Then
-                Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
+                Messages.Add(MessageText(f))
                 f.Close()
             ElseIf TypeOf f Is Devices AndAlso f.Modal AndAlso Choose IsNot Nothing Then
                 Choose(DirectCast(f, Devices))

@@ -276,8 +276,7 @@ Public Class FileCommandTests
                     f.Controls.OfType(Of Button).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
                 End If
             ElseIf kind.Contains("MessageBox") Then
-                Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
+                Messages.Add(MessageText(f))
                 Dim yes = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Yes")
                 If yes IsNot Nothing Then yes.PerformClick() Else f.Close()
             ElseIf TypeOf f Is Load_Parameter AndAlso f.Modal Then

@@ -31,7 +31,7 @@ Module UI
                 boxes.First(Function(c) c IsNot types AndAlso c.GetType() Is GetType(ComboBox)).Text = a.File
                 f.Controls.OfType(Of Button).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
             ElseIf kind.Contains("MessageBox") Then
-                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)))
+                Messages.Add(MessageText(f))
                 f.Close()
             End If
         Next
