@@ -185,6 +185,8 @@ ERROR_:  ' Error Handling
             Save_to_Flash(EthWin)
 
 
+        Else
+            EthWin.G_Index = 0
         End If
 
     End Sub

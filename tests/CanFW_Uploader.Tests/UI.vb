@@ -9,14 +9,13 @@ Imports CanFW_Uploader
 ''' </summary>
 Module UI
 
-    Public ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "CanFW_Uploader.Tests")
+    Public ReadOnly Dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "CanFW_Uploader.Tests")).FullName
     ''' <summary>File names typed into the next file dialogs.</summary>
     Public ReadOnly Answers As New Queue(Of String)
     ''' <summary>Texts of the message boxes that were shown (and closed).</summary>
     Public ReadOnly Messages As New List(Of String)
 
     Public Sub Run(test As Action(Of MainForm))
-        Directory.CreateDirectory(Dir)
         Environment.CurrentDirectory = Dir
         SyncLock Messages
             Messages.Clear()

@@ -73,16 +73,23 @@ Public Class DriveTests
         Dim prm = Path.Combine(dir, "drive.prm")
         File.WriteAllLines(prm, {"[PARAMETERS]"}.Concat(Enumerable.Range(0, 513).Select(Function(i) "P" & i & "=" & (i * 7 + 1) & ";parameter " & i)).Concat({"[INFO]", "Model=X"}))
         Using drive As New StandIn(dir, "--modbus", ModbusPort, "--http", "0", "--can", "0")
-            Reset(prm)
+            Reset(prm, prm)
             Dim frm = EthForm(Function(f) f.ModbusTCPTabPage)
             frm.TransferTypeComboBox.SelectedItem = "Parameters"
             frm.SaveCheckBox.Checked = True
+            ' First a range whose second drive does not answer, then the one drive again.
+            frm.Last_IP.Text = "127.0.0.2"
+            frm.ManualSelButton.PerformClick()
             frm.FileSel.PerformClick()
             frm.Start.PerformClick()
-            Assert.True(WaitFor(Function() frm.TextBox.Text.Contains("Parameters Saved"), 30))
-            Dim writes = drive.Lines().Where(Function(l) l.StartsWith("W ")).ToList()
-            Assert.Equal(Enumerable.Range(0, 513).Select(Function(i) "W " & i & " " & (i * 7 + 1)), writes.Take(513))
-            Assert.Equal({"W 514 0", "W 514 1"}, writes.Skip(513))
+            Assert.True(WaitFor(Function() frm.TextBox.Text.Contains("Connection refused"), 30))
+            frm.Last_IP.Text = "127.0.0.1"
+            frm.ManualSelButton.PerformClick()
+            frm.FileSel.PerformClick()
+            frm.Start.PerformClick()
+            Assert.True(WaitFor(Function() frm.TextBox.Text.Split({"Parameters Saved"}, StringSplitOptions.None).Length = 3, 30))
+            Dim once = Enumerable.Range(0, 513).Select(Function(i) "W " & i & " " & (i * 7 + 1)).Concat({"W 514 0", "W 514 1"})
+            Assert.Equal(once.Concat(once), drive.Lines().Where(Function(l) l.StartsWith("W ")))
         End Using
     End Sub
 

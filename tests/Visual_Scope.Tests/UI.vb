@@ -9,7 +9,7 @@ Imports System.Reflection
 ''' </summary>
 Module UI
 
-    Public ReadOnly Dir As String = Path.Combine(Path.GetTempPath(), "Visual_Scope.Tests")
+    Public ReadOnly Dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "Visual_Scope.Tests")).FullName
     ''' <summary>File names typed into the next file dialogs, with the file type (1-based) chosen.</summary>
     Public ReadOnly Answers As New Queue(Of (File As String, Type As Integer))
     ''' <summary>Texts of the message boxes that were shown (and closed).</summary>
@@ -94,7 +94,6 @@ Module UI
     End Function
 
     Public Function Write(name As String, lines As IEnumerable(Of String)) As String
-        Directory.CreateDirectory(Dir)
         Dim file = Path.Combine(Dir, name)
         IO.File.WriteAllLines(file, lines)
         Return file
