@@ -7,6 +7,7 @@ Public Class ADTool
         ' This control is needed to check if number of bytes is bigger or smaller of chip memory
         Dim Nbytes = Find_Dimension(CInt(FlSize.SelectedItem)) - Find_Dimension(CInt(KbToRm.SelectedItem))
         BytesLabel.Text = "Final binary size is " & Nbytes
+        If Nbytes < 0 Then MsgBox("Size to remove exceeds flash size") : Exit Sub
 
         ' Example: a 64 KB flash minus 16 KB removed gives 65536 - 16384 = 49152 bytes.
         Dim BytesArray(Nbytes - 1) As Byte
@@ -20,8 +21,10 @@ Public Class ADTool
             Dim FlPath As String = OpenFileDialog.FileName
 
             ' The file's bytes overwrite the start of the image and the rest stays 0xFF. A file
-            ' longer than the image makes CopyTo throw before anything is written.
-            My.Computer.FileSystem.ReadAllBytes(FlPath).CopyTo(BytesArray, 0)
+            ' longer than the image is reported and nothing is written.
+            Dim FileBytes As Byte() = My.Computer.FileSystem.ReadAllBytes(FlPath)
+            If FileBytes.Length > BytesArray.Length Then MsgBox("File is larger than final binary size") : Exit Sub
+            FileBytes.CopyTo(BytesArray, 0)
             ' File.Create overwrites any earlier image at this path.
             Dim stream As IO.FileStream = IO.File.Create(BinPath)
             stream.Write(BytesArray, 0, BytesArray.Length)
@@ -40,7 +43,7 @@ Public Class ADTool
 
         Select Case Nbytes
             Case 1
-                FlashSize = 512
+                FlashSize = 1024
             Case 2
                 FlashSize = 2048
             Case 4
