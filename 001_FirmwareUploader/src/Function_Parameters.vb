@@ -123,14 +123,15 @@ ERROR_:  ' Error Handling
         Dim Status As Boolean = False
         Dim count As Integer
         count = 0
-        ' Only exceptions count toward the limit. A reply with a non-success status retries
-        ' without counting.
+        ' Exceptions and replies with a non-success status both count toward the limit.
         While Status = False
             Try
                 Reply = Sender.Send(IPadd, 1000)
                 System.Threading.Thread.Sleep(100)
                 If Reply.Status = System.Net.NetworkInformation.IPStatus.Success Then
                     Status = True
+                Else
+                    Throw New System.Net.NetworkInformation.PingException("No ping reply")
                 End If
             Catch ex As Exception
                 System.Threading.Thread.Sleep(500)
@@ -143,6 +144,7 @@ ERROR_:  ' Error Handling
                 End If
             End Try
         End While
+        Sender.Dispose()
 
 
     End Sub
