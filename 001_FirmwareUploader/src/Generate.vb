@@ -112,11 +112,13 @@ Public Class Generate
                     Dim fileUpdated As Boolean = False
 
 
-                    ' The last data record is taken to be the third line from the end, two lines
-                    ' before the last. Trailing blank lines shift this, and fewer than three lines
-                    ' throws.
-                    Dim lastDataLineIndex As Integer = lines.Count - 3
-                    Dim lastLine As String = lines(lastDataLineIndex).Trim()
+                    ' The last data record is the last line with record type 00. When no such
+                    ' line exists, no record is updated.
+                    Dim lastDataLineIndex As Integer = lines.Count - 1
+                    While lastDataLineIndex >= 0 AndAlso Not (lines(lastDataLineIndex).StartsWith(":") AndAlso lines(lastDataLineIndex).Length >= 9 AndAlso lines(lastDataLineIndex).Substring(7, 2) = "00")
+                        lastDataLineIndex -= 1
+                    End While
+                    Dim lastLine As String = If(lastDataLineIndex >= 0, lines(lastDataLineIndex).Trim(), "")
 
 
                     If lastLine.StartsWith(":") Then
