@@ -12,10 +12,10 @@ Public Class IPScanner
     Private Sub BackgroundWorkerIPScan_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerIPScan.DoWork
         Dim _ip As IPAddress
         Threading.Thread.Sleep(500)
-        ' The upper bound is exclusive, so octets 0 through 253 are tried in parallel and finish
+        ' The upper bound is exclusive, so octets 0 through 254 are tried in parallel and finish
         ' in no fixed order.
-        Parallel.For(0, 254, Sub(i, loopstate)
-                                 Dim ping As Ping = New Ping()
+        Parallel.For(0, 255, Sub(i, loopstate)
+                                 Using ping As Ping = New Ping()
                                  Dim reply As PingReply = ping.Send(Me.SubNETval.Text + i.ToString)
 
 
@@ -29,6 +29,7 @@ Public Class IPScanner
                                                         Me.IpAddressList.Rows.Add(Me.SubNETval.Text + i.ToString, reply.Status.ToString, Me.GetMac(Me.SubNETval.Text + i.ToString))
                                                     End If
                                                 End Sub)
+                                 End Using
                              End Sub)
         MessageBox.Show("Scan completed")
 
@@ -37,7 +38,9 @@ Public Class IPScanner
     Private Sub ScanButton_Click(sender As Object, e As EventArgs) Handles ScanButton.Click
 
         ' RunWorkerAsync throws if a scan is still running.
-        BackgroundWorkerIPScan.RunWorkerAsync()
+        If Not BackgroundWorkerIPScan.IsBusy Then
+            BackgroundWorkerIPScan.RunWorkerAsync()
+        End If
 
     End Sub
 
@@ -85,12 +88,12 @@ Public Class IPScanner
     Private Function GetMac(sip As String) As String
 
         Dim macAdd(6) As Byte
-        Dim dwAdd As Integer
+        Dim dwAdd(1) As Integer
         Dim macAdds As String = ""
         Dim lngAddLen As Integer = 6
         ' SendARP returns 0 on success; otherwise the result stays an empty string.
-        If SendARP(inet_addr(sip), 0, dwAdd, lngAddLen) = 0 Then
-            CopyMemory(macAdd(0), dwAdd, 6)
+        If SendARP(inet_addr(sip), 0, dwAdd(0), lngAddLen) = 0 Then
+            CopyMemory(macAdd(0), dwAdd(0), 6)
             For i As Integer = 0 To 5
                 ' Each byte becomes two hex digits joined by dashes, e.g. 10 gives "0A".
                 macAdds += Strings.Right("0" & Hex(macAdd(i)), 2)
