@@ -117,6 +117,7 @@ Public Class Mod_TCPForm
         Else
             TextBox.AppendText(Environment.NewLine & "> MODBUS CONNECT ERROR")
             StatusLabel.Text = ("> MODBUS CONNECT ERROR")
+            Exit Sub
         End If
 
         BootMode.Enabled = False
@@ -141,9 +142,9 @@ Public Class Mod_TCPForm
             ' Every block is written to this same register address; the drive tells blocks apart
             ' only by the order they arrive in.
             Dim offset As Integer = 8000 'basic address 8000, and offset in block depending index block
-            ' CType rounds the quotient to the nearest whole number of 128-byte blocks; a
-            ' 256000-byte file gives 2000 blocks.
-            Dim lineblock As Integer = CType(source.Length / 128, Integer) 'calculating quantity of block for read or write
+            ' The quotient is rounded up to whole 128-byte blocks; a 256000-byte file gives 2000
+            ' blocks.
+            Dim lineblock As Integer = (source.Length + 127) \ 128 'calculating quantity of block for read or write
             Dim block(127) As Byte                 'connection array bytes QUntity in state/for write
 
             Dim block_array(63) As Integer
@@ -154,7 +155,12 @@ Public Class Mod_TCPForm
             For b = 0 To 126 Step 2
                 ' Each byte pair becomes one big-endian 16-bit register, so bytes &H12, &H34 give
                 ' &H1234; 128 bytes fill the 64 registers.
-                block_array(b / 2) = (CType(source(b + (index * 128)), Integer) << 8) + source(b + 1 + (index * 128))
+                ' Bytes past the end of the file leave their part of the register at 0.
+                If b + 1 + (index * 128) < source.Length Then
+                    block_array(b / 2) = (CType(source(b + (index * 128)), Integer) << 8) + source(b + 1 + (index * 128))
+                ElseIf b + (index * 128) < source.Length Then
+                    block_array(b / 2) = CType(source(b + (index * 128)), Integer) << 8
+                End If
             Next
 
             ' The log gets a line every 64 blocks, which is 8192 bytes.
@@ -165,6 +171,7 @@ Public Class Mod_TCPForm
                 m_srv.WriteMultipleRegisters(offset, block_array)
             Else
                 TextBox.AppendText(Environment.NewLine & "> Device not connected")
+                Exit Sub
             End If
 
             If index = lineblock - 1 Then
