@@ -14,6 +14,7 @@ Module Can_Open
     Public deviceList As IVciDeviceList = Nothing
 
     Public mDevice As IVciDevice = Nothing
+    Private mBal As IBalObject = Nothing
 
     ''' <summary>
     ''' InitSocket opens the channel, reader, writer and control together, and CloseVciObjects
@@ -221,6 +222,8 @@ AnErrorHasOccured:
     End Sub
     Public Sub Search_CANInterface()
         If ConnPar.CanOpenCheckBox.Checked Then
+            DisposeVciObject(deviceList)
+            DisposeVciObject(deviceManager)
             deviceManager = VciServer.Instance().DeviceManager
             'Retrieve device list and assign change event
             deviceList = deviceManager.GetDeviceList()
@@ -386,6 +389,11 @@ AnErrorHasOccured:
             mCanCtl = Nothing
         End If
 
+        If (Not mBal Is Nothing) Then
+            DisposeVciObject(mBal)
+            mBal = Nothing
+        End If
+
         ' dispose the device
         DisposeVciObject(mDevice)
     End Sub
@@ -459,6 +467,7 @@ AnErrorHasOccured:
         Try
             ' open a CAN communication object
             Dim bal As IBalObject = mDevice.OpenBusAccessLayer()
+            mBal = bal
             mCanChn = bal.OpenSocket(canNo, canChnType)
             ' initialize the command channel
             mCanChn.Initialize(1024, 128, False)
@@ -547,7 +556,7 @@ AnErrorHasOccured:
         main.BusOFFPictureBox.Image = My.Resources.quadrato_nero
         main.StopCanOpenTask()
         main.TableLayoutPanelCANStatus.Visible = False
-        interfaceChangeThread.Abort()
+        If (Not interfaceChangeThread Is Nothing) Then interfaceChangeThread.Abort()
         main.okPictureBox.Visible = False
         If DUETEnable Then
             main.WELVINIATreeView.SelectedNode = Nothing
@@ -665,8 +674,8 @@ AnErrorHasOccured:
                 '5) Starting Address second half
                 message.Item(4) = (StartingAddress) And &HFF
                 '6 7 8)
-                message.Item(5) = ((value(0) >> 8) And &HFF)
-                message.Item(6) = (value(0) And &HFF)
+                message.Item(5) = (value(0) And &HFF)
+                message.Item(6) = (value(1) And &HFF)
                 message.Item(7) = 0              'Doesn't matter what the value is, the datagrams are read only if the Length is correct
                 DownloadReady = True
             ElseIf (((ReceivedMessage.Item(0) >> 5) = 1) And ((ReceivedMessage.Item(0) And &HA) = 0)) Then      'IS A DOWNLOAD RESPONSE MESSAGE
@@ -971,7 +980,8 @@ AnErrorHasOccured:
                         byteVals(0) = CByte(value And &HFF)
                         byteVals(1) = CByte((value >> 8) And &HFF)
                     Next
-                    valTOSEND(0) = CType(value, Short)
+                    valTOSEND(0) = byteVals(1)
+                    valTOSEND(1) = byteVals(0)
                 ElseIf (valueSendType.FullName = "System.Int32[]") Then
                     ' Only the low 16 bits of each Int32 are sent, high byte first. valTOSEND then
                     ' holds one byte per element. Example: {&H1234, &H56} gives 12 34 00 56, and
@@ -1064,6 +1074,9 @@ AnErrorHasOccured:
                     ' resets ErrorCounter.
                     If (DateAndTime.Now - startDtTime).TotalMilliseconds > 500 Then
                         DownloadReady = False
+                        BytetoREAD = 0
+                        BytetoADD = 0
+                        ReceivedDATA = Nothing
                         main.ModbusTextBox.AppendText("The message was NOT received successfully." & Environment.NewLine)
                         ErrorCounter += 1
                         If ErrorCounter > 2 Then
