@@ -42,7 +42,7 @@ Partial Public Class Control_Loops
         MainForm.Channel_3.SelectedIndex = 2
         MainForm.Channel_4.SelectedIndex = 2
 
-        If CurrentLoop_SetupScopeCheckBox.Checked Then 'If optional channels are checked
+        If VelocityLoop_SetupScopeCheckBox.Checked Then 'If optional channels are checked
 
             MainForm.Channel5_Value.SelectedIndex = 0
             MainForm.Channel6_Value.SelectedIndex = 0
@@ -92,12 +92,12 @@ Partial Public Class Control_Loops
 
                 ' Rotary axes: distance is scaled by 6.28/mResolution, and speed and ramps by
                 ' 6.28/60, turning per-minute values into per-second ones.
-                m_Dist_A = CInt(VelocityLoop_Distance.Text) * 6.28 / mResolution
+                m_Dist_A = CLng(VelocityLoop_Distance.Text) * 6.28 / mResolution
                 m_Rate = CInt(VelocityLoop_Speed.Text) * 6.28 / 60
                 m_Accel = CInt(VelocityLoop_Acceleration.Text) * 6.28 / 60
                 m_Deccel = CInt(VelocityLoop_Deceleration.Text) * 6.28 / 60
             Else
-                m_Dist_A = CInt(VelocityLoop_Distance.Text)
+                m_Dist_A = CLng(VelocityLoop_Distance.Text)
                 m_Rate = CInt(VelocityLoop_Speed.Text)
                 m_Accel = CInt(VelocityLoop_Acceleration.Text)
                 m_Deccel = CInt(VelocityLoop_Deceleration.Text)
@@ -246,8 +246,8 @@ Trap:
 
             ' 32-bit values go out low word first, then high word; e.g. 70000 is sent as 4464 then
             ' 1.
-            Data_out_16(0) = CInt(VelocityLoop_Distance.Text) And &HFFFF
-            Data_out_16(1) = (CInt(VelocityLoop_Distance.Text) And &HFFFF0000) >> 16
+            Data_out_16(0) = CLng(VelocityLoop_Distance.Text) And &HFFFF
+            Data_out_16(1) = (CLng(VelocityLoop_Distance.Text) And &HFFFF0000) >> 16
             ' The register offset is the control's TabIndex, so changing the form's tab order
             ' moves these writes to other registers.
             WriteMultipleRegisters(m_BaseAddress + VelocityLoop_Distance.TabIndex, Data_out_16, MainForm)
