@@ -370,10 +370,8 @@ Public Class Conversion_Factors
 
         Dim RatedSpeed As UInteger
 
-        ' Only this conversion resumes on error. A failed parse or overflow skips that statement,
-        ' so one field can change while the other keeps its old value. Position_Conversion and
-        ' Acceleration_Conversion let the exception reach the calling handler.
-        On Error Resume Next
+        ' A failed parse or overflow is not resumed, so no factor pair is left half updated. As in
+        ' Position_Conversion and Acceleration_Conversion, the exception reaches the calling handler.
 
         'Gear ratio and Radius
         Select Case Type
@@ -454,6 +452,8 @@ Public Class Conversion_Factors
             ' The diameter must be above zero. CDec throws on empty or non-numeric text.
             MsgBox("Diameter value not permitted, please check")
             InfoText.Text = "Can't correctly evaluate conversion factors"
+        ElseIf InfoText.Text = "Can't correctly evaluate conversion factors" Then
+            InfoText.Text = ""
         End If
 
     End Sub
@@ -593,9 +593,11 @@ Public Class Conversion_Factors
 
     Private Sub GearRatio_EditValueChanged(sender As Object, e As EventArgs) Handles GearRatio.EditValueChanged
 
-        ' CInt rounds, so a gear ratio of 0.4 becomes 0 and is rejected, and empty text throws.
+        ' CInt rounds, so a gear ratio of 0.4 becomes 0 and is rejected, and empty or
+        ' non-numeric text is ignored.
         ' Reload_Window restores the factor fields from the parameter arrays, not the gear ratio
         ' field.
+        If Not IsNumeric(GearRatio.Text) Then Exit Sub
         If CInt(GearRatio.Text) = 0 Then
             MsgBox("Not permitted value")
             InfoText.Text = "Gear factor value not permitted"
@@ -630,6 +632,7 @@ Public Class Conversion_Factors
 
         ' Zero passes neither branch, so nothing is recomputed. Values under 0.5 round to 0 and
         ' behave the same. No dot-to-comma replacement happens here.
+        If Not IsNumeric(Radius.Text) Then Exit Sub
         If CInt(Radius.Text) < 0 Then
             MsgBox("Not permitted value")
             InfoText.Text = "Diameter value not permitted"
