@@ -90,12 +90,12 @@ Public Class DeviceOutput
                             ' The low word comes first and the high word is multiplied by 65536.
                             ' With low 16 and high 2 the result is 131088, and with Scaler 10 it
                             ' shows 13108.8. At Reg = 100 the read of Reg + 1 is out of bounds.
-                            DeviceOutMetroGrid1.Rows(n).Cells(3).Value = CDbl((dat(Reg) And &HFFFF) + ((dat(Reg + 1) And &HFFFF) * 65536)) / Scaler
+                            DeviceOutMetroGrid1.Rows(n).Cells(3).Value = CDbl((dat(Reg) And &HFFFF) + (CLng(dat(Reg + 1) And &HFFFF) * 65536)) / Scaler
                         Catch ex As Exception
-                            ' Only this message leaves the row loop, and the remaining rows keep
+                            ' Only an index error leaves the row loop, and the remaining rows keep
                             ' their old values. Any other exception is swallowed and the next row
                             ' is processed.
-                            If ex.Message = "Indice oltre i limiti della matrice." Then
+                            If TypeOf ex Is IndexOutOfRangeException Then
                                 Exit For
                             End If
 
@@ -162,9 +162,9 @@ Public Class DeviceOutput
                                          Next
 
                                  End Select
-                                 ' BeginInvoke does not wait. The lambda reads dat, m_size and
-                                 ' m_address when it runs, not when it is queued.
-                                 Me.BeginInvoke(Sub()
+                                 ' Invoke waits for the update to finish, so dat, m_size and
+                                 ' m_address are not changed by this loop while it runs.
+                                 Me.Invoke(Sub()
 
                                                     For k As Integer = 0 To m_num - 1
 
@@ -193,7 +193,7 @@ Public Class DeviceOutput
                                                                 If Sign = "Unsigned" Then
 
                                                                     Try
-                                                                        DeviceOutMetroGrid1.Rows(n).Cells(3).Value = CDbl((dat(Reg) And &HFFFF) + ((dat(Reg + 1) And &HFFFF) * 65536)) / Scaler
+                                                                        DeviceOutMetroGrid1.Rows(n).Cells(3).Value = CDbl((dat(Reg) And &HFFFF) + (CLng(dat(Reg + 1) And &HFFFF) * 65536)) / Scaler
                                                                     Catch ex As Exception
                                                                         If ex.Message = "Indice oltre i limiti della matrice." Then
                                                                             Exit For
@@ -220,7 +220,9 @@ Public Class DeviceOutput
                                                 End Sub)
                              ElseIf Me.Visible = False Then
                                  ' Cancelling the token makes the Delay below end the loop.
-                                 StopRunTask()
+                                 Me.BeginInvoke(Sub()
+                                                    If Not Me.Visible Then StopRunTask()
+                                                End Sub)
                              End If
 
                              Await Task.Delay(600, token)
@@ -331,7 +333,7 @@ Public Class DeviceOutput
                     If Sign = "Unsigned" Then
 
                         Try
-                            DeviceOutMetroGrid1.Rows(n).Cells(3).Value = CDbl((dat(Reg) And &HFFFF) + ((dat(Reg + 1) And &HFFFF) * 65536)) / Scaler
+                            DeviceOutMetroGrid1.Rows(n).Cells(3).Value = CDbl((dat(Reg) And &HFFFF) + (CLng(dat(Reg + 1) And &HFFFF) * 65536)) / Scaler
                         Catch ex As Exception
                             If ex.Message = "Indice oltre i limiti della matrice." Then
                                 Exit For
