@@ -27,9 +27,6 @@ Public Class Fault_History
         ' 1. Creo una lista temporanea privata
         Dim nuoviDati As New List(Of Fault_Item)()
 
-        ' 2. Svuoto la lista pubblica
-        ListaFaults.Clear()
-
         ' 3. Leggo l'indice dell'ultimo fault scritto
         Dim DataRegisters() As Integer = ReadRegisters(HISTORYFAULT_INDEX_REGISTER, 1, MainForm)
         If DataRegisters IsNot Nothing AndAlso DataRegisters.Length > 0 Then
@@ -43,6 +40,10 @@ Public Class Fault_History
             Dim Data1() As Integer = ReadRegisters(HISTORYFAULT_FIRSTDATA_ADDRESS + i + 2, 1, MainForm)
             Dim Data2() As Integer = ReadRegisters(HISTORYFAULT_FIRSTDATA_ADDRESS + i + 4, 1, MainForm)
             Dim Data3() As Integer = ReadRegisters(HISTORYFAULT_FIRSTDATA_ADDRESS + i + 6, 1, MainForm)
+            If Data0 Is Nothing OrElse Data0.Length = 0 OrElse Data1 Is Nothing OrElse Data1.Length = 0 OrElse
+               Data2 Is Nothing OrElse Data2.Length = 0 OrElse Data3 Is Nothing OrElse Data3.Length = 0 Then
+                Exit Sub
+            End If
 
             ' Decodifica
             Dim FaultDescription As String
@@ -61,6 +62,9 @@ Public Class Fault_History
         .FaultDescription = FaultDescription
     })
         Next
+
+        ' 2. Svuoto la lista pubblica
+        ListaFaults.Clear()
 
         ' 5. Quando ho tutti i dati, li aggiungo alla lista pubblica ruotati a partire dall'indice
 
