@@ -487,7 +487,7 @@ Partial Class Informations
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 40.0!))
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 40.0!))
         Me.TableLayoutPanel5.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 20.0!))
-        Me.TableLayoutPanel5.Controls.Add(Me.TCP_IP, 0, 1)
+        Me.TableLayoutPanel5.Controls.Add(Me.TCP_IP, 1, 1)
         Me.TableLayoutPanel5.Controls.Add(Me.TCP_Port, 1, 0)
         Me.TableLayoutPanel5.Controls.Add(Me.Label16, 0, 0)
         Me.TableLayoutPanel5.Controls.Add(Me.Label15, 0, 1)
