@@ -27,6 +27,8 @@ Public Class Informations
     End Sub
     Private Sub ApplyButton_Click(sender As Object, e As EventArgs) Handles ApplyButton.Click
 
+        Main = MainForm
+
         If ConnPar.RTUCheckBox.Checked = True Or ConnPar.TCPCheckBox.Checked Then
             ' An empty or non-numeric field throws here and the writes below are not made.
             m_srv.UnitIdentifier = CInt(AddressNumericUpDown.Text)
@@ -207,7 +209,9 @@ Err_Gestion:
         ' writes the value back.
         If Me.Visible = True And m_CONNECTED = True Then
 
-            ' Only 1 to 79 is accepted; non-numeric text throws here.
+            ' Only 1 to 79 is accepted; non-numeric text is ignored.
+            Dim voltage As Double
+            If Not Double.TryParse(BusVoltage.Text, voltage) Then Exit Sub
             If CInt(BusVoltage.Text) <= 0 Or CInt(BusVoltage.Text) >= 80 Then
                 MsgBox("Not permitted value")
             Else
