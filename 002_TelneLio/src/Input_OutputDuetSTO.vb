@@ -40,13 +40,17 @@ Public Class Input_OutputDuetSTO
 
                 Dim Brake_status As Object
 
-                Brake_status = FunctionsAndVariable.ReadRegisters(32, 2, MainForm)
-                ' The register value is used directly as the item index, so it must be 0 (Manual)
-                ' or 1 (Automatic), in the order the Items list holds them.
-                Brake.SelectedIndex = Brake_status(0)
+                Try
+                    Brake_status = FunctionsAndVariable.ReadRegisters(32, 2, MainForm)
+                    ' The register value is used directly as the item index, so it must be 0 (Manual)
+                    ' or 1 (Automatic), in the order the Items list holds them.
+                    Brake.SelectedIndex = Brake_status(0)
 
-                Brake_status = FunctionsAndVariable.ReadRegisters(46, 2, MainForm)
-                BrakePolarity.SelectedIndex = Brake_status(0)
+                    Brake_status = FunctionsAndVariable.ReadRegisters(46, 2, MainForm)
+                    BrakePolarity.SelectedIndex = Brake_status(0)
+                Catch ex As Exception
+                    MainForm.ModbusTextBox.AppendText(ex.Message & Environment.NewLine)
+                End Try
             Else
             End If
 
@@ -127,6 +131,7 @@ Public Class Input_OutputDuetSTO
             Async Function()
                 While Not inOutTaskToken.IsCancellationRequested
                     If ModbusRTU.m_CONNECTED = True Then
+                        Me.BeginInvoke(Sub()
                         If (Generic_Outputs(24) And &H4) = &H4 Then
                             'ON
                             LEDBrakePicture.Image = My.Resources.Led_Red
@@ -152,6 +157,7 @@ Public Class Input_OutputDuetSTO
                             'OFF 
                             LEDIn1Picture.Image = My.Resources.Led_Black
                         End If
+                        End Sub)
                     End If
 
                     ' The loop polls every 500 ms. Cancelling the token ends the delay with an
