@@ -93,8 +93,11 @@ Partial Public Class Input_OutputPC
                     ' The register address is the control's TabIndex, so reordering tabs changes
                     ' which register is written. The text is parsed as Double and then rounded to
                     ' Integer, e.g. "2.5" sends 2 and "3.5" sends 4. Text that is not a number
-                    ' makes CDbl throw.
-                    WriteSingleRegister(txt.TabIndex, CInt(CDbl(txt.Text)), MainForm)
+                    ' is ignored.
+                    Dim value As Double
+                    If Double.TryParse(txt.Text, value) Then
+                        WriteSingleRegister(txt.TabIndex, CInt(value), MainForm)
+                    End If
                 End If
             End If
         End If
