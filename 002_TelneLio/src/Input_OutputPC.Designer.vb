@@ -882,10 +882,10 @@ Partial Class Input_OutputPC
         Me.TableLayoutPanel3.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel3.Controls.Add(Me.LEDDIn2AX1Picture, 0, 6)
         Me.TableLayoutPanel3.Controls.Add(Me.LEDAIn1AX1Picture, 0, 6)
-        Me.TableLayoutPanel3.Controls.Add(Me.LEDDIn1AX1Picture, 0, 4)
-        Me.TableLayoutPanel3.Controls.Add(Me.LEDOut1AX1Picture, 0, 3)
+        Me.TableLayoutPanel3.Controls.Add(Me.LEDDIn1AX1Picture, 0, 5)
+        Me.TableLayoutPanel3.Controls.Add(Me.LEDOut1AX1Picture, 0, 4)
         Me.TableLayoutPanel3.Controls.Add(Me.LEDPhotoEye3AX1Picture, 0, 2)
-        Me.TableLayoutPanel3.Controls.Add(Me.LEDErrAX1Picture, 0, 2)
+        Me.TableLayoutPanel3.Controls.Add(Me.LEDErrAX1Picture, 0, 3)
         Me.TableLayoutPanel3.Controls.Add(Me.LEDPhotoEye2AX1Picture, 0, 1)
         Me.TableLayoutPanel3.Controls.Add(Me.LEDPhotoEye1AX1Picture, 0, 0)
         Me.TableLayoutPanel3.Dock = System.Windows.Forms.DockStyle.Fill
