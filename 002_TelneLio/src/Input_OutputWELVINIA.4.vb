@@ -10,6 +10,9 @@ Partial Public Class Input_OutputWELVINIA
             ' The block starting at register 20 is read first so that slots this form never sets
             ' (8, 9, 22, 23) keep their drive values when the whole block is written back below.
             InOutParArray = ReadRegisters(20, 28, MainForm)
+        Else
+            ' Disconnected there is no block to write back, and nothing to read the page from.
+            Exit Sub
         End If
         ' Function selections are written as the ID looked up from the combo text. With no item
         ' selected, SelectedItem.ToString() throws.
@@ -41,6 +44,11 @@ Partial Public Class Input_OutputWELVINIA
         InOutParArray(27) = CInt(PolarityOut2AX2.SelectedIndex)
 
         If m_CONNECTED Then
+            Dim AI1Value As Double, AI2Value As Double
+            If Not Double.TryParse(AI1_Offset.Text, AI1Value) OrElse Not Double.TryParse(AI2_Offset.Text, AI2Value) Then
+                MessageBox.Show("Offset values must be numeric.")
+                Exit Sub
+            End If
             WriteMultipleRegisters(20, InOutParArray, MainForm)
             ' CheckState maps to 0 (unchecked), 1 (checked) or 2 (indeterminate), and that number
             ' is what gets written.
@@ -48,9 +56,9 @@ Partial Public Class Input_OutputWELVINIA
             WriteSingleRegister(Axis2AddressPar + 1, CInt(AnalogInEnableAX2CheckBox.CheckState), MainForm)
             ' The register address comes from the text box's TabIndex, so changing the tab order
             ' changes which register is written. CInt rounds half to even ("2.5" gives 2, "3.5"
-            ' gives 4), and text that is not a number throws.
-            WriteSingleRegister(AI1_Offset.TabIndex, CInt(CDbl(AI1_Offset.Text)), MainForm)
-            WriteSingleRegister(AI2_Offset.TabIndex, CInt(CDbl(AI2_Offset.Text)), MainForm)
+            ' gives 4); text that is not a number stops the apply before any register is written.
+            WriteSingleRegister(AI1_Offset.TabIndex, CInt(AI1Value), MainForm)
+            WriteSingleRegister(AI2_Offset.TabIndex, CInt(AI2Value), MainForm)
         End If
         LoadParameters()
         Update_DATA()
