@@ -164,9 +164,10 @@ Public Class Input_Output_WELVINIALight
             If e.KeyCode = Keys.Enter Then
 
                 Dim TXT As DevExpress.XtraEditors.TextEdit = TryCast(sender, DevExpress.XtraEditors.TextEdit)
+                Dim EnteredValue As Double
 
-                If TXT IsNot Nothing Then
-                    WriteSingleRegister(TXT.TabIndex, CInt(TXT.Text), MainForm)
+                If TXT IsNot Nothing AndAlso Double.TryParse(TXT.Text, EnteredValue) Then
+                    WriteSingleRegister(TXT.TabIndex, CInt(EnteredValue), MainForm)
                 End If
             End If
         End If
