@@ -164,7 +164,7 @@ Partial Public Class MainForm
                         Next
                     Else 'New Reading above 255   
                         If index = 2 Then
-                            For i = 40 To Axis1SizeOut - 1
+                            For i = 40 To Axis2SizeOut - 1
                                 Axis2_Outputs(i) = (Axis2Read(i - 40) And 65535)
                             Next
                         End If
@@ -175,6 +175,7 @@ Partial Public Class MainForm
                     ModbusTextBox.AppendText("WARNING !!!!!!! FAILURE AXIS #2 OUTPUT" & Environment.NewLine)
                     ModbusTextBox.AppendText("WARNING !!!!!!! Device will be disconnected" & Environment.NewLine)
                     MsgBox("Connection lost. Device disconnected.")
+                    Exit Sub
                 End If
             End If
 
@@ -285,7 +286,7 @@ Partial Public Class MainForm
                 ' When register 14 reads zero, the phasing position feedback of the selected axis
                 ' is copied into Generic_Parameters. Control TabIndex values serve as parameter
                 ' indexes.
-                If Not w Is Nothing And w(0) = 0 Then
+                If Not w Is Nothing AndAlso w(0) = 0 Then
                     Dim WAddress As Integer
 
                     ' Type values other than 1 and 2 leave WAddress at 0.
