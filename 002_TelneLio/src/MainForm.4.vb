@@ -316,12 +316,14 @@ Partial Public Class MainForm
                 Catch ex As Exception
                     ' This branch depends on the exact exception message text. Entering bootloader
                     ' mode can stop the drive from answering, so a missing reply counts as
-                    ' success. Any other exception is caught with no message and the connection is
-                    ' kept.
+                    ' success. Any other exception shows its message and disconnects.
                     If ex.Message = "No Response from Modbus Slave" Then
                         ModbusRTU.Disconnect(Me)
                         ModbusTextBox.AppendText("Bootloader mode request" & Environment.NewLine)
                         MsgBox("Bootloader mode")
+                    Else
+                        MsgBox(ex.Message)
+                        ModbusRTU.Disconnect(Me)
                     End If
 
                 End Try
