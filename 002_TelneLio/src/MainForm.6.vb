@@ -221,6 +221,7 @@ Partial Public Class MainForm
         Else
             MsgBox("Too many items already")
         End If
+        EditForm.Dispose()
     End Sub
 
     ''' <summary>
@@ -240,6 +241,7 @@ Partial Public Class MainForm
         Else
             MsgBox("Too many items already")
         End If
+        EditForm.Dispose()
     End Sub
 
     ''' <summary>
@@ -259,6 +261,7 @@ Partial Public Class MainForm
         Else
             MsgBox("Too many items already")
         End If
+        EditForm.Dispose()
     End Sub
 
     ''' <summary>
@@ -278,6 +281,7 @@ Partial Public Class MainForm
         Else
             MsgBox("Too many items already")
         End If
+        EditForm.Dispose()
     End Sub
 
     ''' <summary>
@@ -332,6 +336,7 @@ Partial Public Class MainForm
         Else
             MsgBox("Too many items already")
         End If
+        EditForm.Dispose()
     End Sub
 
 
@@ -352,6 +357,7 @@ Partial Public Class MainForm
         Else
             MsgBox("Too many items already")
         End If
+        EditForm.Dispose()
     End Sub
 #End Region
 
