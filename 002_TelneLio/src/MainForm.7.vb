@@ -318,7 +318,7 @@ Partial Public Class MainForm
         SaveWindow.SaveToFileProgressBar.Value = 0
         SaveWindow.SaveDataLabel.Visible = False
         SaveWindow.SaveDataPictureBox.Visible = False
-        SaveToFileToolStripMenuItemClicked = True
+        SaveToFileToolStripMenuItemClicked = False
 
     End Sub
 
