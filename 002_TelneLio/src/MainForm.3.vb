@@ -380,10 +380,10 @@ Partial Public Class MainForm
                     Exit Sub
                 End If
             ElseIf ConnPar.TCPCheckBox.Checked Then
-                ' TCP reports success only when m_srv is connected after ConnectTCP.
+                ' TCP reports success only when m_srv exists and is connected after ConnectTCP.
                 If m_CONNECTED = False Then
                     ConnectTCP(Me)
-                    If m_srv.Connected = True Then
+                    If m_srv IsNot Nothing AndAlso m_srv.Connected = True Then
                         ModbusTextBox.AppendText("Modbus TCP connection CONNECTED" & Environment.NewLine)
                         ConnStatusLabel.Text = "Modbus TCP connection is ACTIVE"
                         Exit Sub

@@ -20,11 +20,18 @@ Module ModbusTCP
             m_srv = New ModbusClient(ConnPar.M_AddressIPTextBox.Text, ConnPar.M_PortTextBox.Text)
 
         Catch ex As Exception
+            Main.ModbusTextBox.AppendText(ex.Message & Environment.NewLine)
+            Exit Sub
         End Try
 
-        ' Text is converted implicitly; non-numeric input throws here, outside any Try.
-        m_srv.UnitIdentifier = ConnPar.M_AddressTextBox2.Text
-        m_srv.ConnectionTimeout = ConnPar.M_TimeoutTextBox2.Text
+        ' Text is converted implicitly; non-numeric input is reported and ends the routine.
+        Try
+            m_srv.UnitIdentifier = ConnPar.M_AddressTextBox2.Text
+            m_srv.ConnectionTimeout = ConnPar.M_TimeoutTextBox2.Text
+        Catch ex As Exception
+            Main.ModbusTextBox.AppendText(ex.Message & Environment.NewLine)
+            Exit Sub
+        End Try
 
         Try
             m_srv.Connect(ConnPar.M_AddressIPTextBox.Text, ConnPar.M_PortTextBox.Text)
@@ -82,13 +89,13 @@ Module ModbusTCP
             End Try
 
             Firmware_Ver = Values(0)
-            ' Only the low byte of each word is kept, e.g. &H0112 and &H0003 give 18 + 3 * 65536 =
-            ' 196626.
-            VendorID = (Values(1) And &HFF) + ((Values(2) And &HFF) * 65536)
+            ' Full 16-bit words, e.g. &H0112 and &H0003 give 274 + 3 * 65536 =
+            ' 196882.
+            VendorID = (Values(1) And &HFFFF) + ((Values(2) And &HFFFF) * 65536)
             ' Full 16-bit words here, e.g. &H1234 and 2 give 4660 + 131072 = 135732.
             ProductCode = (Values(3) And &HFFFF) + ((Values(4) And &HFFFF) * 65536)
-            RevNumber = (Values(5) And &HFF) + ((Values(6) And &HFF) * 65536)
-            SerialNo = (Values(7) And &HFF) + ((Values(8) And &HFF) * 65536)
+            RevNumber = (Values(5) And &HFFFF) + ((Values(6) And &HFFFF) * 65536)
+            SerialNo = (Values(7) And &HFFFF) + ((Values(8) And &HFFFF) * 65536)
 
             m_Details.FirmwareVersionTextBox.Text = Point_FirmwareVersion(Firmware_Ver)
             m_Details.VendorIDTextBox.Text = VendorID
@@ -107,7 +114,12 @@ Module ModbusTCP
 
             Bootloader_Ver = Values(0) And &HFFFF
 
-            MainForm.Timer.Interval = ConnPar.TCPMainTimer_TextBox.Text
+            ' Text that is not a valid interval is reported, and the timer keeps the interval it had.
+            Try
+                MainForm.Timer.Interval = ConnPar.TCPMainTimer_TextBox.Text
+            Catch ex As Exception
+                Main.ModbusTextBox.AppendText(ex.Message & Environment.NewLine)
+            End Try
 
             Connect_ServoDrive_Detection(ProductCode, Main)
 
