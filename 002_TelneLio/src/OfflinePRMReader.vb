@@ -17,7 +17,7 @@ Public Class OfflinePRMReader
             For Each stringRow As String In System.IO.File.ReadAllLines(OpenPRMFileDialog.FileName)
                 If stringRow.Contains("=") Then
                     'Split rows in ID and Parameters
-                    rows = stringRow.Split(ControlChars.Tab, "="c, ";"c)
+                    rows = System.Text.RegularExpressions.Regex.Replace(stringRow, "\s*\t\s*(?=[=;])|(?<=[=;])\s*\t\s*", "").Split(ControlChars.Tab, "="c, ";"c)
                     PRMMetroGrid.Rows.Add(rows)
                     rowCount += 1
                 ElseIf stringRow.Contains("[INFO]") Then
@@ -56,7 +56,7 @@ Public Class OfflinePRMReader
                     ' A value of "5" becomes "5" plus 29 spaces, so the semicolon sits at a fixed
                     ' offset after the equals sign; values of 30 or more characters are not cut.
                     strAddress = strAddress.PadRight(30, " ") 'Fill with space right until column 31
-                    strParameter = PRMMetroGrid.Rows(rowCount).Cells(2).Value
+                    strParameter = Convert.ToString(PRMMetroGrid.Rows(rowCount).Cells(2).Value)
                     ' A description such as "Motor Speed" is saved as "MotorSpeed".
                     strParameter = strParameter.Replace(" ", "") 'Clean the string from spaces
                     sw.WriteLine(iID & " = " & strAddress & "; " & strParameter)
