@@ -187,7 +187,13 @@ Public Class Parameters
                         ' Base-16 parsing accepts an optional "0x" prefix, so the displayed form
                         ' can be typed back in. Values above 7FFF come back negative; for example,
                         ' FFFF gives -1.
-                        ModbusBuffer_Input(0) = Convert.ToInt16(valueString, 16) * aScaler(e.RowIndex)
+                        Try
+                            ModbusBuffer_Input(0) = Convert.ToInt16(valueString, 16) * aScaler(e.RowIndex)
+                        Catch ex As Exception
+                            MessageBox.Show("Not a valid number, insert a numeric value", "Errore", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            ParametersMetroGrid.Rows(e.RowIndex).Cells(3).Value = memValue
+                            Exit Sub
+                        End Try
                     End If
 
                     If m_CONNECTED = True Then
@@ -226,7 +232,17 @@ Public Class Parameters
                     ' The number typed by the user is scaled up to a raw count, and the conversion
                     ' to Long rounds it to the nearest integer, with halves going to even. For
                     ' example, 3.5 with scaler 1000 gives 3500.
-                    TmpInt = Double.Parse(valueString, Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture) * aScaler(e.RowIndex) 'From the value given by the user I extract the 2 words to write at 2 different adress of our 32 bit memory register
+                    If aSign(e.RowIndex) <> "Hex" Then
+                        TmpInt = Double.Parse(valueString, Globalization.NumberStyles.Any, Globalization.CultureInfo.InvariantCulture) * aScaler(e.RowIndex) 'From the value given by the user I extract the 2 words to write at 2 different adress of our 32 bit memory register
+                    Else
+                        Try
+                            TmpInt = Convert.ToInt64(valueString, 16) * aScaler(e.RowIndex)
+                        Catch ex As Exception
+                            MessageBox.Show("Not a valid number, insert a numeric value", "Errore", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            ParametersMetroGrid.Rows(e.RowIndex).Cells(3).Value = memValue
+                            Exit Sub
+                        End Try
+                    End If
                     TmpInt_LowWord = TmpInt And &HFFFF
                     ' A 32-bit raw value is split into two 16-bit words. For example, 100000 =
                     ' 0x186A0 gives low word 0x86A0 and high word 0x0001.
@@ -245,10 +261,10 @@ Public Class Parameters
                             If ex.Message = "No Response from Modbus Slave" Then 'This error is raised when we switch off the drive
                                 MsgBox("Drive Reset")
                                 Disconnect(MainForm)
-                                Exit Sub
                             Else
                                 MainForm.ModbusTextBox.AppendText(ex.Message & System.Environment.NewLine)
                             End If
+                            Exit Sub
                         End Try
 
                         ' The cache mirrors the register layout: the low word at the offset and
@@ -278,9 +294,12 @@ Public Class Parameters
         ' From this form i can manually press ctrl+U to refresh Generic Parameters table
         If e.Modifiers = Keys.Control AndAlso e.KeyCode = Keys.U Then
             If Me.Visible = True Then
-                ' Only LoadParameters runs here, so the grid is not redecoded until
-                ' LoadParametersDatabase runs.
+                ' The grid is redecoded after the reload, with edits disabled meanwhile.
+                Dim wasEnabled As Boolean = EnableCellChange
+                EnableCellChange = False
                 LoadParameters()
+                LoadParametersDatabase()
+                EnableCellChange = wasEnabled
             End If
         End If
 
