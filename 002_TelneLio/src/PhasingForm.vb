@@ -35,7 +35,7 @@ Public Class PhasingForm
         If m_CONNECTED And Me.Visible Then
             WriteSingleRegister(EnableUP.TabIndex, EnableUP.SelectedIndex, MainForm)
             If EnableUP.SelectedItem = "TRUE" Then
-                If Axis1Run.Gauge_Timer.Enabled Then
+                If Axis1Run.Gauge_Timer.Enabled Or Axis2Run.Gauge_Timer.Enabled Then
                     If UPAxisSel.SelectedItem = "AX1" Then
                         Axis1Run.Gauge_Timer.Enabled = False
                     ElseIf UPAxisSel.SelectedItem = "AX2" Then
@@ -48,7 +48,7 @@ Public Class PhasingForm
                 StartPhasingTask()
                 PhasingIsRunning = True
             Else
-                If Axis1Run.Gauge_Timer.Enabled Then
+                If PhasingIsRunning Then
                     If UPAxisSel.SelectedItem = "AX1" Then
                         Axis1Run.Gauge_Timer.Enabled = True
                     ElseIf UPAxisSel.SelectedItem = "AX2" Then
@@ -77,7 +77,7 @@ Public Class PhasingForm
 
     Private Sub UPAxisSel_SelectedIndexChanged(sender As Object, e As EventArgs) Handles UPAxisSel.SelectedIndexChanged
         If m_CONNECTED Then
-            WriteSingleRegister(UPAxisSel.TabIndex + 1, UPAxisSel.SelectedIndex, MainForm)
+            WriteSingleRegister(UPAxisSel.TabIndex, UPAxisSel.SelectedIndex + 1, MainForm)
         End If
     End Sub
 
