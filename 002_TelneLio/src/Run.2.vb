@@ -42,7 +42,7 @@ Partial Public Class Run
                 AddressOffesetout = Axis1AddressOut
                 If ModbusRTU.m_CONNECTED Then
                     Dim ReadIn = ReadRegisters(551, 15, MainForm)
-                    AbsRelCheckBox.Checked = Not ReadIn(0)
+                    AbsRelCheckBox.Checked = (ReadIn(0) = 0)
                     ' Masking to 16 bits gives SignedValue a raw register word.
                     Dim value As Integer = SignedValue((ReadIn(1) And &HFFFF))
                     ' TabIndex is both the index into the scaler array and the register offset
@@ -101,7 +101,7 @@ Partial Public Class Run
                 AddressOffesetout = Axis2AddressOut
                 If ModbusRTU.m_CONNECTED Then
                     Dim ReadIn = ReadRegisters(601, 15, MainForm)
-                    AbsRelCheckBox.Checked = Not ReadIn(0)
+                    AbsRelCheckBox.Checked = (ReadIn(0) = 0)
                     Dim result As Double = SignedValue(ReadIn(1) And &HFFFF) / Axis2_InputScaler(CurrentSetPointNumericUpDown.TabIndex)
                     CurrentSetPointNumericUpDown.Text = result
 
@@ -164,6 +164,8 @@ Partial Public Class Run
                     MsgBox("Connection to drive lost")
                 End If
             End Try
+            ' ReadRegisters returns Nothing when the read fails, and then nothing is written.
+            If WrValue Is Nothing Then Exit Sub
             If ctrl.Name = "SpeedSetPointNumericUpDown" Or ctrl.Name = "PositionTargetNumericUpDown" Or ctrl.Name = "JogNumericUpDown" Then
 
                 WrValue(0) = CInt(ctrl.Text) And &HFFFF
