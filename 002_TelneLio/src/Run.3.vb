@@ -327,11 +327,13 @@ Error_Handler:
     ''' <summary>
     ''' This runs on MouseDown, not Click. A positive jog value is negated and sent before the
     ''' pulse, and SpeedSetPointNumericUpDown then mirrors the value last written. Empty or
-    ''' non-numeric text makes CInt throw, and this handler has no error trap.
+    ''' non-numeric text makes CInt throw; the error message goes to ModbusTextBox.
     ''' </summary>
     Private Sub NegativeJogTile_Click(sender As Object, e As EventArgs) Handles NegativeJogTile.MouseDown
+        On Error GoTo Error_Handler
         Dim R As Object
 
+        If m_CONNECTED = False Then Exit Sub
         R = ReadRegisters(&H0, 2, MainForm)
         Dim NJ As Integer
 
@@ -359,7 +361,7 @@ Error_Handler:
         End If
 
         ' For type 1 the jog start is a 0-then-1 pulse on 546, the same register Enable uses; type
-        ' 2 writes nothing here.
+        ' 2 pulses 596 the same way.
         Select Case FunctionsAndVariable.Type
             Case 1 'AXII
                 R(0) = 0
@@ -367,9 +369,25 @@ Error_Handler:
                 R(0) = 1
                 WriteSingleRegister(546, R(0), MainForm)
             Case 2 'AXIS
-
+                R(0) = 0
+                WriteSingleRegister(596, R(0), MainForm)
+                R(0) = 1
+                WriteSingleRegister(596, R(0), MainForm)
         End Select
 
+Error_Handler_Exit:
+        On Error GoTo 0
+        Exit Sub
+
+Error_Handler:
+        If TypeOf Err.GetException Is Exception Then
+            Dim x As Exception
+            x = Err.GetException
+            MainForm.ModbusTextBox.AppendText(x.Message & Environment.NewLine)
+        End If
+
+
+        Resume Error_Handler_Exit
     End Sub
     ''' <summary>
     ''' On MouseUp this writes 0 to the register that MouseDown pulsed to 1, so the pulse lasts only
@@ -393,8 +411,10 @@ Error_Handler:
     End Sub
 
     Private Sub PositiveJogTile_Click(sender As Object, e As EventArgs) Handles PositiveJogTile.MouseDown
+        On Error GoTo Error_Handler
         Dim R As Object
 
+        If m_CONNECTED = False Then Exit Sub
         R = ReadRegisters(&H0, 2, MainForm)
         Dim PJ As Integer
 
@@ -421,9 +441,25 @@ Error_Handler:
                 R(0) = 1
                 WriteSingleRegister(546, R(0), MainForm)
             Case 2 'AXIS
-
+                R(0) = 0
+                WriteSingleRegister(596, R(0), MainForm)
+                R(0) = 1
+                WriteSingleRegister(596, R(0), MainForm)
         End Select
 
+Error_Handler_Exit:
+        On Error GoTo 0
+        Exit Sub
+
+Error_Handler:
+        If TypeOf Err.GetException Is Exception Then
+            Dim x As Exception
+            x = Err.GetException
+            MainForm.ModbusTextBox.AppendText(x.Message & Environment.NewLine)
+        End If
+
+
+        Resume Error_Handler_Exit
     End Sub
     Private Sub PositiveJogTile_NotClick(sender As Object, e As EventArgs) Handles PositiveJogTile.MouseUp
         Dim R As Object
