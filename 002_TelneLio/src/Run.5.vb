@@ -155,7 +155,11 @@ Partial Public Class Run
         ModeOfOperationsMetroComboBox.Enabled = (Axis2_Outputs(49) And &H1) = &H0
 
         SelectMode(Axis2_Outputs(2))
-        StatusLabel.Text = "Servo2 is ready"
+        If SignedValueLong(Build32(Axis2_Outputs(14), Axis2_Outputs(15))) >= 30 Then
+            StatusLabel.Text = "Servo2 is running"
+        Else
+            StatusLabel.Text = "Servo2 is ready"
+        End If
         ActualCurrIQNumericUpDown.Text = SignedValue(Axis2_Outputs(6)) / Axis2_OutputScaler(ActualCurrIQNumericUpDown.TabIndex)
         ActualSpeedNumericUpDown.Text = SignedValueLong(Build32(Axis2_Outputs(14), Axis2_Outputs(15)))
         ActualPosNumericUpDown.Text = SignedValueLong(Build32(Axis2_Outputs(24), Axis2_Outputs(25)))
