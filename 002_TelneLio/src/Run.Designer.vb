@@ -772,7 +772,7 @@ Partial Class Run
         Me.CurrentSetPointNumericUpDown.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.NoBorder
         Me.CurrentSetPointNumericUpDown.Properties.MaskSettings.Set("MaskManagerType", GetType(DevExpress.Data.Mask.NumericMaskManager))
         Me.CurrentSetPointNumericUpDown.Properties.MaskSettings.Set("mask", "f3")
-        Me.CurrentSetPointNumericUpDown.Properties.MaskSettings.Set("valueType", GetType(Integer))
+        Me.CurrentSetPointNumericUpDown.Properties.MaskSettings.Set("valueType", GetType(Decimal))
         Me.CurrentSetPointNumericUpDown.Size = New System.Drawing.Size(84, 24)
         Me.CurrentSetPointNumericUpDown.TabIndex = 12
         '
