@@ -12,8 +12,8 @@ Module Scope
     Private SCOPE_RESOLUTION As Integer
     Private SCOPE_DATA As Integer = 256
     ''' <summary>
-    ''' Sized once from the initial 256: 256 × 8 + 100 gives an upper bound of 2148. It is not
-    ''' resized when SCOPE_DATA is later read from the drive, so every index written below must stay
+    ''' Sized first from the initial 256: 256 × 8 + 100 gives an upper bound of 2148. It is
+    ''' resized when the task reads SCOPE_DATA from the drive, so every index written below stays
     ''' within it.
     ''' </summary>
     Private ScopeData_Array(SCOPE_DATA * 8 + 100) As Double
@@ -302,6 +302,7 @@ Module Scope
 
             SCOPE_RESOLUTION = CInt((ScopeData(3) * (ScopeData(5) + 1)))
 
+            ReDim ScopeData_Array(SCOPE_DATA * 8 + 100)
             Array.Clear(ScopeData_Array, 0, ScopeData_Array.Length)
 
             Mainwindow.Invoke(Sub()
@@ -323,7 +324,7 @@ Module Scope
                                                            Dim newCombo As MetroFramework.Controls.MetroComboBox
                                                            If TypeOf c Is MetroFramework.Controls.MetroComboBox Then
                                                                newCombo = c
-                                                               If newCombo.TabIndex = CTRLIndex Then
+                                                               If newCombo.TabIndex = CTRLIndex AndAlso newCombo.SelectedIndex <> -1 Then
 
                                                                    ChannelNo = Array.IndexOf(Mainwindow.Channel_Names, newCombo.SelectedItem.ToString)
                                                                    Scaler = Convert.ToDouble(Mainwindow.Channel_Scaler(ChannelNo))
