@@ -18,6 +18,21 @@ Public Class User_Parameters
         If e.KeyCode = Keys.Return Then
 
             If ModbusRTU.m_CONNECTED Then
+                ' Text that the conversion below cannot take is left unwritten.
+                Dim EnteredBox As TextEdit = TryCast(sender, TextEdit)
+                If EnteredBox IsNot Nothing Then
+                    Try
+                        If EnteredBox.ToolTipAnchor = ToolTipAnchor.Default Then
+                            Dim ProbeUnsigned As UInteger = CUInt(EnteredBox.Text)
+                        Else
+                            Dim ProbeSigned As Integer = CInt(EnteredBox.Text)
+                        End If
+                    Catch ex As InvalidCastException
+                        Exit Sub
+                    Catch ex As OverflowException
+                        Exit Sub
+                    End Try
+                End If
                 ' Both axes share these editors. Type picks the cache array and the base address.
                 Select Case Type
                     Case 1
