@@ -160,7 +160,7 @@ Public Class MainForm
                 ReceivedDATAready = False
                 Thread.Sleep(20)
                 ReceiveFunc()
-                If Global_MUEnabled = True And Devices_Counter <> 0 Then
+                If Global_MUEnabled = True And Devices_Counter <> 0 And Not mWriter Is Nothing Then
                     TransmitApplication_Function()
 
                 End If
@@ -255,6 +255,7 @@ Public Class MainForm
 
                             BootloaderMode = False
                             DeviceTypeInfo = False
+                            FlashErase = True
                             SetLabelText("You're in the BOOTLOADER, ERASE\CHECK APP...")
                         Else
                             ReceivedDATAready = False
@@ -314,9 +315,12 @@ Public Class MainForm
         SetLabelText("Auto node ID process...")
         LSS_ConfigState()
         Global_InquireCS = &H5E
+        Global_InquiredDATA = ""
         LSS_Inquire()
 
-        NodeIDSelector.Value = Convert.ToInt32(Global_InquiredDATA)
+        If Global_InquiredDATA <> "" Then
+            NodeIDSelector.Value = Convert.ToInt32(Global_InquiredDATA)
+        End If
 
     End Sub
 
@@ -1003,6 +1007,9 @@ Public Class MainForm
                     End If
 
                     If EndTransmissionStatus Then
+                        If Thread.CurrentThread Is rxThread Then
+                            Exit Sub
+                        End If
                         Exit Do
                     End If
 
@@ -1041,7 +1048,7 @@ Public Class MainForm
 
             Else
                 Global_MUEnabled = False
-                MUStripLabel.Text = "Multiple Update Disabled"
+                Invoke(New MethodInvoker(Sub() MUStripLabel.Text = "Multiple Update Disabled"))
                 SetLabelText("Application Transfer Complete Node ID no." & CurrentNID & " Finished")
                 MsgBox("Application Transfer Complete")
 
@@ -1213,6 +1220,9 @@ Public Class MainForm
             Else
                 MsgBox("Select a file for Application Transfer")
                 AppTransferButton.Enabled = True
+                rxThread.Abort()
+                rxThread.Join()
+                rxThread = Nothing
                 Exit Sub
             End If
             AppFilenadPath = OFD.FileName
@@ -1403,6 +1413,9 @@ Public Class MainForm
                     Filesize += (offset * RX_3rd_BYTE)
 
                     For count = 0 To RX_3rd_BYTE - 1 Step 1
+                        pos += offset
+                        Filesize -= offset
+                        canMsg.Item(0) = count
                         If count = RX_3rd_BYTE - 1 Then
                             'Ultimo segmento...
                             LastSegment(offset, canMsg, pos, counter)
@@ -1442,7 +1455,7 @@ Public Class MainForm
 
                             canMsg.Item(0) = count
 
-                            If count = RX_3rd_BYTE - 1 Then
+                            If count = RX_3rd_BYTE - 1 Or pos >= bytes.Length Then
                                 ' Tail of 1 to 7 bytes: pos steps back to the start of the tail,
                                 ' offset becomes the number of valid bytes, and the rest of the
                                 ' frame is zero-filled.
@@ -1468,7 +1481,7 @@ Public Class MainForm
                                     Receive = True
 
                                     Do
-                                    Loop Until Receive = True 'Receiving set back to false
+                                    Loop Until Receive = False 'Receiving set back to false
 
                                     'End of Tx
                                     Dim lastframe As Byte = 8 - offset
@@ -1484,14 +1497,16 @@ Public Class MainForm
 
                                     Next
 
-                                    mWriter.SendMessage(canMsg)
+                                    ' Set before the send: the node answers the end frame at once,
+                                    ' and an answer read while Receive is False would not clear it.
                                     Receive = True
+                                    mWriter.SendMessage(canMsg)
 
                                     Do
-                                    Loop Until Receive = True 'Receiving set back to false
+                                    Loop Until Receive = False 'Receiving set back to false
 
                                     ' This flag makes the newer receive thread leave its loop at
-                                    ' its next frame and send TransmissionEnd.
+                                    ' its next frame; the calling thread sends TransmissionEnd.
                                     EndTransmissionStatus = True
 
                                     Exit Sub 'Sto inviando l'ultimo messaggio e poi esco dal ciclo
@@ -1510,7 +1525,7 @@ Public Class MainForm
                                     Receive = True
 
                                     Do
-                                    Loop Until Receive = True 'Receiving set back to false
+                                    Loop Until Receive = False 'Receiving set back to false
 
                                     EndTransmissionStatus = True
 
@@ -1543,36 +1558,21 @@ Public Class MainForm
                             canMsg.Item(0) = count
                             If count = RX_3rd_BYTE - 1 Then
 
-                                If Filesize < 8 Then
+                                ' This block leaves at least 1 byte, so its last segment is a full
+                                ' one; a tail of fewer than 8 bytes goes in the last block.
+                                canMsg.Item(0) = canMsg.Item(0) Or &H80 'Sto inviando l'ultimo messaggio
+                                canMsg.Item(1) = bytes(pos - 7)
+                                canMsg.Item(2) = bytes(pos - 6)
+                                canMsg.Item(3) = bytes(pos - 5)
+                                canMsg.Item(4) = bytes(pos - 4)
+                                canMsg.Item(5) = bytes(pos - 3)
+                                canMsg.Item(6) = bytes(pos - 2)
+                                canMsg.Item(7) = bytes(pos - 1)
 
-                                    offset = Filesize
-                                    canMsg.Item(0) = canMsg.Item(0) Or &H80 'Sto inviando l'ultimo messaggio
+                                mWriter.SendMessage(canMsg)
 
-                                    For i = 0 To offset - 1 Step 1
-
-                                        canMsg.Item(i + 1) = bytes(offset - (offset - i))
-
-                                    Next
-
-                                    mWriter.SendMessage(canMsg)
-                                    counter += 1
-                                    Receive = True
-
-                                Else
-                                    canMsg.Item(0) = canMsg.Item(0) Or &H80 'Sto inviando l'ultimo messaggio
-                                    canMsg.Item(1) = bytes(pos - 7)
-                                    canMsg.Item(2) = bytes(pos - 6)
-                                    canMsg.Item(3) = bytes(pos - 5)
-                                    canMsg.Item(4) = bytes(pos - 4)
-                                    canMsg.Item(5) = bytes(pos - 3)
-                                    canMsg.Item(6) = bytes(pos - 2)
-                                    canMsg.Item(7) = bytes(pos - 1)
-
-                                    mWriter.SendMessage(canMsg)
-
-                                    counter += 1
-                                    Receive = True
-                                End If
+                                counter += 1
+                                Receive = True
                             Else
                                 canMsg.Item(1) = bytes(pos - 7)
                                 canMsg.Item(2) = bytes(pos - 6)
@@ -1601,31 +1601,12 @@ Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Sends the final segment of a block with bit 0x80 in byte 0. All parameters are ByVal, so
-    ''' changes to len, pos and counter stay local; Filesize is the only outside state it changes.
+    ''' Sends the final segment of a block with bit 0x80 in byte 0: the 7 bytes before pos. The
+    ''' block is not the file's last, so the bytes still left, even fewer than 8, go in a later
+    ''' block. All parameters are ByVal, so changes to len, pos and counter stay local.
     ''' </summary>
     Private Sub LastSegment(len As Integer, canMsg2 As ICanMessage, pos As Integer, counter As Integer)
-        Dim count As Integer
         Dim dataLen As Integer
-
-        ' Fewer than 8 bytes left ends the file here, and Filesize drops to 0.
-        If Filesize < 8 Then
-
-            len = Filesize
-            Filesize = 0
-            canMsg2.Item(0) = canMsg2.Item(0) Or &H80 'Sto inviando l'ultimo messaggio
-
-            For count = 0 To len Step 1
-
-                canMsg2.Item(count + 1) = len - (len - count)
-
-            Next
-
-            mWriter.SendMessage(canMsg2)
-            Receive = True
-            Exit Sub
-
-        End If
 
         canMsg2.Item(0) = canMsg2.Item(0) Or &H80 'Sto inviando l'ultimo messaggio
         canMsg2.Item(1) = bytes(pos - 7)
@@ -1778,6 +1759,7 @@ Public Class MainForm
         canMsg.SelfReceptionRequest = False
         canMsg.SingleShotMode = False
 
+        LastIDsent = canMsg.Identifier
         canMsg.Item(0) = Global_InquireCS
         canMsg.Item(1) = &H0
         canMsg.Item(2) = &H0
