@@ -34,10 +34,12 @@ Public Class MupltipleUP
             If IsNumeric(StartNID.Text) Then
                 MainForm.Global_StartNID = CInt(StartNID.EditValue)
 
-                ' The count changes only when Start is below Final. Equal or reversed IDs keep the
-                ' previous count. Start 1 and Final 2 give 2 devices.
-                If CInt(StartNID.Text) < CInt(FinalNID.Text) Then
+                ' The count is the size of the range from Start to Final. Equal IDs give 1 device,
+                ' reversed IDs give none. Start 1 and Final 2 give 2 devices.
+                If CInt(StartNID.Text) <= CInt(FinalNID.Text) Then
                     MainForm.Devices_Number = CInt(FinalNID.Text) - CInt(StartNID.Text) + 1
+                Else
+                    MainForm.Devices_Number = 0
                 End If
             Else
                 MessageBox.Show("Please enter a valid numeric value for Start NID.", "Invalid Input", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -60,8 +62,10 @@ Public Class MupltipleUP
             If IsNumeric(FinalNID.Text) Then
                 MainForm.Global_FinalNID = CInt(FinalNID.EditValue)
 
-                If CInt(FinalNID.Text) > CInt(StartNID.Text) Then
+                If CInt(FinalNID.Text) >= CInt(StartNID.Text) Then
                     MainForm.Devices_Number = CInt(FinalNID.Text) - CInt(StartNID.Text) + 1
+                Else
+                    MainForm.Devices_Number = 0
                 End If
             Else
                 MessageBox.Show("Please enter a valid numeric value for Final NID.", "Invalid Input", MessageBoxButtons.OK, MessageBoxIcon.Error)
