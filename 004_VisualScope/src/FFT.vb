@@ -208,8 +208,12 @@ Public Class FFT
                 ' give several spectra in one window.
                 If Child_Form.ChartControl_Scope.Series(k).Name = CStr(Channel_List.SelectedItem) Then
                     Dim j As Integer = 0
+                    If Child_Form.ChartControl_Scope.Series(k).Points.Count < FFT_Size Then
+                        MessageBox.Show("The channel " & Child_Form.ChartControl_Scope.Series(k).Name & " holds fewer than 256 points.")
+                        Continue For
+                    End If
                     Do
-                        ' The series needs at least 256 points or Points(j) throws. Only the first
+                        ' Series with fewer than 256 points are skipped above. Only the first
                         ' 256 are used.
                         Dim Value_Access As Double = Child_Form.ChartControl_Scope.Series(k).Points(j).Values(0)
                         CF_Channel(j).Re = DoubleToFP(Value_Access)
