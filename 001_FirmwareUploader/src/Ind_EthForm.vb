@@ -117,6 +117,8 @@ Public Class Ind_EthForm
         StatusStripLabel.Text = "IP Address Selected"
     End Sub
     Private Sub ScanButton_Click(sender As Object, e As EventArgs) Handles ScanButton.Click
+        ' A scan still running, or still stopping, is left to finish.
+        If BackgroundWorkerIPScan.IsBusy Then Exit Sub
         STOPScanReq = False
         IpAddressList.Rows.Clear()
         WaitPictureBox.Visible = True
@@ -127,8 +129,9 @@ Public Class Ind_EthForm
 
     Private Sub BackgroundWorkerIPScan_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerIPScan.DoWork
         System.Threading.Thread.Sleep(500)
-        Threading.Tasks.Parallel.For(0, 254, Sub(i, loopstate)
-                                                 Dim pingSender As New System.Net.NetworkInformation.Ping()
+        ' The upper bound is exclusive, so host octets 0 through 254 are pinged.
+        Threading.Tasks.Parallel.For(0, 255, Sub(i, loopstate)
+                                                 Using pingSender As New System.Net.NetworkInformation.Ping()
                                                  Dim reply As PingReply
                                                  If STOPScanReq = False Then
                                                      reply = pingSender.Send(SubNETval.Text & i.ToString)
@@ -148,6 +151,7 @@ Public Class Ind_EthForm
                                                                                 End If
                                                                             End Sub))
                                                  End If
+                                                 End Using
 
                                              End Sub)
         ' Parallel.For returns only after every ping has finished, so this runs once at the end,
