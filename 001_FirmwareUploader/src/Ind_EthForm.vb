@@ -47,7 +47,8 @@ Public Class Ind_EthForm
 
 #Region "ScanButton"
     Private Function GetMac(sip As String) As String
-        Dim macaddr As Integer
+        ' Two Integers give the 8 bytes that hold the 6-byte MAC.
+        Dim macaddr(1) As Integer
         Dim macinfo(6) As Byte
         Dim mac As String = ""
         Dim temp As Integer
@@ -59,9 +60,9 @@ Public Class Ind_EthForm
         SrcIP = 0
         newmacaddr = 6
         ' SrcIP 0 lets Windows pick the interface. A non-zero return leaves mac empty.
-        func_return = SendARP(DestIP, SrcIP, macaddr, newmacaddr)
+        func_return = SendARP(DestIP, SrcIP, macaddr(0), newmacaddr)
         If func_return = 0 Then
-            CopyMemory(macinfo(0), macaddr, 6)
+            CopyMemory(macinfo(0), macaddr(0), 6)
             For temp = 0 To 5
                 ' Right("0" & Hex(b), 2) pads each byte to two uppercase digits, so 10 gives "0A"
                 ' and the result looks like "00-1A-2B-3C-4D-5E".
