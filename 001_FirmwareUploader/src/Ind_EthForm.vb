@@ -332,17 +332,21 @@ Public Class Ind_EthForm
             Timer_Block.Enabled = False
 
             Dim NetxAddress1 As Integer = &H1F40 ''=8000
-            ' One index is one 128-byte block, sent as 64 registers. The file length should be a
-            ' multiple of 128 so that every read up to block Last-1 stays inside source. For
-            ' example, 65536 bytes give Last = 512, so blocks 0 to 511.
-            Dim Last As Integer = source.Length / 128
+            ' One index is one 128-byte block, sent as 64 registers. The count is rounded up to
+            ' whole blocks. For example, 65536 bytes give Last = 512, so blocks 0 to 511.
+            Dim Last As Integer = (source.Length + 127) \ 128
             Dim write_data(127) As Byte
             Dim data_word(63) As Integer
             StatusProgressBar.Value = 100 * index / Last
             For i = 0 To 126 Step 2
                 ' Each pair of bytes becomes one register with the first byte high, so 0x12, 0x34
-                ' give 0x1234.
-                data_word(i / 2) = (CType(source(i + index * 128), Integer) << 8) + source(i + 1 + index * 128)
+                ' give 0x1234. Bytes past the end of the file leave their part of the register
+                ' at 0.
+                If i + 1 + index * 128 < source.Length Then
+                    data_word(i / 2) = (CType(source(i + index * 128), Integer) << 8) + source(i + 1 + index * 128)
+                ElseIf i + index * 128 < source.Length Then
+                    data_word(i / 2) = CType(source(i + index * 128), Integer) << 8
+                End If
             Next
 
             ' 64 blocks are 8192 bytes, so progress text appears once per 8 KiB while the bar
