@@ -191,16 +191,17 @@ Public Class Upload
         ' Stopped first so no tick can start another block while this one is being written. It is
         ' re-enabled at the end only if blocks remain.
         Timer_Block.Enabled = False
-        ' "/" yields a Double that is rounded on assignment to Integer, so a 65536-byte file gives
-        ' 256 blocks of 256 bytes.
-        Dim totalblock As Integer = source.Length / 256
+        ' The count is rounded up to whole blocks, so a 65536-byte file gives 256 blocks of 256
+        ' bytes.
+        Dim totalblock As Integer = (source.Length + 255) \ 256
         Dim dataout(255) As Byte
         Dim HEXOUT(255) As Char
         ' Percent of blocks already sent, e.g. index 128 of 256 blocks gives 50.
         StatusProgressBar.Value = 100 * index / totalblock
 
+        ' Bytes past the end of the file are sent as 0.
         For i As Integer = 0 To 255
-            dataout(i) = source(i + index * 256)
+            If i + index * 256 < source.Length Then dataout(i) = source(i + index * 256)
         Next
 
         ' Logs progress once every 64 blocks, i.e. every 16384 bytes.
