@@ -45,6 +45,36 @@ Public Class DriveTests
     End Sub
 
     <Fact>
+    Public Sub ModbusTcpUploadsPadTheLastBlockOfAnImageWithZeros()
+        ' 50 and 100 bytes past a whole number of 128-byte blocks, to one drive and to the selected ones.
+        For Each run As (Length As Integer, OneDrive As Boolean) In {(128 * 20 + 50, True), (128 * 20 + 100, True), (128 * 20 + 50, False)}
+            Dim dir = NewFolder()
+            Dim fw = Path.Combine(dir, "fw.bin")
+            File.WriteAllBytes(fw, Image(run.Length))
+            Using drive As New StandIn(dir, "--modbus", ModbusPort, "--http", "0", "--can", "0")
+                Reset(fw)
+                If run.OneDrive Then
+                    Dim frm As New Mod_TCPForm
+                    frm.Show()
+                    frm.TCP_AddressIP.Text = "127.0.0.1"
+                    frm.TCP_Port.Text = ModbusPort
+                    frm.FileSel.PerformClick()
+                    frm.Connect.PerformClick()
+                    frm.BootMode.PerformClick()
+                    frm.Start.PerformClick()
+                Else
+                    Dim frm = EthForm(Function(f) f.ModbusTCPTabPage)
+                    frm.FileSel.PerformClick()
+                    frm.Start.PerformClick()
+                End If
+                Assert.True(WaitFor(Function() File.Exists(drive.Received), 20))
+                Assert.Equal(File.ReadAllBytes(fw).Concat(New Byte(128 * 21 - run.Length - 1) {}), File.ReadAllBytes(drive.Received))
+            End Using
+            CloseAll()
+        Next
+    End Sub
+
+    <Fact>
     Public Sub IndEthFormUploadsTheFirmwareToTheSelectedDrives()
         Dim dir = NewFolder()
         Dim fw = Path.Combine(dir, "fw.bin")
