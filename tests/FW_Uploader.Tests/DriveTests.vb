@@ -202,4 +202,30 @@ Public Class DriveTests
             socat.Kill()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub UploadPadsTheLastBlockOfAnImageWithZeros()
+        ' 100 bytes past a whole number of 256-byte blocks.
+        Dim dir = NewFolder()
+        Dim fw = Path.Combine(dir, "fw.bin")
+        File.WriteAllBytes(fw, Image(256 * 6 + 100))
+        Dim pc = Path.Combine(dir, "ttyPC"), dev = Path.Combine(dir, "ttyDrive")
+        Dim socat = StandIn.PtyPair(pc, dev, 10)
+        Try
+            Using drive As New StandIn(dir, "--modbus", "0", "--http", "0", "--can", "0", "--serial", dev)
+                Reset(fw)
+                Dim frm As New Upload
+                frm.Show()
+                frm.M_PortComboBox.Items.Add(pc)
+                frm.M_PortComboBox.SelectedItem = pc
+                frm.FileSel.PerformClick()
+                frm.BootMode.PerformClick()
+                frm.Start.PerformClick()
+                Assert.True(WaitFor(Function() Messages.Contains("Application programmed"), 30))
+                Assert.Equal(File.ReadAllBytes(fw).Concat(New Byte(155) {}), File.ReadAllBytes(drive.Received))
+            End Using
+        Finally
+            socat.Kill()
+        End Try
+    End Sub
 End Class
