@@ -88,6 +88,27 @@ Public Class ToolTests
     End Sub
 
     <Fact>
+    Public Sub GeneratePutsTheCrcIntoTheLastDataRecordOfAHexFileEndingInData()
+        Dim dir = NewFolder()
+        Dim bin = Path.Combine(dir, "fw.bin"), hex = Path.Combine(dir, "fw.hex"), output = Path.Combine(dir, "out.hex")
+        Dim data = Image(32)
+        File.WriteAllBytes(bin, data)
+        File.WriteAllLines(hex, {":10000000" & BitConverter.ToString(data, 0, 16).Replace("-", "") & "00",
+                                 ":10001000" & BitConverter.ToString(data, 16, 16).Replace("-", "") & "00", ":00000001FF"})
+        Reset(bin, hex, output)
+        Dim gen As New Generate
+        gen.Show()
+        gen.FileTypeComboBox.SelectedIndex = 1
+        gen.ChooseBinButton.PerformClick()
+        Dim lines = File.ReadAllLines(output)
+        Dim c = Crc(data, 30)
+        Dim record = Enumerable.Range(0, 21).Select(Function(i) Convert.ToByte(lines(1).Substring(1 + 2 * i, 2), 16)).ToArray()
+        Assert.Equal(File.ReadAllLines(hex).Where(Function(l, i) i <> 1), lines.Where(Function(l, i) i <> 1))
+        Assert.Equal(New Byte() {CByte(c And &HFF), CByte(c >> 8)}, record.Skip(18).Take(2).ToArray())
+        Assert.Equal(0, record.Sum(Function(b) CInt(b)) And &HFF)
+    End Sub
+
+    <Fact>
     Public Sub ADToolPadsWithFFToTheFlashSizeLessTheBytesKeptFree()
         Dim dir = NewFolder()
         Dim input = Path.Combine(dir, "fw.bin")
