@@ -178,6 +178,25 @@ Public Class DriveTests
     End Sub
 
     <Fact>
+    Public Sub ScansReachHost254AndIgnoreAScanClickWhileOneRuns()
+        Reset()
+        Dim scanner As New IPScanner
+        scanner.Show()
+        scanner.SubNETval.Text = "127.0.0."
+        scanner.ScanButton.PerformClick()
+        scanner.ScanButton.PerformClick()
+        Dim eth As New Ind_EthForm
+        eth.Show()
+        eth.SubNETval.Text = "127.0.0."
+        eth.ScanButton.PerformClick()
+        eth.ScanButton.PerformClick()
+        Assert.True(WaitFor(Function() Messages.Where(Function(m) m = "Scan completed").Count() = 2, 60))
+        For Each grid In {scanner.IpAddressList, eth.IpAddressList}
+            Assert.True(WaitFor(Function() grid.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells(0).Value) = "127.0.0.254"), 10))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub UploadSendsTheFirmwareThroughTheSerialBootloader()
         Dim dir = NewFolder()
         Dim fw = Path.Combine(dir, "fw.bin")
