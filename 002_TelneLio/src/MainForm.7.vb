@@ -30,6 +30,7 @@ Partial Public Class MainForm
         Else
             MsgBox("Too many items already")
         End If
+        TPDO1AX2PDOMapping.Dispose()
 
     End Sub
     ''' <summary>
@@ -52,6 +53,7 @@ Partial Public Class MainForm
         Else
             MsgBox("Too many items already")
         End If
+        TPDO2AX2PDOMapping.Dispose()
     End Sub
 
     ''' <summary>
