@@ -201,6 +201,7 @@ Partial Public Class MainForm
                 EthAX1RPDO1ListView.Items(EthAX1RPDO1ListView.Items.Count - 1).SubItems.Add("0x" & PDO_Mapping_Entry.M_PDOSize.Text)
 
             End If
+            PDO_Mapping_Entry.Dispose()
             Exit Sub
         Else
             MsgBox("Too many items already")
@@ -227,6 +228,7 @@ Partial Public Class MainForm
                 EthAX1RPDO2ListView.Items(EthAX1RPDO2ListView.Items.Count - 1).SubItems.Add("0x" & PDO_Mapping_Entry.M_PDOSize.Text)
 
             End If
+            PDO_Mapping_Entry.Dispose()
             Exit Sub
         Else
             MsgBox("Too many items already")
@@ -252,6 +254,7 @@ Partial Public Class MainForm
                 EthAX1TPDO1ListView.Items(EthAX1TPDO1ListView.Items.Count - 1).SubItems.Add("0x" & PDO_Mapping_Entry.M_PDOSize.Text)
 
             End If
+            PDO_Mapping_Entry.Dispose()
             Exit Sub
         Else
             MsgBox("Too many items already")
@@ -277,6 +280,7 @@ Partial Public Class MainForm
                 EthAX1TPDO2ListView.Items(EthAX1TPDO2ListView.Items.Count - 1).SubItems.Add("0x" & PDO_Mapping_Entry.M_PDOSize.Text)
 
             End If
+            PDO_Mapping_Entry.Dispose()
             Exit Sub
         Else
             MsgBox("Too many items already")
@@ -329,6 +333,7 @@ Partial Public Class MainForm
                 EthAX2RPDO1ListView.Items(EthAX2RPDO1ListView.Items.Count - 1).SubItems.Add("0x" & PDO_Mapping_Entry.M_PDOSize.Text)
 
             End If
+            PDO_Mapping_Entry.Dispose()
             Exit Sub
         Else
             MsgBox("Too many items already")
@@ -351,6 +356,7 @@ Partial Public Class MainForm
                 EthAX2RPDO2ListView.Items(EthAX2RPDO2ListView.Items.Count - 1).SubItems.Add("0x" & PDO_Mapping_Entry.M_PDOSize.Text)
 
             End If
+            PDO_Mapping_Entry.Dispose()
             Exit Sub
         Else
             MsgBox("Too many items already")
@@ -373,6 +379,7 @@ Partial Public Class MainForm
                 EthAX2TPDO1ListView.Items(EthAX2TPDO1ListView.Items.Count - 1).SubItems.Add("0x" & PDO_Mapping_Entry.M_PDOSize.Text)
 
             End If
+            PDO_Mapping_Entry.Dispose()
             Exit Sub
         Else
             MsgBox("Too many items already")
@@ -395,6 +402,7 @@ Partial Public Class MainForm
                 EthAX2TPDO2ListView.Items(EthAX2TPDO2ListView.Items.Count - 1).SubItems.Add("0x" & PDO_Mapping_Entry.M_PDOSize.Text)
 
             End If
+            PDO_Mapping_Entry.Dispose()
             Exit Sub
         Else
             MsgBox("Too many items already")
