@@ -29,13 +29,18 @@ Module ModbusRTU
             End If
         End Try
 
-        ' The text boxes and combo are converted implicitly, so non-numeric entries throw here,
-        ' outside any Try.
-        m_srv.UnitIdentifier = ConnPar.M_AddressTextBox1.Text
-        m_srv.Baudrate = ConnPar.M_BaudRateComboBox.SelectedItem
-        m_srv.Parity = System.IO.Ports.Parity.None
-        m_srv.StopBits = System.IO.Ports.StopBits.One
-        m_srv.ConnectionTimeout = ConnPar.M_TimeoutTextBox1.Text
+        ' The text boxes and combo are converted implicitly; non-numeric entries are reported and
+        ' end the routine.
+        Try
+            m_srv.UnitIdentifier = ConnPar.M_AddressTextBox1.Text
+            m_srv.Baudrate = ConnPar.M_BaudRateComboBox.SelectedItem
+            m_srv.Parity = System.IO.Ports.Parity.None
+            m_srv.StopBits = System.IO.Ports.StopBits.One
+            m_srv.ConnectionTimeout = ConnPar.M_TimeoutTextBox1.Text
+        Catch ex As Exception
+            Main.ModbusTextBox.AppendText(ex.Message & Environment.NewLine)
+            Exit Sub
+        End Try
 
         'COM PORT UNLOCK
         m_serialPort.PortName = ConnPar.M_PortComboBox1.SelectedItem
@@ -119,14 +124,14 @@ Module ModbusRTU
             Firmware_Ver = m_readhold(0)
 
             ' Each value spans two registers: the low word comes first and the high word is scaled
-            ' by 65536 (16 bits). And 255 keeps only the low byte of each word, e.g. reg1=4660,
-            ' reg2=1 gives 52 + 65536 = 65588.
-            VendorID = (m_readhold(1) And 255) + ((m_readhold(2) And 255) * 65536)
+            ' by 65536 (16 bits). And 65535 keeps each full word, e.g. reg1=4660, reg2=1 gives
+            ' 4660 + 65536 = 70196.
+            VendorID = (m_readhold(1) And 65535) + ((m_readhold(2) And 65535) * 65536)
             ' Product code keeps both full words, e.g. reg3=513, reg4=513 gives 513 + 513*65536 =
             ' 33620481. It is passed on as Integer, so a high word of 32768 or more does not fit.
             ProductCode = (m_readhold(3) And 65535) + ((m_readhold(4) And 65535) * 65536)
-            RevNumber = (m_readhold(5) And 255) + ((m_readhold(6) And 255) * 65536)
-            SerialNo = (m_readhold(7) And 255) + ((m_readhold(8) And 255) * 65536)
+            RevNumber = (m_readhold(5) And 65535) + ((m_readhold(6) And 65535) * 65536)
+            SerialNo = (m_readhold(7) And 65535) + ((m_readhold(8) And 65535) * 65536)
 
             m_Details.FirmwareVersionTextBox.Text = Point_FirmwareVersion(Firmware_Ver)
             m_Details.VendorIDTextBox.Text = VendorID
@@ -146,7 +151,12 @@ Module ModbusRTU
 
             Bootloader_Ver = m_readhold(0) And 65535
 
-            MainForm.Timer.Interval = ConnPar.MainTimer_TextBox.Text 'deve essere fatto dopo la connessione altrimenti da errore.
+            ' Text that is not a valid interval is reported, and the timer keeps the interval it had.
+            Try
+                MainForm.Timer.Interval = ConnPar.MainTimer_TextBox.Text 'deve essere fatto dopo la connessione altrimenti da errore.
+            Catch ex As Exception
+                Main.ModbusTextBox.AppendText(ex.Message & Environment.NewLine)
+            End Try
             ' For a recognized product code this leaves the timer enabled, which is what lets the
             ' panel and chart setup below run. An unrecognized code opens the Devices window
             ' instead.
