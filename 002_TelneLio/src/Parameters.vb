@@ -155,6 +155,8 @@ Public Class Parameters
             If m_CONNECTED = True Then
                 'Metti a video la scrittura di un parametro programmabile
                 ModbusBuffer_Input = ReadRegisters(0, 2, MainForm)
+                ' ReadRegisters returns Nothing when the read fails, and then nothing is written.
+                If ModbusBuffer_Input Is Nothing Then Exit Sub
 
                 ' The ?. operator yields Nothing for an empty cell, and the whitespace check below
                 ' catches that case.
