@@ -295,6 +295,81 @@ Public Class PageTests
         Assert.Equal({32767, -32768, -1}, {SignedValue(32767), SignedValue(32768), SignedValue(65535)})
     End Sub
 
+    ''' <summary>
+    ''' Axis 2's Run page: a speed of 30 or more reads as running, a jog pulses the axis 2 enable (596), and Enter
+    ''' in a field once the drive has gone off writes nothing and leaves the program running.
+    ''' </summary>
+    <Fact>
+    Public Sub Axis2RunPageShowsRunningJogsAndTakesALostDrive()
+        OnPage(26151, Nothing, {"732=500"},
+               Sub(main, drive)
+                   Dim run = Open(main, "Run2", Axis2Run)
+                   Assert.True(WaitFor(Function() run.StatusLabel.Text = "Servo2 is running", 5))
+                   run.EnJogCheckBox.Checked = True
+                   run.JogNumericUpDown.Text = "100"
+                   Dim press As New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)
+                   Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                   run.GetType().GetMethod("PositiveJogTile_Click", flags).Invoke(run, {run.PositiveJogTile, press})
+                   drive.Expect("W 596 0", "W 596 1")
+                   run.GetType().GetMethod("PositiveJogTile_NotClick", flags).Invoke(run, {run.PositiveJogTile, press})
+                   drive.Expect("W 596 0")
+
+                   drive.Dispose()
+                   run.SpeedSetPointNumericUpDown.Text = "10"
+                   Enter(run, "DetectValueChange", run.SpeedSetPointNumericUpDown)
+               End Sub)
+    End Sub
+
+    ''' <summary>Ctrl+U on a parameters page shows what the drive holds now, not what the page showed before.</summary>
+    <Fact>
+    Public Sub ParametersPageRefreshShowsTheDriveValuesAgain()
+        OnPage(26152, Nothing, {"325=48"},
+               Sub(main, drive)
+                   Type = 2
+                   main.ShowFormInPanel(Axis2Param, main.SplitContainer1.Panel2)
+                   Assert.Equal("48", CStr(RowOf(Axis2Param.ParametersMetroGrid, 325).Cells(3).Value))
+                   ' Another master changes the register behind the program's back.
+                   ModbusRTU.m_srv.WriteSingleRegister(325, 60)
+                   Axis2Param.GetType().GetMethod("GenericInput_KeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Axis2Param, {Axis2Param, New KeyEventArgs(Keys.Control Or Keys.U)})
+                   Assert.Equal("60", CStr(RowOf(Axis2Param.ParametersMetroGrid, 325).Cells(3).Value))
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Modbus TCP connect with a blank timeout, or a port that is no number on the first connect, stays
+    ''' unconnected; a blank poll interval leaves the timer its interval. The identity words are shown whole.
+    ''' </summary>
+    <Fact>
+    Public Sub ModbusTcpConnectTakesUnusableFieldsAndShowsWholeIdentityWords()
+        OnPage(26153, Nothing, {"641=274", "642=40000", "647=300"},
+               Sub(main, drive)
+                   main.DisconnectButton.PerformClick()
+                   Dim timeout = ConnPar.M_TimeoutTextBox2.Text
+                   Try
+                       ConnPar.M_TimeoutTextBox2.Text = ""
+                       main.ConnectButton.PerformClick()
+                       Assert.False(ModbusRTU.m_CONNECTED)
+                       ConnPar.M_TimeoutTextBox2.Text = timeout
+
+                       ' No client yet, as at the program's start.
+                       ModbusRTU.m_srv = Nothing
+                       ConnPar.M_PortTextBox.Text = "x"
+                       main.ConnectButton.PerformClick()
+                       Assert.False(ModbusRTU.m_CONNECTED)
+
+                       ConnPar.M_PortTextBox.Text = "26153"
+                       ConnPar.TCPMainTimer_TextBox.Text = ""
+                       main.ConnectButton.PerformClick()
+                       Assert.True(ModbusRTU.m_CONNECTED)
+                       Assert.True(main.WELVINIA550TreeView.Visible)
+                       Assert.Equal(100, main.Timer.Interval)
+                       Assert.Equal({"2621440274", "300"}, {m_Details.VendorIDTextBox.Text, m_Details.SerialNoTextBox.Text})
+                   Finally
+                       ConnPar.M_TimeoutTextBox2.Text = timeout
+                   End Try
+               End Sub)
+    End Sub
+
     ' ---------------------------------------------------------------------------------------------
 
     ''' <summary>Selects the tree node, as a click does, and returns the page it shows.</summary>
