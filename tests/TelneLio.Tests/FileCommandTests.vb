@@ -104,6 +104,29 @@ Public Class FileCommandTests
                    End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The offline reader takes a line with tabs around its separators and a line without a description; the
+    ''' export writes both as the reader writes any line.
+    ''' </summary>
+    <Fact>
+    Public Sub OfflineReaderTakesTabbedLinesAndLinesWithoutDescription()
+        OnUiThread(0, "", {},
+                   Sub(main, drive, folder)
+                       Dim prm = Path.Combine(folder, "edited.prm")
+                       File.WriteAllLines(prm, {"[PARAMETERS]"}.Concat(Enumerable.Range(0, 512).Select(Function(r) If(r = 5, "5" & vbTab & "=" & vbTab & "1234" & vbTab & ";" & vbTab & "Motor Speed", If(r = 6, "6=77", r & "=0 ;"))).Concat({"[INFO]", "Firmware=1.02.3", "Product Code=517000000"})))
+                       Files.Enqueue(prm)
+                       main.PRMOfflineReader.PerformClick()
+                       Dim reader = Application.OpenForms.OfType(Of OfflinePRMReader)().Last()
+                       Assert.Equal({"5", "1234", "Motor Speed"}, reader.PRMMetroGrid.Rows(5).Cells.Cast(Of DataGridViewCell).Take(3).Select(Function(c) CStr(c.Value)))
+                       Dim export = Path.Combine(folder, "export.prm")
+                       Files.Enqueue(export)
+                       reader.ExportButton.PerformClick()
+                       Dim lines = File.ReadAllLines(export)
+                       Assert.Equal({"5 = " & "1234".PadRight(30) & "; MotorSpeed", "6 = " & "77".PadRight(30) & "; "}, {lines(5), lines(6)})
+                       reader.Close()
+                   End Sub)
+    End Sub
+
     ''' <summary>Stop axes, start bootloader and reset each write their register; restore defaults stays locked.</summary>
     <Fact>
     Public Sub DriveCommandsWriteTheirRegisters()
