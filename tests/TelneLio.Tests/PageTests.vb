@@ -370,6 +370,21 @@ Public Class PageTests
                End Sub)
     End Sub
 
+    ''' <summary>A negative value in a one-register user parameter is left unwritten; the next value goes through.</summary>
+    <Fact>
+    Public Sub UserParametersLeaveANegativeOneRegisterValueUnwritten()
+        OnPage(26154, Nothing, {},
+               Sub(main, drive)
+                   Dim user = Open(main, "M_Param2", AX2UserParam)
+                   user.I2TTimeAX1.Text = "-5"
+                   Enter(user, "DetectNumericUpDownAX1", user.I2TTimeAX1)
+                   user.I2TTimeAX1.Text = "7"
+                   Enter(user, "DetectNumericUpDownAX1", user.I2TTimeAX1)
+                   drive.Expect("W 337 7")
+                   Assert.DoesNotContain(drive.Lines(), Function(l) l.StartsWith("W 337 ") And l <> "W 337 7")
+               End Sub)
+    End Sub
+
     ' ---------------------------------------------------------------------------------------------
 
     ''' <summary>Selects the tree node, as a click does, and returns the page it shows.</summary>
