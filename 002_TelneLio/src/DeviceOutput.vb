@@ -108,7 +108,7 @@ Public Class DeviceOutput
                             temp = Convert.ToInt64(dat(Reg)) + (Convert.ToInt64(dat(Reg + 1)) * 65536)
                             DeviceOutMetroGrid1.Rows(n).Cells(3).Value = CDbl(SignedValueLong(temp)) / Scaler
                         Catch ex As Exception
-                            If ex.Message = "Indice oltre i limiti della matrice." Then
+                            If TypeOf ex Is IndexOutOfRangeException Then
                                 Exit For
                             End If
 
@@ -195,7 +195,7 @@ Public Class DeviceOutput
                                                                     Try
                                                                         DeviceOutMetroGrid1.Rows(n).Cells(3).Value = CDbl((dat(Reg) And &HFFFF) + (CLng(dat(Reg + 1) And &HFFFF) * 65536)) / Scaler
                                                                     Catch ex As Exception
-                                                                        If ex.Message = "Indice oltre i limiti della matrice." Then
+                                                                        If TypeOf ex Is IndexOutOfRangeException Then
                                                                             Exit For
                                                                         End If
 
@@ -206,7 +206,7 @@ Public Class DeviceOutput
                                                                         temp = Convert.ToInt64(dat(Reg)) + (Convert.ToInt64(dat(Reg + 1)) * 65536)
                                                                         DeviceOutMetroGrid1.Rows(n).Cells(3).Value = CDbl(SignedValueLong(temp)) / Scaler
                                                                     Catch ex As Exception
-                                                                        If ex.Message = "Indice oltre i limiti della matrice." Then
+                                                                        If TypeOf ex Is IndexOutOfRangeException Then
                                                                             Exit For
                                                                         End If
 
@@ -335,7 +335,7 @@ Public Class DeviceOutput
                         Try
                             DeviceOutMetroGrid1.Rows(n).Cells(3).Value = CDbl((dat(Reg) And &HFFFF) + (CLng(dat(Reg + 1) And &HFFFF) * 65536)) / Scaler
                         Catch ex As Exception
-                            If ex.Message = "Indice oltre i limiti della matrice." Then
+                            If TypeOf ex Is IndexOutOfRangeException Then
                                 Exit For
                             End If
 
@@ -346,7 +346,7 @@ Public Class DeviceOutput
                             temp = Convert.ToInt64(dat(Reg)) + (Convert.ToInt64(dat(Reg + 1)) * 65536)
                             DeviceOutMetroGrid1.Rows(n).Cells(3).Value = CDbl(SignedValueLong(temp)) / Scaler
                         Catch ex As Exception
-                            If ex.Message = "Indice oltre i limiti della matrice." Then
+                            If TypeOf ex Is IndexOutOfRangeException Then
                                 Exit For
                             End If
 
