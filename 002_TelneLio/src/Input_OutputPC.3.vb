@@ -227,6 +227,11 @@ Partial Public Class Input_OutputPC
         Temp_Arr(27) = PolarityOut1AX2.SelectedIndex
 
         If m_CONNECTED = True Then
+            Dim AI1Value As Double, AI2Value As Double
+            If Not Double.TryParse(AI1_Offset.Text, AI1Value) OrElse Not Double.TryParse(AI2_Offset.Text, AI2Value) Then
+                MessageBox.Show("Offset values must be numeric.")
+                Exit Sub
+            End If
             ' The function and polarity block is written before the per-axis enable and offset
             ' registers.
             WriteMultipleRegisters(20, Temp_Arr, MainForm)
@@ -235,9 +240,9 @@ Partial Public Class Input_OutputPC
             WriteSingleRegister(Axis2AddressPar + 1, AnalogInEnableAX2CheckBox.CheckState, MainForm)
             ' TabIndex is used as the register address, so it must stay equal to Axis1AddressPar +
             ' 4 to match the read. CInt rounds half to even, so "12.5" gives 12 and "13.5" gives
-            ' 14. Text that is not a number throws.
-            WriteSingleRegister(AI1_Offset.TabIndex, CInt(CDbl(AI1_Offset.Text)), MainForm)
-            WriteSingleRegister(AI2_Offset.TabIndex, CInt(CDbl(AI2_Offset.Text)), MainForm)
+            ' 14. Text that is not a number stops the apply before any register is written.
+            WriteSingleRegister(AI1_Offset.TabIndex, CInt(AI1Value), MainForm)
+            WriteSingleRegister(AI2_Offset.TabIndex, CInt(AI2Value), MainForm)
         End If
 
         ' Reloads the screen from the controller so it shows what the device now holds.
