@@ -190,9 +190,11 @@ Partial Public Class Input_OutputPC
 
     Private Sub PCInOutApplyButton_Click(sender As Object, e As EventArgs) Handles PCInOutApplyButton.Click
         Dim Temp_Arr
+        ' Disconnected there is no block to write back, and nothing to read the page from.
+        If m_CONNECTED = False Then Exit Sub
         ' Reads the block first so that any register this screen does not set is written back with
         ' the value it already had.
-        If m_CONNECTED = True Then Temp_Arr = ReadRegisters(20, 28, MainForm)
+        Temp_Arr = ReadRegisters(20, 28, MainForm)
 
         ' Every function combo must have a selection here, because ToString on an empty
         ' SelectedItem throws.
