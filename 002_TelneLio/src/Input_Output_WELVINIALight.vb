@@ -220,11 +220,17 @@ Public Class Input_Output_WELVINIALight
             Temp(24) = OUT1Polarity.SelectedIndex
 
             If m_CONNECTED Then
+                Dim AIValue As Double
+                If Not Double.TryParse(AI_Offset.Text, AIValue) Then
+                    MessageBox.Show("The offset value must be numeric.")
+                    Exit Sub
+                End If
                 WriteMultipleRegisters(&H14, Temp, MainForm)
                 ' CheckState gives 0 when unchecked and 1 when checked.
                 WriteSingleRegister((Axis1AddressPar + 1), AnalogInEnableAxCheckBox.CheckState, MainForm)
-                ' CDbl accepts a decimal entry and CInt rounds it, so 12.6 becomes 13.
-                WriteSingleRegister(AI_Offset.TabIndex, CInt(CDbl(AI_Offset.Text)), MainForm)
+                ' A decimal entry is accepted and CInt rounds it, so 12.6 becomes 13; text that is
+                ' not a number stops the apply before any register is written.
+                WriteSingleRegister(AI_Offset.TabIndex, CInt(AIValue), MainForm)
             End If
 
             ' The reload shows what the drive actually holds after the write.
