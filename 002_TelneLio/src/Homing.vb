@@ -99,6 +99,8 @@ Public Class Homing
                 ' Esegui l'azione desiderata qui
                 Dim TextEditCtrl As TextEdit = sender
                 TextEditCtrl.Text.Replace(".", ",")
+                ' Empty or non-numeric text writes nothing.
+                If Not IsNumeric(TextEditCtrl.Text) Then Exit Sub
                 ' Type selects the axis. Both axes write the same way, and any other Type writes
                 ' nothing.
                 Select Case FunctionsAndVariable.Type
@@ -112,8 +114,7 @@ Public Class Homing
                         Else
                             ' The value is split into two 16-bit words. 70000 gives low 70000 And
                             ' &HFFFF = 4464 and high 70000 >> 16 = 1. The shift keeps the sign, so
-                            ' -1 gives 65535 in both words. Text that is not a number makes CInt
-                            ' throw before anything is written.
+                            ' -1 gives 65535 in both words.
                             WriteSingleRegister(AddressOffeset + TextEditCtrl.TabIndex, CInt(TextEditCtrl.Text) And &HFFFF, MainForm)
                             WriteSingleRegister(AddressOffeset + TextEditCtrl.TabIndex + 1, (CInt(TextEditCtrl.Text) >> 16) And &HFFFF, MainForm)
                         End If
