@@ -90,6 +90,8 @@ Public Class Conversion_Factors
             'Actual value address  =  sender.TabIndex + AddressOffeset
 
             TextEditControl = DirectCast(sender, DevExpress.XtraEditors.TextEdit)
+            ' Empty or non-numeric text writes nothing.
+            If Not IsNumeric(TextEditControl.Text) Then Exit Sub
 
             'recall read parameters to check if the drive is connected
             Try
@@ -108,7 +110,7 @@ Public Class Conversion_Factors
             'TextEditControl value to drive
             ValueToDrive(0) = CUInt(TextEditControl.Text) And &HFFFF
             ' Index 0 takes the low word and index 1 the high word, so 70000 gives 4464 and 1.
-            ' CUInt throws on negative or non-numeric text before anything is written.
+            ' CUInt throws on negative text before anything is written.
             ValueToDrive(1) = (CUInt(TextEditControl.Text) And &HFFFF0000) >> 16
 
             ' The register address is TabIndex + AddressOffeset, the same mapping Reload_Window
