@@ -137,6 +137,35 @@ Public Class ConnectTests
     End Sub
 
     ''' <summary>
+    ''' Over CANopen a block of one register goes out whole, as a single register does. The link is opened with the
+    ''' calls ConnectCanOpen makes but without its settings window: once shown, that window ends with its thread.
+    ''' </summary>
+    <Fact>
+    Public Sub CanopenWritesAOneRegisterBlockWhole()
+        OnUiThread(Sub(main, folder)
+                       Environment.SetEnvironmentVariable("VCI_CAN_LINK", "127.0.0.1:25151")
+                       Using drive As New StandIn(folder, "--http", "0", "--modbus", "0", "--can", "25151")
+                           ConnPar.NodeIDSelector.Value = 1
+                           Try
+                               Can_Open.deviceList = Ixxat.Vci4.VciServer.Instance().DeviceManager.GetDeviceList()
+                               Can_Open.SelectDevice(1000)
+                               Can_Open.InitSocket(0)
+                               Can_Open.CanCOM_Active = True
+                               ModbusRTU.m_CONNECTED = True
+                               WriteMultipleRegisters(211, {4660}, main)
+                               WriteSingleRegister(212, 4660, main)
+                               Assert.True(SpinWait.SpinUntil(Function() drive.Lines().Contains("W 212 4660"), 3000))
+                               Assert.Contains("W 211 4660", drive.Lines())
+                           Finally
+                               Can_Open.CanCOM_Active = False
+                               ModbusRTU.m_CONNECTED = False
+                               Can_Open.CloseCurrentExistingController()
+                           End Try
+                       End Using
+                   End Sub)
+    End Sub
+
+    ''' <summary>
     ''' An unknown product code opens the Devices window: closed without a choice nothing is polled; a choice
     ''' (WELVINIA Light) sets that model up, with its fault texts.
     ''' </summary>
