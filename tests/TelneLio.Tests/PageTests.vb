@@ -285,6 +285,106 @@ Public Class PageTests
                End Sub)
     End Sub
 
+    ' The cases below show a page of their own: a module's page shown again under another MainForm is not reloaded,
+    ' and the tests above read what their pages load.
+
+    ''' <summary>A velocity test distance above the signed 32-bit range goes out as its two words.</summary>
+    <Fact>
+    Public Sub VelocityLoopTestSendsADistanceAboveTheSignedRange()
+        OnPage(26151, Nothing, {},
+               Sub(main, drive)
+                   Type = 1
+                   Dim loops As New Control_Loops()
+                   main.ShowFormInPanel(loops, main.SplitContainer1.Panel2)
+                   loops.LoopsMetroTabControl.SelectedIndex = 1
+                   loops.VelocityLoop_SetupScopeCheckBox.Checked = False
+                   loops.VelocityLoop_Distance.Text = "3000000000"
+                   loops.VelocityLoop_Start.PerformClick()
+                   drive.Expect("W 128 65533", "W 214 24064", "W 215 45776", "W 547 1")
+                   Assert.True(ModbusRTU.m_CONNECTED)
+                   loops.VelocityLoop_Stop.PerformClick()
+               End Sub)
+    End Sub
+
+    ''' <summary>A linear unit chosen while the diameter is 0 is refused, and computed once a diameter is entered.</summary>
+    <Fact>
+    Public Sub ConversionFactorsFollowADiameterEnteredAfterARefusedOne()
+        OnPage(26152, Nothing, {"148=2500"},
+               Sub(main, drive)
+                   Type = 1
+                   Dim factors As New Conversion_Factors()
+                   main.ShowFormInPanel(factors, main.SplitContainer1.Panel2)
+                   factors.MTypeMetroComboBox.SelectedItem = "Traditional"
+                   factors.Radius.Text = "0"
+                   factors.UnitPos_Selection.SelectedIndex = 4
+                   Assert.Equal("Can't correctly evaluate conversion factors", factors.InfoText.Text)
+                   factors.Radius.Text = "50.5"
+                   Assert.Equal({"6303166", "100"}, {factors.PosNumNumericUpDown.Text, factors.PosDenNumericUpDown.Text})
+               End Sub)
+    End Sub
+
+    ''' <summary>An emptied analog offset is sent neither by Enter nor by Apply, which then writes nothing.</summary>
+    <Fact>
+    Public Sub Welvinia550InputOutputPageLeavesAnEmptiedOffsetUnsent()
+        OnPage(26153, Nothing, {"20=1", "132=25"},
+               Sub(main, drive)
+                   Dim page As New Input_OutputWELVINIA()
+                   main.ShowFormInPanel(page, main.SplitContainer1.Panel2)
+                   page.AI1_Offset.Text = ""
+                   Enter(page, "DetectValueChange", page.AI1_Offset)
+                   Pump(300)
+                   Dim before = drive.Lines().Count
+                   page.InOutApplyButton.PerformClick()
+                   Pump(300)
+                   Assert.DoesNotContain(drive.Lines().Skip(before), Function(l) l.StartsWith("W "))
+                   page.AI1_Offset.Text = "30"
+                   Enter(page, "DetectValueChange", page.AI1_Offset)
+                   drive.Expect("W 132 30")
+               End Sub)
+    End Sub
+
+    ''' <summary>The same on the WELVINIA Light page, for an emptied safe zero and offset.</summary>
+    <Fact>
+    Public Sub WelviniaLightInputOutputPageLeavesEmptiedFieldsUnsent()
+        OnPage(26154, "67175169", {"20=1", "131=4", "132=25"},
+               Sub(main, drive)
+                   Dim page As New Input_Output_WELVINIALight()
+                   main.ShowFormInPanel(page, main.SplitContainer1.Panel2)
+                   page.AI_SafeZero.Text = ""
+                   Enter(page, "DetectValueChange", page.AI_SafeZero)
+                   page.AI_Offset.Text = ""
+                   Pump(300)
+                   Dim before = drive.Lines().Count
+                   page.InOutApplyButton.PerformClick()
+                   Pump(300)
+                   Assert.DoesNotContain(drive.Lines().Skip(before), Function(l) l.StartsWith("W "))
+                   page.AI_SafeZero.Text = "6"
+                   Enter(page, "DetectValueChange", page.AI_SafeZero)
+                   drive.Expect("W 131 6")
+               End Sub)
+    End Sub
+
+    ''' <summary>The same on the Pallet Conveyor page.</summary>
+    <Fact>
+    Public Sub PalletConveyorInputOutputPageLeavesEmptiedFieldsUnsent()
+        OnPage(26155, "50397442", {"131=4", "132=25"},
+               Sub(main, drive)
+                   Dim page As New Input_OutputPC()
+                   main.ShowFormInPanel(page, main.SplitContainer1.Panel2)
+                   page.AI1_SafeZero.Text = ""
+                   Enter(page, "DetectValueChange", page.AI1_SafeZero)
+                   page.AI1_Offset.Text = ""
+                   Pump(300)
+                   Dim before = drive.Lines().Count
+                   page.PCInOutApplyButton.PerformClick()
+                   Pump(300)
+                   Assert.DoesNotContain(drive.Lines().Skip(before), Function(l) l.StartsWith("W "))
+                   page.AI1_SafeZero.Text = "5"
+                   Enter(page, "DetectValueChange", page.AI1_SafeZero)
+                   drive.Expect("W 131 5")
+               End Sub)
+    End Sub
+
     ''' <summary>Two registers, low word first, make one 32-bit value; its sign is the high word's top bit.</summary>
     <Fact>
     Public Sub TwoWordsJoinIntoOneSignedValue()
