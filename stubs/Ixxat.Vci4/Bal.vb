@@ -5,6 +5,7 @@ Imports Ixxat.Vci4.Bal.Can
 Namespace Ixxat.Vci4.Bal
 
     Public Interface IBalObject
+        Inherits IDisposable
         Function OpenSocket(ByVal portNo As Byte, ByVal socketType As Type) As ICanSocket
     End Interface
 
@@ -22,6 +23,10 @@ Namespace Ixxat.Vci4.Bal
             End If
             Throw New NotSupportedException("No socket of type " & socketType.FullName)
         End Function
+
+        ' The sockets hold the link themselves; the layer has nothing of its own to release.
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
 
     End Class
 

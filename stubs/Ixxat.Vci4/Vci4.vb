@@ -53,12 +53,13 @@ Namespace Ixxat.Vci4
     End Class
 
     Public Interface IVciDeviceManager
+        Inherits IDisposable
         Function GetDeviceList() As IVciDeviceList
     End Interface
 
     ''' <summary>The interfaces present; the event is signalled when one is added or removed.</summary>
     Public Interface IVciDeviceList
-        Inherits IEnumerable
+        Inherits IEnumerable, IDisposable
         Sub AssignEvent(ByVal changeEvent As AutoResetEvent)
     End Interface
 
@@ -77,6 +78,10 @@ Namespace Ixxat.Vci4
             Return New VciDeviceList()
         End Function
 
+        ' One manager serves every caller; it is kept for the next one.
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
+
     End Class
 
     Friend Class VciDeviceList
@@ -94,6 +99,11 @@ Namespace Ixxat.Vci4
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return m_Devices.GetEnumerator()
         End Function
+
+        ' The list holds the shared interface object, which stays open for the next list.
+        Public Sub Dispose() Implements IDisposable.Dispose
+            m_ChangeEvent = Nothing
+        End Sub
 
     End Class
 
