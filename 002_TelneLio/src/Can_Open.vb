@@ -101,11 +101,9 @@ Module Can_Open
                 CanCOM_Active = True
                 ModbusRTU.m_CONNECTED = True
                 Firmware_Ver = Answer(0)                       'Firmware version of BLDC742A CAN
-                ' Only the low byte of each word is kept here, unlike the three values below.
-                ' Example: &H1234 and &H56 give &H34 + &H56 * 65536, which is &H560034.
-                VendorID = ((Answer(1) And &HFF) + (((Answer(2) And &HFF)) * 65536))
                 ' And &HFFFF turns a word returned as negative into its unsigned value before
                 ' combining. Example: &H12 and &H1 give 65554, and -1 becomes 65535.
+                VendorID = ((Answer(1) And &HFFFF) + (((Answer(2) And &HFFFF)) * 65536))
                 ProductCode = ((Answer(3) And &HFFFF) + (((Answer(4) And &HFFFF)) * 65536))
                 RevNumber = ((Answer(5) And &HFFFF) + (((Answer(6) And &HFFFF)) * 65536))
                 SerialNo = ((Answer(7) And &HFFFF) + (((Answer(8) And &HFFFF)) * 65536))
