@@ -152,6 +152,8 @@ Partial Public Class Run
         Dim WrValue As Object
         If e.KeyCode = Keys.Enter Then
             Dim ctrl As TextEdit = CType(sender, TextEdit)
+            ' Empty or non-numeric text writes nothing.
+            If Not IsNumeric(ctrl.Text) Then Exit Sub
             Try
                 ' The result of this read is only a two-element array to hold the outgoing words.
                 ' Its contents are replaced below before any write.
