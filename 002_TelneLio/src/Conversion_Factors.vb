@@ -106,6 +106,8 @@ Public Class Conversion_Factors
                 End If
                 Exit Sub
             End Try
+            ' ReadRegisters returns Nothing when the read fails, and then nothing is written.
+            If ValueToDrive Is Nothing Then Exit Sub
 
             'TextEditControl value to drive
             ValueToDrive(0) = CUInt(TextEditControl.Text) And &HFFFF
@@ -209,6 +211,8 @@ Public Class Conversion_Factors
             End If
             Exit Sub
         End Try
+        ' ReadRegisters returns Nothing when the read fails, and then nothing is written.
+        If ValueToDrive Is Nothing Then Exit Sub
 
         'Position Numerator Driving
         ValueToDrive(0) = CUInt(PosNumNumericUpDown.Text) And &HFFFF
