@@ -95,6 +95,8 @@ Public Class Input_OutputDuetSTO
             End If
             Exit Sub
         End Try
+        ' ReadRegisters returns Nothing when the read fails, and then the combos stay as they were.
+        If Parameters Is Nothing Then Exit Sub
 
         For Each ctrl As Control In TableLayoutPanel1.Controls
             If ctrl.[GetType]().FullName = "MetroFramework.Controls.MetroComboBox" Then
