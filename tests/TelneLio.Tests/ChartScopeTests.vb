@@ -4,7 +4,7 @@ Imports System.IO
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' The live charts (T16) and the drive scope (T17) against build/DriveStandIn.exe, each on a thread of its own with
+''' The live charts and the drive scope against build/DriveStandIn.exe, each on a thread of its own with
 ''' that thread's default MainForm connected over Modbus TCP, as a user connects it.
 ''' </summary>
 Public Class ChartScopeTests

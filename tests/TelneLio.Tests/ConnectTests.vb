@@ -4,8 +4,8 @@ Imports TelneLio
 Imports TelneLio.FunctionsAndVariable
 
 ''' <summary>
-''' Connect, identify, poll and disconnect over Modbus TCP, Modbus RTU and CANopen (T2, T4, T5, T25), the Devices
-''' window (T3), Login (T22) and About (T24), against build/DriveStandIn.exe. Each test runs on a thread of its own
+''' Connect, identify, poll and disconnect over Modbus TCP, Modbus RTU and CANopen, the Devices
+''' window, Login and About, against build/DriveStandIn.exe. Each test runs on a thread of its own
 ''' with that thread's default MainForm, as ChartScopeTests does.
 ''' </summary>
 Public Class ConnectTests

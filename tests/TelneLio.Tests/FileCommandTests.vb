@@ -5,7 +5,7 @@ Imports TelneLio.FunctionsAndVariable
 
 ''' <summary>
 ''' Save to flash, the .prm files (save, load, offline reader, export), the drive commands, the PDO mapping editors
-''' and the firmware upgrade (T18-T21, T23), against build/DriveStandIn.exe. Each test runs on a thread of its own
+''' and the firmware upgrade, against build/DriveStandIn.exe. Each test runs on a thread of its own
 ''' with that thread's default MainForm, connected over Modbus TCP as a user connects it; its dialogs are answered
 ''' from the queues below.
 ''' </summary>

@@ -3,7 +3,7 @@ Imports TelneLio
 Imports TelneLio.FunctionsAndVariable
 
 ''' <summary>
-''' The drive pages (T6-T15) against build/DriveStandIn.exe, connected over Modbus TCP as a user connects: each page
+''' The drive pages against build/DriveStandIn.exe, connected over Modbus TCP as a user connects: each page
 ''' shows what the stand-in holds, and an edit or a button is checked in the stand-in's W lines. Each test runs on a
 ''' thread of its own with that thread's default MainForm. A page the tree lists only in admin mode is opened with
 ''' the code its tree node runs (ShowFormInPanel); for the nodes behind the admin check that is the code after the

@@ -1,7 +1,7 @@
 Imports System.IO
 Imports TelneLio
 
-''' <summary>Start-up of TelneLio (T1) and its connection-settings window (T2).</summary>
+''' <summary>Start-up of TelneLio and its connection-settings window.</summary>
 Public Class StartTests
 
     <Fact>
