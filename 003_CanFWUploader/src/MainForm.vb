@@ -1038,8 +1038,9 @@ Public Class MainForm
         If Global_MUEnabled Then
             SetLabelText("Application Transfer Complete Node ID no." & CurrentNID)
             ' Devices_Counter counts from 0, so the node at Devices_Number - 1 is the last; e.g. 3
-            ' devices are counters 0, 1 and 2.
-            If (Devices_Counter <> (Devices_Number - 1)) Then
+            ' devices are counters 0, 1 and 2. A count of 0 (Final below Start) ends after the
+            ' first node.
+            If (Devices_Counter < (Devices_Number - 1)) Then
 
 
                 ' Only a flag is set here. TimerGetStatus_Tick does the disconnect, counter step
