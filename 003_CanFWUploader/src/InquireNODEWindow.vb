@@ -95,6 +95,7 @@ Public Class InquireNODEWindow
         '-------------------------------------------------------------------------
         'Master Nodes sends the LSS "Inquire" on this device node(only 1 device) 
         '-------------------------------------------------------------------------
+        MainForm.Global_InquiredDATA = ""
         MainForm.LSS_Inquire()
 
         '-------------------------------------------------------------------------
