@@ -71,6 +71,35 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub C3_UploadsOnlyTheStartNodeWhenFinalIsNotAboveStart()
+        Link(35041, 35042)
+        Dim file = UI.Image(1500)
+        Using n11 = UI.CanNode(35041, 11), n12 = UI.CanNode(35042, 12)
+            UI.Run(Sub(main)
+                       For Each range In {(11, 12, 11), (12, 11, 11)}
+                           main.MUStrip_Button.PerformClick()
+                           Dim settings = Application.OpenForms.OfType(Of MupltipleUP).Single()
+                           settings.StartNID.EditValue = range.Item1
+                           settings.FinalNID.EditValue = range.Item2
+                           settings.ENCheckEdit.Checked = True
+                           settings.FinalNID.EditValue = range.Item3
+                           settings.Close()
+                           UI.Messages.Clear()
+                           main.Connect.PerformClick()
+                           UI.Answers.Enqueue(file)
+                           main.AppTransferButton.PerformClick()
+                           Assert.True(UiThread.WaitFor(Function() UI.Shown("Application Transfer Complete"), 30))
+                           Assert.False(UI.Shown("Error"))
+                           main.Disconnect.PerformClick()
+                           ' Final equal to Start: that node alone, the one after it untouched.
+                           If range.Item1 = 11 Then Assert.False(IO.File.Exists(n12.Received))
+                       Next
+                       Assert.Equal(IO.File.ReadAllBytes(file), IO.File.ReadAllBytes(n12.Received))
+                   End Sub)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub C4_FindsTheNodeIdAfterAConnectAndInquiresItsIdentity()
         Link(35034)
         Using standIn = UI.CanNode(35034, 7, "--product 517123456")

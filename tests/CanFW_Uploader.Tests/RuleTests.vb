@@ -17,4 +17,28 @@ Public Class RuleTests
                    End Sub)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub NodeIdAndIdentityInquiriesThatNoNodeAnswersReportItAndTakeNoEarlierValue()
+        Environment.SetEnvironmentVariable("VCI_CAN_LINK", "127.0.0.1:35043")
+        Using standIn = UI.CanNode(35043, 7)
+            UI.Run(Sub(main)
+                       main.AutoNIDButton.PerformClick()
+                       Assert.Equal(7D, main.NodeIDSelector.Value)
+                       main.InquireNODEButton.PerformClick()
+                       Dim inquire = Application.OpenForms.OfType(Of InquireNODEWindow).Single()
+                       inquire.Inquire_ComboBOX.SelectedIndex = 2
+                       inquire.InquireNODEButton.PerformClick()
+                       Assert.Equal("517000000", inquire.DeviceVALReceived.Text)
+                       ' The node leaves the bus: both inquiries time out.
+                       standIn.Dispose()
+                       inquire.InquireNODEButton.PerformClick()
+                       Assert.True(UI.Shown("Error, no messages received"))
+                       Assert.Equal("", inquire.DeviceVALReceived.Text)
+                       main.NodeIDSelector.Value = 3
+                       main.AutoNIDButton.PerformClick()
+                       Assert.Equal(3D, main.NodeIDSelector.Value)
+                   End Sub)
+        End Using
+    End Sub
 End Class
