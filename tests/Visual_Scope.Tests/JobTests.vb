@@ -207,6 +207,27 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub Fft_OfAChannelWhoseSpectrumIsOpenTakesTheChannelAgain()
+        Dim file = V2File("fft2.grf")
+        Run(Sub(main)
+                Open(main, file)
+                ' The second time the list holds the spectrum's series of that name too.
+                For Each pass In {1, 2}
+                    Click(main, "FFTButtonItem_ItemClick")
+                    Dim fft = Application.OpenForms.OfType(Of FFT).Single()
+                    fft.Channel_List.SelectedItem = "Sine"
+                    fft.Ok_Button.PerformClick()
+                    Application.DoEvents()
+                Next
+                Dim spectra = main.MdiChildren.Cast(Of Scope).Where(Function(s) s.Text = "Scope").ToArray()
+                Assert.Equal(2, spectra.Length)
+                Dim first = spectra(0).ChartControl_Scope.Series(1).Points, again = spectra(1).ChartControl_Scope.Series
+                Assert.Equal(2, again.Count)
+                Assert.Equal(Enumerable.Range(0, 128).Select(Function(i) first(i).Values(0)), Enumerable.Range(0, 128).Select(Function(i) again(1).Points(i).Values(0)))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub About_ShowsTheProgramVersion()
         Run(Sub(main)
                 Assert.Equal(About.Program_Version, main.Text)
