@@ -154,9 +154,8 @@ Module CanLink
     ' written before each switch), 0x1F5C:00 (to the bootloader) and 0x1F51:01 (3 erase, 1 start
     ' the application); the block download of 0x1F50:01 (the image).
     ' The key and the two switches are not answered: the node restarts. MainForm.vb's ReceiveFunc,
-    ' after the switch, takes the next answer from the node as the device type it asks for, so an
-    ' answer to the key, or a boot-up message from the bootloader, would end its wait before the
-    ' erase and the transfer.
+    ' after the switch, takes the next SDO answer from the node as the device type it asks for, so an
+    ' answer to the key would end its wait before the erase and the transfer.
     Private Block As List(Of Byte)
     Private BlockSize As Integer
     Private BlockSegments As Integer
