@@ -1,7 +1,7 @@
 Imports System.IO
 Imports CanFW_Uploader
 
-''' <summary>The jobs C1..C4, each from the program's start against the drive stand-in's CAN side.</summary>
+''' <summary>The jobs, each from the program's start against the drive stand-in's CAN side.</summary>
 Public Class JobTests
 
     Private Shared Sub Link(ParamArray ports() As Integer)
@@ -9,7 +9,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub C1_ListsTheInterfaceConnectsAndKeepsTheBitRate()
+    Public Sub ListsTheInterfaceConnectsAndKeepsTheBitRate()
         File.Delete(Path.Combine(UI.Dir, "MeM.txt"))
         Link(35031)
         Using standIn = UI.CanNode(35031, 4)
@@ -29,7 +29,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub C2_UploadsTheBinToTheNode()
+    Public Sub UploadsTheBinToTheNode()
         Link(35032)
         Dim file = UI.Image(2000)
         Using standIn = UI.CanNode(35032, 9)
@@ -46,7 +46,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub C3_UploadsTheBinToEachNodeFromStartToFinal()
+    Public Sub UploadsTheBinToEachNodeFromStartToFinal()
         Link(35037, 35038, 35039)
         Dim file = UI.Image(1500)
         Using n11 = UI.CanNode(35037, 11), n12 = UI.CanNode(35038, 12), n13 = UI.CanNode(35039, 13)
@@ -71,7 +71,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub C3_UploadsOnlyTheStartNodeWhenFinalIsNotAboveStart()
+    Public Sub UploadsOnlyTheStartNodeWhenFinalIsNotAboveStart()
         Link(35041, 35042)
         Dim file = UI.Image(1500)
         Using n11 = UI.CanNode(35041, 11), n12 = UI.CanNode(35042, 12)
@@ -100,7 +100,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub C4_FindsTheNodeIdAfterAConnectAndInquiresItsIdentity()
+    Public Sub FindsTheNodeIdAfterAConnectAndInquiresItsIdentity()
         Link(35034)
         Using standIn = UI.CanNode(35034, 7, "--product 517123456")
             UI.Run(Sub(main)
