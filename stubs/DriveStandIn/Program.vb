@@ -141,7 +141,7 @@ Module Program
                         Dim status As Integer = If(reg = 546, 717, 767)
                         Memory(status) = (Memory(status) And &HFFFE) Or (value And 1)
                     Case 1995
-                        ' The scope's divider is the last thing MainForm.5.vb writes to start it.
+                        ' The scope's divider is the last thing MainForm.ScopeAndCharts.vb writes to start it.
                         Run(AddressOf Capture)
                     Case 8000 To 8063
                         ' A block of the firmware image (Mod_TCPForm.vb, Ind_EthForm.vb): every

@@ -1,4 +1,0 @@
-Partial Class Devices
-    Inherits MetroFramework.Forms.MetroForm
-
-End Class
