@@ -2,7 +2,7 @@
    IPScanner declare to read a host's MAC address. On Linux the kernel's ARP table in /proc/net/arp
    is looked up instead of sending a request; an address with no complete entry (such as loopback)
    gives ERROR_BAD_NET_NAME and no MAC, as SendARP does for a host that does not answer.
-   Built by 001_FirmwareUploader's project into build/libSendARP.so, mapped in FW_Uploader.exe.config. */
+   Built by Firmware_Uploader's project into build/libSendARP.so, mapped in FW_Uploader.exe.config. */
 #include <stdio.h>
 #include <string.h>
 #include <arpa/inet.h>
