@@ -80,13 +80,8 @@ Partial Public Class Input_OutputWELVINIA
             ' The register address is the field's TabIndex, so changing the tab order changes
             ' which register is written. The text goes through CDbl then CInt, so "12.5" rounds to
             ' 12, and empty or non-numeric text writes nothing.
-            Dim value As Double
-            Try
-                value = CDbl(NB.Text)
-            Catch ex As InvalidCastException
-                Return
-            End Try
-            WriteSingleRegister(NB.TabIndex, CInt(value), MainForm)
+            If Not IsNumeric(NB.Text) Then Return
+            WriteSingleRegister(NB.TabIndex, CInt(CDbl(NB.Text)), MainForm)
         End If
     End Sub
 End Class
