@@ -86,7 +86,7 @@ Public Class Scope
                 ' Cursor times sit in the odd subitems, and the reading of series ii sits in
                 ' subitem ii * 2. Row 0 is cursor 1, row 1 is cursor 2, and row 2 is cursor 2
                 ' minus cursor 1.
-                For ii As Integer = 1 To Series_Count Step 2
+                For ii As Integer = 1 To (Series_Count - 1) * 2 Step 2
                     CursorsVal_ListView.Items(0).SubItems(ii).Text = Math.Round(e.ConstantLine.AxisValue, 4).ToString
                     ' The delta stays cursor 2 minus cursor 1 whichever cursor moves.
                     CursorsVal_ListView.Items(2).SubItems(ii).Text = CDbl(CursorsVal_ListView.Items(1).SubItems(ii).Text) - Math.Round(e.ConstantLine.AxisValue, 4)
@@ -104,7 +104,7 @@ Public Class Scope
 
             ElseIf e.ConstantLine.Name = "CL_2" Then
 
-                For ii As Integer = 1 To Series_Count Step 2
+                For ii As Integer = 1 To (Series_Count - 1) * 2 Step 2
                     CursorsVal_ListView.Items(1).SubItems(ii).Text = Math.Round(e.ConstantLine.AxisValue, 4).ToString
                     CursorsVal_ListView.Items(2).SubItems(ii).Text = Math.Round(e.ConstantLine.AxisValue, 4) - CDbl(CursorsVal_ListView.Items(0).SubItems(ii).Text)
                 Next
@@ -218,7 +218,7 @@ Public Class Scope
 
         If ConstantLine.Name = "CL_1" Then
 
-            For ii As Integer = 1 To Series_Count Step 2
+            For ii As Integer = 1 To (Series_Count - 1) * 2 Step 2
                 scope.CursorsVal_ListView.Items(0).SubItems(ii).Text = Math.Round(ConstantLine.AxisValue, 3).ToString
                 scope.CursorsVal_ListView.Items(2).SubItems(ii).Text = CDbl(scope.CursorsVal_ListView.Items(1).SubItems(ii).Text) - Math.Round(ConstantLine.AxisValue, 3)
             Next
@@ -233,7 +233,7 @@ Public Class Scope
 
         ElseIf ConstantLine.Name = "CL_2" Then
 
-            For ii As Integer = 1 To Series_Count Step 2
+            For ii As Integer = 1 To (Series_Count - 1) * 2 Step 2
                 scope.CursorsVal_ListView.Items(1).SubItems(ii).Text = Math.Round(ConstantLine.AxisValue, 3).ToString
                 scope.CursorsVal_ListView.Items(2).SubItems(ii).Text = Math.Round(ConstantLine.AxisValue, 3) - CDbl(scope.CursorsVal_ListView.Items(0).SubItems(ii).Text)
             Next

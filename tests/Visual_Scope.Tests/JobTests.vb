@@ -137,6 +137,50 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub Cursors_ReadoutCoversEveryChannelOfAChart()
+        Dim file = WriteV2("cursors3.grf", "Sine;1", "Cosine;1", "Ramp;1", "Four;2", "None;3", "None;4", "None;5", "None;6")
+        Run(Sub(main)
+                Open(main, file)
+                Dim c = Charts(main)
+                Click(main, "CursorButtonItem_ItemClick")
+                Dim lines = CType(c(0).ChartControl_Scope.Diagram, XYDiagram).AxisX.ConstantLines
+                ' The user drags cursor 1 of the three-channel chart to 0.0104 s.
+                lines(0).AxisValue = 0.0104
+                c(0).Cursor_Movement(c(0).ChartControl_Scope, New ConstantLineMovedEventArgs(lines(0)))
+                Dim readout = c(0).CursorsVal_ListView.Items
+                For Each x In {1, 3, 5}
+                    Assert.Equal(0.0104.ToString(), readout(0).SubItems(x).Text)
+                    Assert.Equal(-0.0104, CDbl(readout(2).SubItems(x).Text), 9)
+                Next
+                Assert.Equal(-14.8, CDbl(readout(0).SubItems(6).Text), 6)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Cursors_SyncedReadoutCoversEveryChannelOfEveryChart()
+        Dim file = WriteV2("sync3.grf", "Sine;1", "Cosine;1", "Ramp;1", "Four;2", "None;3", "None;4", "None;5", "None;6")
+        Run(Sub(main)
+                Open(main, file)
+                Dim c = Charts(main)
+                Click(main, "CursorButtonItem_ItemClick")
+                ' With sync on, the user drags cursor 1 in each chart in turn.
+                main.SyncBarItem.Checked = True
+                For Each s In c
+                    s.Activate()
+                    Dim lines = CType(s.ChartControl_Scope.Diagram, XYDiagram).AxisX.ConstantLines
+                    lines(0).AxisValue = 0.0104
+                    s.Cursor_Movement(s.ChartControl_Scope, New ConstantLineMovedEventArgs(lines(0)))
+                Next
+                Dim readout = c(0).CursorsVal_ListView.Items
+                For Each x In {1, 3, 5}
+                    Assert.Equal(Math.Round(0.0104, 3).ToString(), readout(0).SubItems(x).Text)
+                    Assert.Equal(0.14 - 0.01, CDbl(readout(2).SubItems(x).Text), 9)
+                Next
+                Assert.Equal(-14.8, CDbl(readout(0).SubItems(6).Text), 6)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ViewOptions_ZoomBackGridLegendPoints()
         Dim file = V2File("view.grf")
         Run(Sub(main)
