@@ -212,9 +212,9 @@ Public Class Scope
 
     Public Sub CL_Moving(ByVal ConstantLine As ConstantLine, ByVal scope As Scope)
 
-        ' Overwrites this form's Series_Count with the target form's count, which Cursor_Movement
-        ' later reads for this form.
-        Series_Count = scope.ChartControl_Scope.Series.Count
+        ' A local count of the target form's series, so this form's own Series_Count, which
+        ' Cursor_Movement reads, stays as Scope_Load set it.
+        Dim Series_Count As Integer = scope.ChartControl_Scope.Series.Count
 
         If ConstantLine.Name = "CL_1" Then
 

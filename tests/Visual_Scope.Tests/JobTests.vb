@@ -177,6 +177,18 @@ Public Class JobTests
                     Assert.Equal(0.14 - 0.01, CDbl(readout(2).SubItems(x).Text), 9)
                 Next
                 Assert.Equal(-14.8, CDbl(readout(0).SubItems(6).Text), 6)
+                ' With sync off again, each chart's readout still covers its own channels.
+                main.SyncBarItem.Checked = False
+                For Each s In c
+                    Dim lines = CType(s.ChartControl_Scope.Diagram, XYDiagram).AxisX.ConstantLines
+                    lines(1).AxisValue = 0.0504
+                    s.Cursor_Movement(s.ChartControl_Scope, New ConstantLineMovedEventArgs(lines(1)))
+                Next
+                For Each x In {1, 3, 5}
+                    Assert.Equal(0.0504.ToString(), readout(1).SubItems(x).Text)
+                Next
+                Assert.Equal(5.2, CDbl(readout(1).SubItems(6).Text), 6)
+                Assert.Equal(4, CDbl(c(1).CursorsVal_ListView.Items(1).SubItems(2).Text), 6)
             End Sub)
     End Sub
 
