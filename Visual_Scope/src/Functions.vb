@@ -10,7 +10,9 @@ Module Functions
         Using ms As New System.IO.MemoryStream()
             chart.ExportToImage(ms, format)
 
-            img = Image.FromStream(ms)
+            ' The image gets a stream of its own, as GDI+ reads the stream for the image's
+            ' lifetime and ms is disposed on return.
+            img = Image.FromStream(New System.IO.MemoryStream(ms.ToArray()))
         End Using
 
         Return img
