@@ -11,7 +11,7 @@ Public Class ADTool
         End If
         ' Target size in bytes is the flash size minus the bytes kept free. For example, "16" with
         ' 1000 kept free gives 16384 - 1000 = 15384.
-        Dim ExtraBytes = Find_Dimension(FlSize.SelectedItem) - CInt(KbToRm.Text)
+        Dim ExtraBytes = Find_Dimension(FlSize.SelectedItem) - CInt(KbToRm.Value)
         BytesLabel.Text = "Final binary size is " & ExtraBytes
         Dim BaseFile = IO.Path.Combine(Application.StartupPath, "*.bin")
 

@@ -130,6 +130,21 @@ Public Class ToolTests
     End Sub
 
     <Fact>
+    Public Sub ADToolKeepsTheBoxsNumberWhenItsTextIsEmptied()
+        Dim dir = NewFolder()
+        Dim input = Path.Combine(dir, "fw.bin")
+        File.WriteAllBytes(input, Image(300))
+        Reset(input)
+        Dim tool As New ADTool
+        tool.Show()
+        tool.FlSize.SelectedItem = "1"
+        tool.KbToRm.Value = 24
+        tool.KbToRm.Controls.OfType(Of TextBox).First().Text = ""
+        tool.GenerateButton.PerformClick()
+        Assert.Equal(1024 - 24, File.ReadAllBytes(Path.Combine(dir, "fw_FILLED.bin")).Length)
+    End Sub
+
+    <Fact>
     Public Sub ADToolWritesNothingForAFileAlreadyAtTheTargetSize()
         Dim dir = NewFolder()
         Dim input = Path.Combine(dir, "fw.bin")
