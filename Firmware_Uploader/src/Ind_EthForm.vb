@@ -568,8 +568,10 @@ Public Class Ind_EthForm
             StatusStripLabel.Text = "No IP Selected"
             Exit Sub
         End If
+        ' From the second address on, the current address must answer too before its diag is read.
         If G_Index > 0 Then
             Ping_Test(IPList(G_Index - 1))
+            If Not STOPProcess Then Ping_Test(IPList(G_Index))
         Else
             Ping_Test(IPList(G_Index))
         End If
