@@ -158,17 +158,17 @@ Public Class DriveTests
 
     <Fact>
     Public Sub IndEthFormStopsAnHttpTransferAtANextAddressThatDoesNotAnswer()
-        ' 192.0.2.1 has no route here, so it answers no ping.
+        ' The broadcast address answers no ping and takes no connection, and nothing leaves this machine for it.
         Dim dir = NewFolder()
         Dim zip = Path.Combine(dir, "netx.zip")
         File.WriteAllBytes(zip, Image(5000))
         Using drive As New StandIn(dir, "--modbus", "0", "--http", "80", "--can", "0")
             Reset(zip)
             Dim frm = EthForm(Function(f) f.HTTPTabPage)
-            IPList = {"127.0.0.1", "192.0.2.1"}
+            IPList = {"127.0.0.1", "255.255.255.255"}
             frm.HttpFileSel.PerformClick()
             frm.TransferZip.PerformClick()
-            Assert.True(WaitFor(Function() frm.StatusStripLabel.Text = "192.0.2.1 Unavailable", 60))
+            Assert.True(WaitFor(Function() frm.StatusStripLabel.Text = "255.255.255.255 Unavailable", 60))
             Assert.Equal(File.ReadAllBytes(zip), File.ReadAllBytes(drive.Received))
             Assert.Equal({"IP Unreachable"}, Messages)
         End Using
