@@ -75,9 +75,10 @@ Public Class Homing
         HomeTypeSelection.Items.Add(HomingMode(29).Replace("_"c, " "c))
         HomeTypeSelection.Items.Add(HomingMode(30).Replace("_"c, " "c))
         HomeTypeSelection.Items.Add(HomingMode(31).Replace("_"c, " "c))
-        ' These two entries carry a numeric prefix in front of the name.
-        HomeTypeSelection.Items.Add("-17 " & HomingMode(32).Replace("_"c, " "c))
-        HomeTypeSelection.Items.Add("-18 " & HomingMode(33).Replace("_"c, " "c))
+        ' These two entries carry their method number in front of the name. The names list -18
+        ' before -17, so they are taken by name; the prefix is dropped again to look them up.
+        HomeTypeSelection.Items.Add("-17 " & NameOf(Homing_Mode.Negative_Stop_Homing).Replace("_"c, " "c))
+        HomeTypeSelection.Items.Add("-18 " & NameOf(Homing_Mode.Positive_Stop_Homing).Replace("_"c, " "c))
 
         ' Esegui la propagazione del testo ai controlli di tipo TextBox
         First_Load()
@@ -246,14 +247,14 @@ Public Class Homing
                 DescriptionTextBox.Text = "In method 35 the current position is taken to be the home position."
             Case 32
                 Dim selectedItem As String = HomeTypeSelection.SelectedItem
-                Dim index = Array.IndexOf(HomingMode, selectedItem.Replace(" "c, "_"c))
+                Dim index = Array.IndexOf(HomingMode, selectedItem.Substring(4).Replace(" "c, "_"c))
                 WriteSingleRegister(AddressOffeset + HomeTypeSelection.TabIndex, HomingType(index), MainForm)
                 Homing_ModeDisplay.Image = Nothing
                 TitleTextBox.Text = "Negative Stop Homing"
                 DescriptionTextBox.Text = "In method -17 the axis will move in negative direction and an homing is executed if the current is greater then homing current threshold for a time greater than homing current threshold time"
             Case 33
                 Dim selectedItem As String = HomeTypeSelection.SelectedItem
-                Dim index = Array.IndexOf(HomingMode, selectedItem.Replace(" "c, "_"c))
+                Dim index = Array.IndexOf(HomingMode, selectedItem.Substring(4).Replace(" "c, "_"c))
                 WriteSingleRegister(AddressOffeset + HomeTypeSelection.TabIndex, HomingType(index), MainForm)
                 Homing_ModeDisplay.Image = Nothing
                 TitleTextBox.Text = "Positive Stop Homing"
@@ -369,9 +370,10 @@ Public Class Homing
         Try
             ' When the selection changes, SelectedIndexChanged runs and writes the mode back to
             ' the device, so loading the mode can also rewrite it.
-            HomeTypeSelection.SelectedItem = HomingMode(index).Replace("_"c, " "c)
+            ' The stop-homing entries (negative methods) carry their number in front.
+            HomeTypeSelection.SelectedItem = If(HomingType(index) < 0, HomingType(index) & " ", "") & HomingMode(index).Replace("_"c, " "c)
         Catch ex As Exception
-            ' A device value missing from HomingType gives index -1, and HomingMode(-1) throws. In
+            ' A device value missing from HomingType gives index -1, and HomingType(-1) throws. In
             ' that case the last enum name is selected instead.
             If TypeOf ex Is IndexOutOfRangeException Then
                 HomeTypeSelection.SelectedItem = HomingMode(HomingMode.Length - 1).Replace("_"c, " "c)

@@ -124,6 +124,23 @@ Public Class PageTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The stop-homing methods, on a page of its own: the drive's -17 is shown as its entry, -18 is written as chosen.
+    ''' </summary>
+    <Fact>
+    Public Sub HomingPageShowsAndWritesTheStopHomingMethods()
+        OnPage(26138, Nothing, {"179=65519"},
+               Sub(main, drive)
+                   Type = 1
+                   Dim home As New Homing()
+                   main.ShowFormInPanel(home, main.SplitContainer1.Panel2)
+                   Assert.Equal("-17 Negative Stop Homing", CStr(home.HomeTypeSelection.SelectedItem))
+                   home.HomeTypeSelection.SelectedIndex = 33
+                   drive.Expect("W 179 65518")
+                   Assert.Equal({"-18 Positive Stop Homing", "Positive Stop Homing"}, {CStr(home.HomeTypeSelection.SelectedItem), home.TitleTextBox.Text})
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub UserParametersShowAndWriteASignedLimit()
         OnPage(26126, Nothing, {"354=2000"},
