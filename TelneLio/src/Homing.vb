@@ -233,7 +233,7 @@ Public Class Homing
             Case 28, 29
                 Dim selectedItem As String = HomeTypeSelection.SelectedItem
                 Dim index = Array.IndexOf(HomingMode, selectedItem.Replace(" "c, "_"c))
-                m_srv.WriteSingleRegister(AddressOffeset + HomeTypeSelection.TabIndex, HomingType(index))
+                WriteSingleRegister(AddressOffeset + HomeTypeSelection.TabIndex, HomingType(index), MainForm)
                 Homing_ModeDisplay.Image = My.Resources.Method_33_34
                 TitleTextBox.Text = "Homing on the index pulse"
                 DescriptionTextBox.Text = "Using methods 33 or 34 the direction of homing is negative or positive respectively. The home position is at the index pulse found in the selected direction."

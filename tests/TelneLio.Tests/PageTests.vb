@@ -125,7 +125,8 @@ Public Class PageTests
     End Sub
 
     ''' <summary>
-    ''' The stop-homing methods, on a page of its own: the drive's -17 is shown as its entry, -18 is written as chosen.
+    ''' The stop-homing methods, on a page of its own: the drive's -17 is shown as its entry, -18 and 33 are written as
+    ''' chosen, and 33 is kept as the axis parameter a save to file writes.
     ''' </summary>
     <Fact>
     Public Sub HomingPageShowsAndWritesTheStopHomingMethods()
@@ -138,6 +139,9 @@ Public Class PageTests
                    home.HomeTypeSelection.SelectedIndex = 33
                    drive.Expect("W 179 65518")
                    Assert.Equal({"-18 Positive Stop Homing", "Positive Stop Homing"}, {CStr(home.HomeTypeSelection.SelectedItem), home.TitleTextBox.Text})
+                   home.HomeTypeSelection.SelectedIndex = 28
+                   drive.Expect("W 179 33")
+                   Assert.Equal(33, Axis1_Parameters(51))
                End Sub)
     End Sub
 
