@@ -402,15 +402,16 @@ Public Class Homing
                          Await Task.Delay(1000, HomingTaskcts.Token)
                          ' Ensure the form is still open and connected before updating
                          If Me.Visible AndAlso m_CONNECTED Then
-                             ' Check the state of Homing
+                             ' Check the state of Homing. The loop runs on a pool thread, so the
+                             ' status box is written on the UI thread, which Invoke waits for.
                              Select Case FunctionsAndVariable.Type
                                  Case 1
                                      ' HomeStatus.TabIndex, 34, doubles as the index into the axis
                                      ' output array.
-                                     HomeStatus.Text = Selection_HomingStatus(FunctionsAndVariable.Axis1_Outputs(HomeStatus.TabIndex))
+                                     Me.Invoke(Sub() HomeStatus.Text = Selection_HomingStatus(FunctionsAndVariable.Axis1_Outputs(HomeStatus.TabIndex)))
                                  Case 2
                                      'Axis2
-                                     HomeStatus.Text = Selection_HomingStatus(FunctionsAndVariable.Axis2_Outputs(HomeStatus.TabIndex))
+                                     Me.Invoke(Sub() HomeStatus.Text = Selection_HomingStatus(FunctionsAndVariable.Axis2_Outputs(HomeStatus.TabIndex)))
                              End Select
                          End If
                      End While

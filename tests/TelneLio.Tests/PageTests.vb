@@ -145,6 +145,24 @@ Public Class PageTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The homing status follows the drive (702 = 8), on a page of its own, written on the page's thread by its
+    ''' refresh loop.
+    ''' </summary>
+    <Fact>
+    Public Sub HomingPageShowsTheStatusFromItsOwnThread()
+        OnPage(26139, Nothing, {"702=8"},
+               Sub(main, drive)
+                   Type = 1
+                   Dim home As New Homing()
+                   Dim writers As New List(Of Integer)
+                   AddHandler home.HomeStatus.TextChanged, Sub() writers.Add(Threading.Thread.CurrentThread.ManagedThreadId)
+                   main.ShowFormInPanel(home, main.SplitContainer1.Panel2)
+                   Assert.True(WaitFor(Function() home.HomeStatus.Text = "Homing Attained", 5))
+                   Assert.Equal({Threading.Thread.CurrentThread.ManagedThreadId}, writers.Distinct())
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub UserParametersShowAndWriteASignedLimit()
         OnPage(26126, Nothing, {"354=2000"},
