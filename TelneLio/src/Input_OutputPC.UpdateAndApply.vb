@@ -168,7 +168,7 @@ Partial Public Class Input_OutputPC
         AI1_Offset.Text = SignedValue(Actual_Regs_Vals(4))
 
         For Each tlp As Control In TableLayoutPanel1.Controls
-            If tlp.GetType().FullName = "System.Windows.Forms.NumericUpDown" Then
+            If tlp.GetType().FullName = "DevExpress.XtraEditors.TextEdit" Then
                 TextBox1 = tlp
                 ' TabIndex holds the absolute register address, so subtracting the block start
                 ' gives the array index. The mask keeps the low 16 bits, so -1 shows as 65535.
@@ -181,7 +181,7 @@ Partial Public Class Input_OutputPC
         AI2_Offset.Text = SignedValue(Actual_Regs_Vals(4))
 
         For Each tlp As Control In TableLayoutPanel2.Controls
-            If tlp.GetType().FullName = "System.Windows.Forms.NumericUpDown" Then
+            If tlp.GetType().FullName = "DevExpress.XtraEditors.TextEdit" Then
                 TextBox2 = tlp
                 DirectCast(TextBox2, DevExpress.XtraEditors.TextEdit).Text = Actual_Regs_Vals(TextBox2.TabIndex - Axis2AddressPar) And 65535
             End If

@@ -153,7 +153,7 @@ Partial Public Class Input_OutputWELVINIA
         ' writes that value back to the drive.
         AnalogInEnableAx1CheckBox.Checked = DataRead(1)
         For Each ctr As Control In TableLayoutPanel1.Controls
-            If ctr.GetType.FullName = "System.Windows.Forms.NumericUpDown" Then
+            If ctr.GetType.FullName = "DevExpress.XtraEditors.TextEdit" Then
                 Dim Nud As TextEdit = ctr
                 Nud.Text = DataRead(Nud.TabIndex - Axis1AddressPar) And 65535
             End If
@@ -167,7 +167,7 @@ Partial Public Class Input_OutputWELVINIA
         ' Same layout as axis 1. Assigning Checked can trigger a write to Axis2AddressPar + 1.
         AnalogInEnableAX2CheckBox.Checked = DataRead(1)
         For Each ctr As Control In TableLayoutPanel2.Controls
-            If ctr.GetType.FullName = "System.Windows.Forms.NumericUpDown" Then
+            If ctr.GetType.FullName = "DevExpress.XtraEditors.TextEdit" Then
                 Dim Nud As TextEdit = ctr
                 Nud.Text = DataRead(Nud.TabIndex - Axis2AddressPar) And 65535
             End If

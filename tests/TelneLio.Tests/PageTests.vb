@@ -382,6 +382,17 @@ Public Class PageTests
                End Sub)
     End Sub
 
+    ''' <summary>The WELVINIA 550 page shows both axes' analog safe zero and filter as the drive holds them.</summary>
+    <Fact>
+    Public Sub Welvinia550InputOutputPageShowsTheSafeZeroAndFilter()
+        OnPage(26140, Nothing, {"131=4", "133=9", "323=6", "325=7"},
+               Sub(main, drive)
+                   Dim page As New Input_OutputWELVINIA()
+                   main.ShowFormInPanel(page, main.SplitContainer1.Panel2)
+                   Assert.Equal({"4", "9", "6", "7"}, {page.AI1_SafeZero.Text, page.AI1_Filter.Text, page.AI2_SafeZero.Text, page.AI2_Filter.Text})
+               End Sub)
+    End Sub
+
     ''' <summary>The same on the WELVINIA Light page, for an emptied safe zero and offset.</summary>
     <Fact>
     Public Sub WelviniaLightInputOutputPageLeavesEmptiedFieldsUnsent()
@@ -421,6 +432,17 @@ Public Class PageTests
                    page.AI1_SafeZero.Text = "5"
                    Enter(page, "DetectValueChange", page.AI1_SafeZero)
                    drive.Expect("W 131 5")
+               End Sub)
+    End Sub
+
+    ''' <summary>The Pallet Conveyor page shows both axes' analog safe zero and filter as the drive holds them.</summary>
+    <Fact>
+    Public Sub PalletConveyorInputOutputPageShowsTheSafeZeroAndFilter()
+        OnPage(26141, "50397442", {"131=4", "133=9", "323=6", "325=7"},
+               Sub(main, drive)
+                   Dim page As New Input_OutputPC()
+                   main.ShowFormInPanel(page, main.SplitContainer1.Panel2)
+                   Assert.Equal({"4", "9", "6", "7"}, {page.AI1_SafeZero.Text, page.AI1_Filter.Text, page.AI2_SafeZero.Text, page.AI2_Filter.Text})
                End Sub)
     End Sub
 
