@@ -206,9 +206,8 @@ Partial Public Class Input_OutputPC
         Temp_Arr(5) = SQLiteDB.Find_ObjectID("InOut_Functions", "Input Function", AnalogIn1AX2.SelectedItem.ToString())
         Temp_Arr(6) = SQLiteDB.Find_ObjectID("InOut_Functions", "Input Function", PhotoEye1AX1.SelectedItem.ToString())
         Temp_Arr(7) = SQLiteDB.Find_ObjectID("InOut_Functions", "Input Function", PhotoEye1AX2.SelectedItem.ToString())
-        ' Index 9 is never assigned, so register 29 goes back to the controller exactly as it was
-        ' read.
         Temp_Arr(8) = SQLiteDB.Find_ObjectID("InOut_Functions", "Input Function", PhotoEye2AX1.SelectedItem.ToString())
+        Temp_Arr(9) = SQLiteDB.Find_ObjectID("InOut_Functions", "Input Function", PhotoEye2AX2.SelectedItem.ToString())
         Temp_Arr(10) = SQLiteDB.Find_ObjectID("InOut_Functions", "Output Function", ErrorAX1.SelectedItem.ToString())
         Temp_Arr(11) = SQLiteDB.Find_ObjectID("InOut_Functions", "Output Function", DigitalOut1AX1.SelectedItem.ToString())
         Temp_Arr(12) = SQLiteDB.Find_ObjectID("InOut_Functions", "Output Function", ErrorAX2.SelectedItem.ToString())

@@ -435,14 +435,20 @@ Public Class PageTests
                End Sub)
     End Sub
 
-    ''' <summary>The Pallet Conveyor page shows both axes' analog safe zero and filter as the drive holds them.</summary>
+    ''' <summary>
+    ''' The Pallet Conveyor page shows the safe zero and filter as the drive holds them, and Apply writes the
+    ''' function chosen for axis 2's second photo eye (register 29).
+    ''' </summary>
     <Fact>
-    Public Sub PalletConveyorInputOutputPageShowsTheSafeZeroAndFilter()
+    Public Sub PalletConveyorInputOutputPageShowsTheSafeZeroAndFilterAndAppliesEveryFunction()
         OnPage(26141, "50397442", {"131=4", "133=9", "323=6", "325=7"},
                Sub(main, drive)
                    Dim page As New Input_OutputPC()
                    main.ShowFormInPanel(page, main.SplitContainer1.Panel2)
                    Assert.Equal({"4", "9", "6", "7"}, {page.AI1_SafeZero.Text, page.AI1_Filter.Text, page.AI2_SafeZero.Text, page.AI2_Filter.Text})
+                   page.PhotoEye2AX2.SelectedItem = "Input Function 1"
+                   page.PCInOutApplyButton.PerformClick()
+                   drive.Expect("W 28 0", "W 29 1")
                End Sub)
     End Sub
 
