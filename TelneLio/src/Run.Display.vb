@@ -238,8 +238,8 @@ Partial Public Class Run
 
     ''' <summary>
     ''' Wraps a signed position into one turn and shows it in counts. iCPR is the 32-bit value in
-    ''' parameter words 20 (low) and 21 (high), times 4. If both words are 0, the division gives a
-    ''' non-finite Double and the Decimal conversion throws.
+    ''' parameter words 20 (low) and 21 (high) of the page's axis (AxisVal), times 4. If both words
+    ''' are 0, the division gives a non-finite Double and the Decimal conversion throws.
     ''' </summary>
     Private Sub Angle_in_Count(ActPos As Integer)
         Dim dResult As Decimal
@@ -247,6 +247,7 @@ Partial Public Class Run
         Dim fResult As Double
         Dim PosValue As Integer = 0
         iCPR = ((Axis1_Parameters(20) And 65535) + (Axis1_Parameters(21) And 65535) * 65536) * 4
+        If AxisVal = 2 Then iCPR = ((Axis2_Parameters(20) And 65535) + (Axis2_Parameters(21) And 65535) * 65536) * 4
         If ActPos >= 0 Then
             dResult = ActPos / iCPR
             ' fResult is the fractional part of ActPos/iCPR and takes the sign of ActPos. With
@@ -278,6 +279,7 @@ Partial Public Class Run
         Dim fResult As Double
         Dim PosValue As Short = 0
         iCPR = ((Axis1_Parameters(20) And 65535) + (Axis1_Parameters(21) And 65535) * 65536) * 4
+        If AxisVal = 2 Then iCPR = ((Axis2_Parameters(20) And 65535) + (Axis2_Parameters(21) And 65535) * 65536) * 4
         If ActPos >= 0 Then
             dResult = ActPos / iCPR
             fResult = CDbl(dResult) - Fix(CDbl(ActPos) / iCPR)

@@ -487,6 +487,27 @@ Public Class PageTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Axis 2's gauge turns with axis 2's encoder lines (340), not axis 1's (148, 1000 lines): 12345 of 10000 counts
+    ''' is 2345, or 84 degrees.
+    ''' </summary>
+    <Fact>
+    Public Sub Axis2RunPageGaugeTurnsWithTheAxis2Resolution()
+        OnPage(26137, Nothing, {"340=2500", "742=12345"},
+               Sub(main, drive)
+                   Type = 2
+                   Dim run As New Run With {.AxisVal = 2}
+                   main.ShowFormInPanel(run, main.SplitContainer1.Panel2)
+                   Assert.True(WaitFor(Function() GaugeText(run) = "2345cnt", 5))
+                   run.GetType().GetMethod("GaugeControl1_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(run, {run, EventArgs.Empty})
+                   Dim setup = Application.OpenForms.OfType(Of MechanicalPosSetup).Last()
+                   setup.POSComboBox.SelectedIndex = 1
+                   Assert.True(WaitFor(Function() GaugeText(run) = "84°", 5))
+                   setup.POSComboBox.SelectedIndex = 0
+                   setup.Close()
+               End Sub)
+    End Sub
+
     ''' <summary>Ctrl+U on a parameters page shows what the drive holds now, not what the page showed before.</summary>
     <Fact>
     Public Sub ParametersPageRefreshShowsTheDriveValuesAgain()
