@@ -8,13 +8,15 @@ Partial Public Class Run
     ''' This function is assigning TextBox values when ModeOffline PRM is Activated.
     ''' </summary>
     Private Sub OfflinePRM_Run(ByVal Active_AX As Integer)
+        ' The parameters of the axis shown: axis 2's for Active_AX 2, else axis 1's.
+        Dim Pars() As Integer = If(Active_AX = 2, Axis2_Parameters, Axis1_Parameters)
 
         ' Joins two 16-bit words, low word first. For example, 0x0001 and 0x0002 give 0x00020001 =
         ' 131073.
-        AccelerationNumericUpDown.Text = SignedValueLong((Axis1_Parameters(26) And &HFFFF) + &H10000 * (Axis1_Parameters(27) And &HFFFF))
-        DecelerationNumericUpDown.Text = SignedValueLong((Axis1_Parameters(28) And &HFFFF) + &H10000 * (Axis1_Parameters(29) And &HFFFF))
-        StopDecelerationNumericUpDown.Text = SignedValueLong((Axis1_Parameters(30) And &HFFFF) + &H10000 * (Axis1_Parameters(31) And &HFFFF))
-        MaxSpeedNumericUpDown.Text = SignedValueLong((Axis1_Parameters(32) And &HFFFF) + &H10000 * (Axis1_Parameters(33) And &HFFFF))
+        AccelerationNumericUpDown.Text = SignedValueLong((Pars(26) And &HFFFF) + &H10000 * (Pars(27) And &HFFFF))
+        DecelerationNumericUpDown.Text = SignedValueLong((Pars(28) And &HFFFF) + &H10000 * (Pars(29) And &HFFFF))
+        StopDecelerationNumericUpDown.Text = SignedValueLong((Pars(30) And &HFFFF) + &H10000 * (Pars(31) And &HFFFF))
+        MaxSpeedNumericUpDown.Text = SignedValueLong((Pars(32) And &HFFFF) + &H10000 * (Pars(33) And &HFFFF))
 
     End Sub
 #End Region

@@ -508,6 +508,28 @@ Public Class PageTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Axis 2's Run page in offline mode shows axis 2's profile (acceleration 346), not axis 1's (154), from the
+    ''' parameters the program holds.
+    ''' </summary>
+    <Fact>
+    Public Sub Axis2RunPageOfflineShowsTheAxis2Profile()
+        OnPage(26142, Nothing, {"154=100", "346=200"},
+               Sub(main, drive)
+                   main.DisconnectButton.PerformClick()
+                   ' What the offline reader sets once it has read a file's parameters.
+                   OfflineActive = True
+                   Try
+                       Type = 2
+                       Dim run As New Run()
+                       main.ShowFormInPanel(run, main.SplitContainer1.Panel2)
+                       Assert.Equal("200", run.AccelerationNumericUpDown.Text)
+                   Finally
+                       OfflineActive = False
+                   End Try
+               End Sub)
+    End Sub
+
     ''' <summary>Ctrl+U on a parameters page shows what the drive holds now, not what the page showed before.</summary>
     <Fact>
     Public Sub ParametersPageRefreshShowsTheDriveValuesAgain()
