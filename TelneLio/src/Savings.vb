@@ -218,7 +218,8 @@ Public Class Savings
                 Dim file As System.IO.FileInfo
                 file = New System.IO.FileInfo(SavetoFileDialog.FileName)
 
-                If file.Exists Then
+                ' The old file goes only when the template is there to take its place.
+                If file.Exists And My.Computer.FileSystem.FileExists("WELVINIAParameterFileModel.prm") Then
                     file.Delete()
                 End If
 

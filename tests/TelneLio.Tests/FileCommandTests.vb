@@ -67,6 +67,30 @@ Public Class FileCommandTests
                    End Sub)
     End Sub
 
+    ''' <summary>Saving over an existing file while the template is missing from the working folder leaves that file as it was.</summary>
+    <Fact>
+    Public Sub SavingOverAFileWithoutTheTemplateKeepsThatFile()
+        OnUiThread(28037, "517000000", {},
+                   Sub(main, drive, folder)
+                       File.Delete(Path.Combine(folder, "WELVINIAParameterFileModel.prm"))
+                       Dim prm = Path.Combine(folder, "drive.prm")
+                       File.WriteAllText(prm, "[PARAMETERS]" & vbLf & "0=7 ;" & vbLf)
+                       ' A window of its own: the program's one ends with this test's thread.
+                       Dim save As New Savings()
+                       save.Show()
+                       Files.Enqueue(prm)
+                       ' Replacing the file is asked no more: the answer is Yes.
+                       save.SavetoFileDialog.OverwritePrompt = False
+                       Try
+                           save.SavetoFileButton.PerformClick()
+                       Catch ex As IOException
+                           ' The template is not there to copy.
+                       End Try
+                       Assert.Equal("[PARAMETERS]" & vbLf & "0=7 ;" & vbLf, File.ReadAllText(prm))
+                       save.Close()
+                   End Sub)
+    End Sub
+
     ''' <summary>
     ''' The offline reader: a cancelled dialog leaves the program as it was; a file saved by Savings (dotted firmware)
     ''' fills the pages read-only without admin rights, and the grid is exported.
