@@ -729,6 +729,9 @@ Module FunctionsAndVariable
                         ' the no-response message is logged.
                         Exit Sub
                     End Try
+                    ' ReadRegisters logs a failed read itself and returns Nothing, which ends
+                    ' the load the same way.
+                    If Value Is Nothing Then Exit Sub
                     For R = 0 To PartSteps - 1
                         Select Case i
 
@@ -782,8 +785,10 @@ Module FunctionsAndVariable
 
             For j = 0 To NSteps - 1
                 If ModbusRTU.m_CONNECTED Then
-                    ' Not wrapped in Try: ReadRegisters logs its own errors instead of throwing.
+                    ' Not wrapped in Try: ReadRegisters logs its own errors instead of throwing, and
+                    ' the Nothing it then returns ends the load.
                     Value = ReadRegisters((StartAddress + j * PartSteps), PartSteps, MainForm)              'Read 
+                    If Value Is Nothing Then Exit Sub
 
                     For R = 0 To PartSteps - 1
                         Select Case i

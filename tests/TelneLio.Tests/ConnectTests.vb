@@ -51,6 +51,30 @@ Public Class ConnectTests
                    End Sub)
     End Sub
 
+    ''' <summary>The drive stops answering, then an inputs page is opened: the failed read ends the load and the page shows.</summary>
+    <Fact>
+    Public Sub ADriveThatStopsAnsweringLeavesTheInputsPageOpening()
+        OnUiThread(Sub(main, folder)
+                       Dim drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25163")
+                       Try
+                           ConnPar.TCPCheckBox.Checked = True
+                           ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
+                           ConnPar.M_PortTextBox.Text = "25163"
+                           main.ConnectButton.PerformClick()
+                           Assert.True(ModbusRTU.m_CONNECTED)
+                           drive.Dispose()
+
+                           Type = 1
+                           Dim page As New Inputs()
+                           main.ShowFormInPanel(page, main.SplitContainer1.Panel2)
+                           Assert.True(page.Visible)
+                           Assert.Equal("Axis #1 Inputs", page.InputsGroupBox.Text)
+                       Finally
+                           drive.Dispose()
+                       End Try
+                   End Sub)
+    End Sub
+
     <Fact>
     Public Sub ModbusRtuOnAPtyPairFindsADuetWithItsSto()
         OnUiThread(Sub(main, folder)
