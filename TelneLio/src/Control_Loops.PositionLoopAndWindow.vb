@@ -225,14 +225,15 @@ PROC_ERR:
                 Dim ReadTick As Object = 0
                 Dim ReadPolePairsFeedbackDivider As Object = 0
 
-                ' Only this read is guarded. If it fails, the method returns with mTick and
-                ' mResolution unchanged, and only the no-response message is logged.
+                ' Only this read is guarded. If it fails, ReadRegisters logs the error and returns
+                ' Nothing, and the method returns with mTick and mResolution unchanged.
                 Try
                     ReadTick = ReadRegisters(&H7C9, 1, MainForm)
                 Catch ex As Exception
                     If ex.Message = "No Response from Modbus Slave" Then MainForm.ModbusTextBox.AppendText("No Response from Modbus Slave" & Environment.NewLine)
                     Exit Sub
                 End Try
+                If ReadTick Is Nothing Then Exit Sub
                 mTick = ReadTick(0)
 
                 ' A tick of 0 is replaced by 1, so mTick is never zero.
@@ -258,8 +259,8 @@ PROC_ERR:
             If e.Modifiers = Keys.Control Then
                 If e.KeyCode = Keys.U Then
 
-                    ' Ctrl+U repeats the reload done when the form becomes visible, but here the
-                    ' tick read has no guard.
+                    ' Ctrl+U repeats the reload done when the form becomes visible, and a failed
+                    ' tick read ends it as it ends that one.
                     Select Case Type
                         Case 1
                             m_BaseAddress = Axis1AddressPar
@@ -282,6 +283,7 @@ PROC_ERR:
                         Dim ReadPolePairsFeedbackDivider As Object = 0
 
                         ReadTick = ReadRegisters(&H7C9, 1, MainForm)
+                        If ReadTick Is Nothing Then Exit Sub
                         mTick = ReadTick(0)
 
                         If mTick = 0 Then

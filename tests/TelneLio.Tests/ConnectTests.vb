@@ -51,6 +51,37 @@ Public Class ConnectTests
                    End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The drive stops answering while a control loops page is shown: its refresh, Ctrl+U and showing it again
+    ''' each end on the failed read (logged) and the program goes on.
+    ''' </summary>
+    <Fact>
+    Public Sub ADriveThatStopsAnsweringLeavesTheControlLoopsPageRunning()
+        OnUiThread(Sub(main, folder)
+                       Dim drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25162")
+                       Try
+                           ConnPar.TCPCheckBox.Checked = True
+                           ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
+                           ConnPar.M_PortTextBox.Text = "25162"
+                           main.ConnectButton.PerformClick()
+                           Assert.True(ModbusRTU.m_CONNECTED)
+                           Type = 1
+                           Dim loops As New Control_Loops()
+                           main.ShowFormInPanel(loops, main.SplitContainer1.Panel2)
+                           drive.Dispose()
+
+                           loops.CurrentLoop_RefreshButton.PerformClick()
+                           Handler(loops, "CtrlU_KeyDown", New KeyEventArgs(Keys.Control Or Keys.U))
+                           loops.Visible = False
+                           loops.Visible = True
+                           Assert.True(ModbusRTU.m_CONNECTED)
+                           Assert.Contains("No Response from Modbus Slave", main.ModbusTextBox.Text)
+                       Finally
+                           drive.Dispose()
+                       End Try
+                   End Sub)
+    End Sub
+
     ''' <summary>The drive stops answering, then an inputs page is opened: the failed read ends the load and the page shows.</summary>
     <Fact>
     Public Sub ADriveThatStopsAnsweringLeavesTheInputsPageOpening()
