@@ -105,9 +105,11 @@ Module ModbusRTU
             End If
         End Try
 
-        ' Reached when the probe failed with any message other than "No Response".
+        ' Reached when the probe failed with any message other than "No Response". m_CONNECTED
+        ' is still False, so the port is closed here: Disconnect would leave it open.
         If m_readhold2 Is Nothing Then
             Main.ModbusTextBox.AppendText("Unable to connect, Check the communication Parameters" & Environment.NewLine)
+            m_srv.Disconnect()
             Exit Sub
         End If
 

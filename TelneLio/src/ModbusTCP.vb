@@ -66,6 +66,8 @@ Module ModbusTCP
             m_srv.ReadHoldingRegisters(0, 5)
         Catch er As Exception
             Main.ModbusTextBox.AppendText("Error reading" & Environment.NewLine)
+            ' m_CONNECTED is still False, so Disconnect would leave the link open.
+            m_srv.Disconnect()
             Exit Sub
         End Try
         ' Read Holding Register of Servo Drive

@@ -153,6 +153,68 @@ Public Class ConnectTests
                    End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The drive on the line answers the probe with noise (a wrong CRC): the connect fails and closes the port it
+    ''' opened.
+    ''' </summary>
+    <Fact>
+    Public Sub ModbusRtuProbeAnsweredWithNoiseClosesThePort()
+        OnUiThread(Sub(main, folder)
+                       Dim pc = Path.Combine(folder, "ttyPC"), dev = Path.Combine(folder, "ttyDrive")
+                       Dim socat = StandIn.PtyPair(pc, dev, 5)
+                       Try
+                           Dim noise As New Thread(
+                               Sub()
+                                   Using input As New FileStream(dev, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1),
+                                         output As New FileStream(dev, FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 1)
+                                       Dim request(7) As Byte, got = 0
+                                       While got < request.Length
+                                           got += input.Read(request, got, request.Length - got)
+                                       End While
+                                       output.Write(Enumerable.Repeat(CByte(1), 15).ToArray(), 0, 15)
+                                   End Using
+                               End Sub) With {.IsBackground = True}
+                           noise.Start()
+                           ConnPar.RTUCheckBox.Checked = True
+                           ConnPar.M_PortComboBox1.Items.Add(pc)
+                           ConnPar.M_PortComboBox1.SelectedItem = pc
+                           main.ConnectButton.PerformClick()
+                           Assert.Contains("Unable to connect", main.ModbusTextBox.Text)
+                           Assert.False(ModbusRTU.m_CONNECTED)
+                           Assert.False(ModbusRTU.m_srv.Connected)
+                       Finally
+                           socat.Kill()
+                       End Try
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' A port that takes the TCP connection but answers no Modbus read: the connect fails, is not shown as active
+    ''' and closes the link.
+    ''' </summary>
+    <Fact>
+    Public Sub ModbusTcpPortThatAnswersNoModbusIsLeftClosed()
+        OnUiThread(Sub(main, folder)
+                       Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 25164)
+                       listener.Start()
+                       Dim timeout = ConnPar.M_TimeoutTextBox2.Text
+                       Try
+                           ConnPar.TCPCheckBox.Checked = True
+                           ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
+                           ConnPar.M_PortTextBox.Text = "25164"
+                           ConnPar.M_TimeoutTextBox2.Text = "300"
+                           main.ConnectButton.PerformClick()
+                           Assert.Contains("Error reading", main.ModbusTextBox.Text)
+                           Assert.False(ModbusRTU.m_CONNECTED)
+                           Assert.False(ModbusRTU.m_srv.Connected)
+                           Assert.NotEqual("Modbus TCP connection is ACTIVE", main.ConnStatusLabel.Text)
+                       Finally
+                           ConnPar.M_TimeoutTextBox2.Text = timeout
+                           listener.Stop()
+                       End Try
+                   End Sub)
+    End Sub
+
     ''' <summary>CANopen chosen in the settings window, a WELVINIA Light on node 1; a write above 32767 goes through.</summary>
     <Fact>
     Public Sub CanopenThroughTheIxxatInterfaceFindsAWelviniaLight()
