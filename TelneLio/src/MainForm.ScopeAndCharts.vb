@@ -10,7 +10,8 @@ Partial Public Class MainForm
 
     ''' <summary>
     ''' Any runtime error in this routine is skipped and execution goes on at the next line, so a
-    ''' failed read, parse or conversion does not stop the later writes.
+    ''' failed read or conversion does not stop the later writes. Trigger value or delay text that
+    ''' is not a number stops the start before anything is written.
     ''' </summary>
     Public Sub SCOPE_START_Function()
         'INIZIO SCRITTURA PARAMETRI SU CRONO
@@ -72,6 +73,10 @@ Partial Public Class MainForm
                 End If
             Else
                 MsgBox("Connect a device")
+                Exit Sub
+            End If
+            If Not IsNumeric(Scope_TriggerValue.Text.Replace(".", Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)) Or Not IsNumeric(Scope_TriggerDelay.Text) Then
+                MsgBox("Trigger value and delay must be numeric values")
                 Exit Sub
             End If
             If m_CONNECTED = True Then WriteMultipleRegisters(120, Scope_Configuration, Me)
@@ -168,7 +173,6 @@ Partial Public Class MainForm
                 HigherValue = (DummyLongValue And &HFFFF0000) >> 16
                 Scope_Triggers(2) = LowerValue
                 Scope_Triggers(3) = HigherValue
-                ' Non-numeric delay text makes CInt raise, and that assignment is skipped.
                 Scope_Triggers(4) = CInt(Scope_TriggerDelay.Text)
 
 

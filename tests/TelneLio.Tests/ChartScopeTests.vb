@@ -119,6 +119,35 @@ Public Class ChartScopeTests
             End Sub)
     End Sub
 
+    ''' <summary>A trigger delay that is no number: the start says so and writes no channel or trigger register.</summary>
+    <Fact>
+    Public Sub ScopeStartWithADelayThatIsNoNumberWritesNothing()
+        Run(27043, {},
+            Sub(main, drive)
+                Dim shown As New List(Of String)
+                Dim boxes As New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+                AddHandler boxes.Tick, Sub()
+                                           For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().FullName.Contains("MessageBox")).ToList()
+                                               shown.Add(MessageText(f))
+                                               f.Close()
+                                           Next
+                                       End Sub
+                Try
+                    main.RealTime_Charts.SelectedIndex = 2
+                    main.Scope_TriggerValue.Text = "1.5"
+                    main.Scope_TriggerDelay.Text = "ten"
+                    Dim before = drive.Lines().Count
+                    main.Scope_Start.PerformClick()
+                    Pump(500)
+                    Assert.Contains("Trigger value and delay must be numeric values", shown)
+                    Assert.DoesNotContain(drive.Lines().Skip(before), Function(l) l.StartsWith("W ") AndAlso CInt(l.Split(" "c)(1)) >= 115 AndAlso CInt(l.Split(" "c)(1)) <= 127)
+                    Assert.Equal(0, TelneLio.Scope.StartTrigger)
+                Finally
+                    boxes.Dispose()
+                End Try
+            End Sub)
+    End Sub
+
     ' ---------------------------------------------------------------------------------------------
 
     ''' <summary>Starts the stand-in, then on a thread of its own shows MainForm, connects it by TCP, runs the test, disconnects.</summary>
