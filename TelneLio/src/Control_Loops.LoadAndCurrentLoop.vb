@@ -117,7 +117,7 @@ Control_Loops_Err_Load_Handler:
                             Generic_Parameters(txt.TabIndex) = dbArr(0)
                         Else
                             dbArr(0) = CDec(txt.Text) * Axis1_ParametersScaler(txt.TabIndex)
-                            WriteSingleRegister(m_BaseAddress + txt.TabIndex, Convert.ToInt16(dbArr(0)), MainForm)
+                            WriteSingleRegister(m_BaseAddress + txt.TabIndex, Convert.ToInt16(SignedValue(dbArr(0))), MainForm)
                         End If
                         ' This selects all the text after a write so the next entry replaces it.
                         txt.Select(0, txt.Text.Length + 2)
@@ -138,10 +138,10 @@ Control_Loops_Err_Load_Handler:
                             Axis2_Inputs(txt.TabIndex) = dbArr(0)
                             Axis2_Inputs(txt.TabIndex + 1) = dbArr(1)
                         Else
-                            ' The mask gives 0..65535. Above 32767, Convert.ToInt16 throws, the
-                            ' handler logs the message and nothing is written.
+                            ' The mask gives 0..65535, and SignedValue the signed 16-bit form of the
+                            ' same 16 bits, so 40000 goes as -25536 and -1 as -1.
                             dbArr(0) = CInt(txt.Text) And 65535
-                            WriteSingleRegister(m_BaseAddress + txt.TabIndex, Convert.ToInt16(dbArr(0)), MainForm)
+                            WriteSingleRegister(m_BaseAddress + txt.TabIndex, Convert.ToInt16(SignedValue(dbArr(0))), MainForm)
                             Axis2_Parameters(txt.TabIndex) = dbArr(0)
                         End If
                         txt.Select(0, txt.Text.ToString.Length + 2)

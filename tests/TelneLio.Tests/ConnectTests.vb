@@ -282,6 +282,29 @@ Public Class ConnectTests
                    End Sub)
     End Sub
 
+    ''' <summary>A gain above 32767 entered in a control loops editor is written, on axis 2 and on axis 1.</summary>
+    <Fact>
+    Public Sub ControlLoopsEditorsWriteAGainAbove32767()
+        OnUiThread(Sub(main, folder)
+                       Using drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25165")
+                           ConnPar.TCPCheckBox.Checked = True
+                           ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
+                           ConnPar.M_PortTextBox.Text = "25165"
+                           main.ConnectButton.PerformClick()
+                           Assert.True(ModbusRTU.m_CONNECTED)
+                           For Each axis In {2, 1}
+                               Type = axis
+                               Dim loops As New Control_Loops()
+                               main.ShowFormInPanel(loops, main.SplitContainer1.Panel2)
+                               loops.CurrentLoop_Kp.Text = "40000"
+                               loops.GetType().GetMethod("DetectValueChange", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(loops, {loops.CurrentLoop_Kp, New KeyEventArgs(Keys.Enter)})
+                           Next
+                           Assert.True(SpinWait.SpinUntil(Function() drive.Lines().Contains("W 134 40000"), 3000))
+                           Assert.Contains("W 326 40000", drive.Lines())
+                       End Using
+                   End Sub)
+    End Sub
+
     ''' <summary>
     ''' An unknown product code opens the Devices window: closed without a choice nothing is polled; a choice
     ''' (WELVINIA Light) sets that model up, with its fault texts.
