@@ -361,13 +361,13 @@ PROC_ERR:
     ''' </summary>
     Public Function RotaryLinear_Measures() As Boolean
 
-        Dim Axis1_EncoderResolutionMultiplierA As Integer = Axis1_Parameters(104) + (Axis1_Parameters(105) >> 16)
-        Dim Axis1_EncoderResolutionDividerA As Integer = Axis1_Parameters(106) + (Axis1_Parameters(107) >> 16)
-        Dim Axis1_EncoderResolutionMultiplierB As Integer = Axis1_Parameters(108) + (Axis1_Parameters(109) >> 16)
-        Dim Axis1_EncoderResolutionDividerB As Integer = Axis1_Parameters(110) + (Axis1_Parameters(111) >> 16)
-        Dim Axis1_EncoderOutputMultiplier As Integer = Axis1_Parameters(112) + (Axis1_Parameters(113) >> 16)
-        Dim Axis1_EncoderOutputDivider As Integer = Axis1_Parameters(114) + (Axis1_Parameters(115) >> 16)
-        Dim Axis1_ElectricalCyclesPerRevolution As Integer = (Axis1_Parameters(20) + (Axis1_Parameters(21) >> 16)) * 4
+        Dim Axis1_EncoderResolutionMultiplierA As Integer = Axis1_Parameters(104) + (Axis1_Parameters(105) << 16)
+        Dim Axis1_EncoderResolutionDividerA As Integer = Axis1_Parameters(106) + (Axis1_Parameters(107) << 16)
+        Dim Axis1_EncoderResolutionMultiplierB As Integer = Axis1_Parameters(108) + (Axis1_Parameters(109) << 16)
+        Dim Axis1_EncoderResolutionDividerB As Integer = Axis1_Parameters(110) + (Axis1_Parameters(111) << 16)
+        Dim Axis1_EncoderOutputMultiplier As Integer = Axis1_Parameters(112) + (Axis1_Parameters(113) << 16)
+        Dim Axis1_EncoderOutputDivider As Integer = Axis1_Parameters(114) + (Axis1_Parameters(115) << 16)
+        Dim Axis1_ElectricalCyclesPerRevolution As Integer = (Axis1_Parameters(20) + (Axis1_Parameters(21) << 16)) * 4
         Dim Value1 As Double = Axis1_ElectricalCyclesPerRevolution / 60
         Dim Value2 As Double = Axis1_ElectricalCyclesPerRevolution / 60
         Dim Axis1_RevMeasuresOK As Boolean

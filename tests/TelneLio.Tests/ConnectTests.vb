@@ -52,6 +52,25 @@ Public Class ConnectTests
     End Sub
 
     ''' <summary>
+    ''' The rotary check joins each ratio's two words with the high word on top: ratio B and the output ratio
+    ''' 6553600 / 65536 (high words 100 and 1) equal the 1500 electrical cycles times 4 over 60.
+    ''' </summary>
+    <Fact>
+    Public Sub ModbusTcpConnectLoadsRatiosWhoseHighWordsTheRotaryCheckJoins()
+        OnUiThread(Sub(main, folder)
+                       Using drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25161", "--set", "148=1500",
+                                                  "--set", "237=100", "--set", "239=1", "--set", "241=100", "--set", "243=1")
+                           ConnPar.TCPCheckBox.Checked = True
+                           ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
+                           ConnPar.M_PortTextBox.Text = "25161"
+                           main.ConnectButton.PerformClick()
+                           Assert.True(ModbusRTU.m_CONNECTED)
+                           Assert.True(Axis1Loops.RotaryLinear_Measures())
+                       End Using
+                   End Sub)
+    End Sub
+
+    ''' <summary>
     ''' The drive stops answering while a control loops page is shown: its refresh, Ctrl+U and showing it again
     ''' each end on the failed read (logged) and the program goes on.
     ''' </summary>
