@@ -246,8 +246,8 @@ Partial Public Class Run
         Dim iCPR As Integer = 0
         Dim fResult As Double
         Dim PosValue As Integer = 0
-        iCPR = ((Axis1_Parameters(20) And 65535) + (Axis1_Parameters(21) And 65535) * 65536) * 4
-        If AxisVal = 2 Then iCPR = ((Axis2_Parameters(20) And 65535) + (Axis2_Parameters(21) And 65535) * 65536) * 4
+        Dim Pars() As Integer = If(AxisVal = 2, Axis2_Parameters, Axis1_Parameters)
+        iCPR = ((Pars(20) And 65535) + (Pars(21) And 65535) * 65536) * 4
         If ActPos >= 0 Then
             dResult = ActPos / iCPR
             ' fResult is the fractional part of ActPos/iCPR and takes the sign of ActPos. With
@@ -278,8 +278,8 @@ Partial Public Class Run
         Dim iCPR As Integer = 0
         Dim fResult As Double
         Dim PosValue As Short = 0
-        iCPR = ((Axis1_Parameters(20) And 65535) + (Axis1_Parameters(21) And 65535) * 65536) * 4
-        If AxisVal = 2 Then iCPR = ((Axis2_Parameters(20) And 65535) + (Axis2_Parameters(21) And 65535) * 65536) * 4
+        Dim Pars() As Integer = If(AxisVal = 2, Axis2_Parameters, Axis1_Parameters)
+        iCPR = ((Pars(20) And 65535) + (Pars(21) And 65535) * 65536) * 4
         If ActPos >= 0 Then
             dResult = ActPos / iCPR
             fResult = CDbl(dResult) - Fix(CDbl(ActPos) / iCPR)
