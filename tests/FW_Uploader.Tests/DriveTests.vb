@@ -158,17 +158,17 @@ Public Class DriveTests
 
     <Fact>
     Public Sub IndEthFormStopsAnHttpTransferAtANextAddressThatDoesNotAnswer()
-        ' The broadcast address answers no ping and takes no connection, and nothing leaves this machine for it.
+        ' Loopback's broadcast address answers no ping and takes no connection, and nothing sent to it leaves this machine.
         Dim dir = NewFolder()
         Dim zip = Path.Combine(dir, "netx.zip")
         File.WriteAllBytes(zip, Image(5000))
         Using drive As New StandIn(dir, "--modbus", "0", "--http", "80", "--can", "0")
             Reset(zip)
             Dim frm = EthForm(Function(f) f.HTTPTabPage)
-            IPList = {"127.0.0.1", "255.255.255.255"}
+            IPList = {"127.0.0.1", "127.255.255.255"}
             frm.HttpFileSel.PerformClick()
             frm.TransferZip.PerformClick()
-            Assert.True(WaitFor(Function() frm.StatusStripLabel.Text = "255.255.255.255 Unavailable", 60))
+            Assert.True(WaitFor(Function() frm.StatusStripLabel.Text = "127.255.255.255 Unavailable", 60))
             Assert.Equal(File.ReadAllBytes(zip), File.ReadAllBytes(drive.Received))
             Assert.Equal({"IP Unreachable"}, Messages)
         End Using
@@ -181,6 +181,8 @@ Public Class DriveTests
         frm.Show()
         frm.SubNETval.Text = "127.0.0."
         frm.ScanButton.PerformClick()
+        ' Hidden while the scan's worker thread shows its message box: Mono's drawing is not safe on two threads at once.
+        frm.Hide()
         Assert.True(WaitFor(Function() frm.StatusStripLabel.Text = "Scan Complete", 60))
         Dim row As DataGridViewRow = Nothing
         Assert.True(WaitFor(Function()
@@ -189,6 +191,7 @@ Public Class DriveTests
                             End Function, 10))
         Assert.Equal("Success", CStr(row.Cells(1).Value))
         Assert.Equal("", CStr(row.Cells(2).Value))
+        frm.Show()
         frm.IpAddressList.ClearSelection()
         row.Selected = True
         frm.SelectButton.PerformClick()
@@ -203,11 +206,15 @@ Public Class DriveTests
         scanner.SubNETval.Text = "127.0.0."
         scanner.ScanButton.PerformClick()
         scanner.ScanButton.PerformClick()
+        ' One scan at a time, its window hidden while its worker thread shows the message box, as in the test above.
+        scanner.Hide()
+        Assert.True(WaitFor(Function() Messages.Contains("Scan completed"), 60))
         Dim eth As New Ind_EthForm
         eth.Show()
         eth.SubNETval.Text = "127.0.0."
         eth.ScanButton.PerformClick()
         eth.ScanButton.PerformClick()
+        eth.Hide()
         Assert.True(WaitFor(Function() Messages.Where(Function(m) m = "Scan completed").Count() = 2, 60))
         For Each grid In {scanner.IpAddressList, eth.IpAddressList}
             Assert.True(WaitFor(Function() grid.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells(0).Value) = "127.0.0.254"), 10))

@@ -10,6 +10,7 @@ Module Ui
     Public ReadOnly Paths As New Queue(Of String)
     Public ReadOnly Messages As New List(Of String)
     Private WithEvents Answer As New Timer With {.Interval = 100}
+    Private ReadOnly Answered As New HashSet(Of Form)
 
     Public Sub Reset(ParamArray files() As String)
         Paths.Clear()
@@ -31,9 +32,10 @@ Module Ui
                     name.Text = Paths.Dequeue()
                     f.Controls.OfType(Of Button).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
                 End If
-            ElseIf kind.Contains("MessageBox") OrElse kind.Contains("ExceptionDialog") Then
+            ElseIf (kind.Contains("MessageBox") OrElse kind.Contains("ExceptionDialog")) AndAlso Answered.Add(f) Then
                 Messages.Add(MessageText(f))
-                f.Close()
+                ' Closed on the thread that shows it, as its OK button is: a scan's worker thread shows its own.
+                f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
             End If
         Next
     End Sub

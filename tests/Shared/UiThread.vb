@@ -3,6 +3,14 @@ Imports System.Threading
 ''' <summary>A test's body run as a program's UI thread runs it: on an STA thread, its message loop pumped while it waits.</summary>
 Module UiThread
 
+    ''' <summary>
+    ''' Mono's file dialog opens in the folder it used last, or where that folder is gone (a finished test's, deleted)
+    ''' in the Desktop; with no Desktop in the home its own Open click stops at a message box.
+    ''' </summary>
+    Sub New()
+        IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop, Environment.SpecialFolderOption.DoNotVerify))
+    End Sub
+
     ''' <summary>Runs body on an STA thread of its own; what it throws is thrown here.</summary>
     Public Sub OnSta(body As Action)
         Dim failure As Exception = Nothing
