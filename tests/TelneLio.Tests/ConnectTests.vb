@@ -15,11 +15,8 @@ Public Class ConnectTests
         OnUiThread(Sub(main, folder)
                        ' Axis 1 faults bits 0 and 2, axis 2 bit 1; mode 3; NMT state 5.
                        Using drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25121", "--set", "669=5", "--set", "719=2", "--set", "670=3", "--set", "706=5")
-                           ConnPar.TCPCheckBox.Checked = True
-                           ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
-                           ConnPar.M_PortTextBox.Text = "25121"
                            ConnPar.TCPMainTimer_TextBox.Text = "100"
-                           main.ConnectButton.PerformClick()
+                           ConnectTcp(main, 25121)
                            Assert.True(ModbusRTU.m_CONNECTED)
                            Assert.Equal({"1.00.0", "1", "517000000", "1", "1"}, {m_Details.FirmwareVersionTextBox.Text, m_Details.VendorIDTextBox.Text,
                                         m_Details.ProductCodeTextBox.Text, m_Details.RevNoTextBox.Text, m_Details.SerialNoTextBox.Text})
@@ -60,10 +57,7 @@ Public Class ConnectTests
         OnUiThread(Sub(main, folder)
                        Using drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25161", "--set", "148=1500",
                                                   "--set", "237=100", "--set", "239=1", "--set", "241=100", "--set", "243=1")
-                           ConnPar.TCPCheckBox.Checked = True
-                           ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
-                           ConnPar.M_PortTextBox.Text = "25161"
-                           main.ConnectButton.PerformClick()
+                           ConnectTcp(main, 25161)
                            Assert.True(ModbusRTU.m_CONNECTED)
                            Assert.True(Axis1Loops.RotaryLinear_Measures())
                        End Using
@@ -79,10 +73,7 @@ Public Class ConnectTests
         OnUiThread(Sub(main, folder)
                        Dim drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25162")
                        Try
-                           ConnPar.TCPCheckBox.Checked = True
-                           ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
-                           ConnPar.M_PortTextBox.Text = "25162"
-                           main.ConnectButton.PerformClick()
+                           ConnectTcp(main, 25162)
                            Assert.True(ModbusRTU.m_CONNECTED)
                            Type = 1
                            Dim loops As New Control_Loops()
@@ -107,10 +98,7 @@ Public Class ConnectTests
         OnUiThread(Sub(main, folder)
                        Dim drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25163")
                        Try
-                           ConnPar.TCPCheckBox.Checked = True
-                           ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
-                           ConnPar.M_PortTextBox.Text = "25163"
-                           main.ConnectButton.PerformClick()
+                           ConnectTcp(main, 25163)
                            Assert.True(ModbusRTU.m_CONNECTED)
                            drive.Dispose()
 
@@ -218,11 +206,8 @@ Public Class ConnectTests
                        listener.Start()
                        Dim timeout = ConnPar.M_TimeoutTextBox2.Text
                        Try
-                           ConnPar.TCPCheckBox.Checked = True
-                           ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
-                           ConnPar.M_PortTextBox.Text = "25164"
                            ConnPar.M_TimeoutTextBox2.Text = "300"
-                           main.ConnectButton.PerformClick()
+                           ConnectTcp(main, 25164)
                            Assert.Contains("Error reading", main.ModbusTextBox.Text)
                            Assert.False(ModbusRTU.m_CONNECTED)
                            Assert.False(ModbusRTU.m_srv.Connected)
@@ -306,10 +291,7 @@ Public Class ConnectTests
     Public Sub ControlLoopsEditorsWriteAGainAbove32767()
         OnUiThread(Sub(main, folder)
                        Using drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25165")
-                           ConnPar.TCPCheckBox.Checked = True
-                           ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
-                           ConnPar.M_PortTextBox.Text = "25165"
-                           main.ConnectButton.PerformClick()
+                           ConnectTcp(main, 25165)
                            Assert.True(ModbusRTU.m_CONNECTED)
                            For Each axis In {2, 1}
                                Type = axis
@@ -433,6 +415,14 @@ Public Class ConnectTests
                 Choose(DirectCast(f, Devices))
             End If
         Next
+    End Sub
+
+    ''' <summary>Modbus TCP chosen in the settings window, the stand-in's address and port, then Connect.</summary>
+    Private Shared Sub ConnectTcp(main As MainForm, port As Integer)
+        ConnPar.TCPCheckBox.Checked = True
+        ConnPar.M_AddressIPTextBox.Text = "127.0.0.1"
+        ConnPar.M_PortTextBox.Text = port.ToString()
+        main.ConnectButton.PerformClick()
     End Sub
 
     Private Shared Sub Handler(form As Form, name As String, e As EventArgs)

@@ -101,12 +101,7 @@ Public Class PageTests
                    drive.Expect("W 128 3")
 
                    ' The gauge's window switches it to degrees: 2345 of 10000 counts is 84 degrees.
-                   run.GetType().GetMethod("GaugeControl1_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(run, {run, EventArgs.Empty})
-                   Dim setup = Application.OpenForms.OfType(Of MechanicalPosSetup).Last()
-                   setup.POSComboBox.SelectedIndex = 1
-                   Assert.True(WaitFor(Function() GaugeText(run) = "84°", 5))
-                   setup.POSComboBox.SelectedIndex = 0
-                   setup.Close()
+                   GaugeShowsInDegrees(run, "84°")
                End Sub)
     End Sub
 
@@ -499,12 +494,7 @@ Public Class PageTests
                    Dim run As New Run With {.AxisVal = 2}
                    main.ShowFormInPanel(run, main.SplitContainer1.Panel2)
                    Assert.True(WaitFor(Function() GaugeText(run) = "2345cnt", 5))
-                   run.GetType().GetMethod("GaugeControl1_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(run, {run, EventArgs.Empty})
-                   Dim setup = Application.OpenForms.OfType(Of MechanicalPosSetup).Last()
-                   setup.POSComboBox.SelectedIndex = 1
-                   Assert.True(WaitFor(Function() GaugeText(run) = "84°", 5))
-                   setup.POSComboBox.SelectedIndex = 0
-                   setup.Close()
+                   GaugeShowsInDegrees(run, "84°")
                End Sub)
     End Sub
 
@@ -608,6 +598,16 @@ Public Class PageTests
     Private Shared Function GaugeText(run As Run) As String
         Return run.GetType().GetProperty("POSLabelComponent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(run).Text
     End Function
+
+    ''' <summary>The gauge's window switches the gauge to degrees, where it must show degrees; then back to counts.</summary>
+    Private Shared Sub GaugeShowsInDegrees(run As Run, degrees As String)
+        run.GetType().GetMethod("GaugeControl1_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(run, {run, EventArgs.Empty})
+        Dim setup = Application.OpenForms.OfType(Of MechanicalPosSetup).Last()
+        setup.POSComboBox.SelectedIndex = 1
+        Assert.True(WaitFor(Function() GaugeText(run) = degrees, 5))
+        setup.POSComboBox.SelectedIndex = 0
+        setup.Close()
+    End Sub
 
     Private Shared Function RowOf(grid As DataGridView, address As Integer) As DataGridViewRow
         Return grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = CStr(address))
