@@ -24,10 +24,12 @@ Public Class PhasingForm
         UPType.SelectedIndex = Generic_Parameters(UPType.TabIndex)
         ' The stored axis value is one-based while the combo index is zero-based.
         UPAxisSel.SelectedIndex = Generic_Parameters(UPAxisSel.TabIndex) - 1
+        ' The parameters of the axis the form is open for: axis 2's for Type 2, else axis 1's.
+        Dim Pars() As Integer = If([Type] = 2, Axis2_Parameters, Axis1_Parameters)
         ' Only the low 16 bits are kept; for example 0x0001012C shows as 300, which fits the
         ' gauge's 0 to 360 scale.
-        PosFeedbackPhase.Text = Axis1_Parameters(PosFeedbackPhase.TabIndex) And 65535
-        Phasing_ArcScaleComponent.Value = Axis1_Parameters(PosFeedbackPhase.TabIndex) And 65535
+        PosFeedbackPhase.Text = Pars(PosFeedbackPhase.TabIndex) And 65535
+        Phasing_ArcScaleComponent.Value = Pars(PosFeedbackPhase.TabIndex) And 65535
         Actual_PosPhase.Text = "Actual position feedback phase: " & PosFeedbackPhase.Text & " deg"
     End Sub
 

@@ -158,6 +158,23 @@ Public Class PageTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The phasing window opened for axis 2 shows axis 2's position feedback phase (421), not axis 1's (229), and
+    ''' so writes no axis 1 value into axis 2's register.
+    ''' </summary>
+    <Fact>
+    Public Sub PhasingWindowForAxis2ShowsTheAxis2Phase()
+        OnPage(26160, Nothing, {"229=100", "421=200"},
+               Sub(main, drive)
+                   Type = 2
+                   Dim phasing As New PhasingForm()
+                   main.ShowFormInPanel(phasing, main.SplitContainer1.Panel2)
+                   Assert.Equal("200", phasing.PosFeedbackPhase.Text)
+                   Pump(300)
+                   Assert.DoesNotContain("W 421 100", drive.Lines())
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub UserParametersShowAndWriteASignedLimit()
         OnPage(26126, Nothing, {"354=2000"},
