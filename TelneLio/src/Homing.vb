@@ -79,6 +79,9 @@ Public Class Homing
         ' before -17, so they are taken by name; the prefix is dropped again to look them up.
         HomeTypeSelection.Items.Add("-17 " & NameOf(Homing_Mode.Negative_Stop_Homing).Replace("_"c, " "c))
         HomeTypeSelection.Items.Add("-18 " & NameOf(Homing_Mode.Positive_Stop_Homing).Replace("_"c, " "c))
+        ' The last name, which First_Load shows for a method the drive holds and this list does not;
+        ' choosing it writes nothing.
+        HomeTypeSelection.Items.Add(HomingMode(HomingMode.Length - 1).Replace("_"c, " "c))
 
         ' Esegui la propagazione del testo ai controlli di tipo TextBox
         First_Load()

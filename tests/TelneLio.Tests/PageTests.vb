@@ -121,7 +121,8 @@ Public Class PageTests
 
     ''' <summary>
     ''' The stop-homing methods, on a page of its own: the drive's -17 is shown as its entry, -18 and 33 are written as
-    ''' chosen, and 33 is kept as the axis parameter a save to file writes.
+    ''' chosen, and 33 is kept as the axis parameter a save to file writes. A method the list does not hold is shown
+    ''' as not admitted, not as the method shown before.
     ''' </summary>
     <Fact>
     Public Sub HomingPageShowsAndWritesTheStopHomingMethods()
@@ -137,6 +138,9 @@ Public Class PageTests
                    home.HomeTypeSelection.SelectedIndex = 28
                    drive.Expect("W 179 33")
                    Assert.Equal(33, Axis1_Parameters(51))
+                   ModbusRTU.m_srv.WriteSingleRegister(179, 0)
+                   home.RefreshButton.PerformClick()
+                   Assert.Equal("NOT ADMITTED VALUE", CStr(home.HomeTypeSelection.SelectedItem))
                End Sub)
     End Sub
 
