@@ -58,7 +58,9 @@ Partial Public Class Input_OutputWELVINIA
 
         KeyPreview = True
 
-        ' Only direct children of these containers get the Enter handler. Nested controls do not.
+        ' The Enter handler goes to the direct children of the two offset panels, and to the safe
+        ' zero and filter editors by name: their panels also hold the analog-enable checkboxes,
+        ' which are no TextEdits.
         For Each ctrl As Control In TableLayoutPanel13.Controls
             AddHandler ctrl.KeyDown, AddressOf DetectValueChange
         Next
@@ -67,7 +69,7 @@ Partial Public Class Input_OutputWELVINIA
             AddHandler ctrl.KeyDown, AddressOf DetectValueChange
         Next
 
-        For Each ctrl As Control In InOutSplitContainer2.Controls
+        For Each ctrl As Control In {AI1_SafeZero, AI1_Filter, AI2_SafeZero, AI2_Filter}
             AddHandler ctrl.KeyDown, AddressOf DetectValueChange
         Next
     End Sub

@@ -398,7 +398,10 @@ Public Class PageTests
                End Sub)
     End Sub
 
-    ''' <summary>The WELVINIA 550 page shows both axes' analog safe zero and filter as the drive holds them.</summary>
+    ''' <summary>
+    ''' The WELVINIA 550 page shows both axes' analog safe zero and filter as the drive holds them, and Enter pressed
+    ''' in one writes it.
+    ''' </summary>
     <Fact>
     Public Sub Welvinia550InputOutputPageShowsTheSafeZeroAndFilter()
         OnPage(26140, Nothing, {"131=4", "133=9", "323=6", "325=7"},
@@ -406,6 +409,9 @@ Public Class PageTests
                    Dim page As New Input_OutputWELVINIA()
                    main.ShowFormInPanel(page, main.SplitContainer1.Panel2)
                    Assert.Equal({"4", "9", "6", "7"}, {page.AI1_SafeZero.Text, page.AI1_Filter.Text, page.AI2_SafeZero.Text, page.AI2_Filter.Text})
+                   page.AI2_Filter.Text = "8"
+                   GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(page.AI2_Filter, {New KeyEventArgs(Keys.Enter)})
+                   drive.Expect("W 325 8")
                End Sub)
     End Sub
 
