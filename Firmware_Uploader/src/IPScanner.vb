@@ -11,12 +11,14 @@ Public Class IPScanner
 
     Private Sub BackgroundWorkerIPScan_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerIPScan.DoWork
         Dim _ip As IPAddress
+        ' The subnet typed when Scan was pressed, read on the UI thread.
+        Dim subnet As String = e.Argument
         Threading.Thread.Sleep(500)
         ' The upper bound is exclusive, so octets 0 through 254 are tried in parallel and finish
         ' in no fixed order.
         Parallel.For(0, 255, Sub(i, loopstate)
                                  Using ping As Ping = New Ping()
-                                 Dim reply As PingReply = ping.Send(Me.SubNETval.Text + i.ToString)
+                                 Dim reply As PingReply = ping.Send(subnet + i.ToString)
 
 
                                  ' Grid rows may only be added on the UI thread; BeginInvoke
@@ -25,8 +27,8 @@ Public Class IPScanner
 
                                                     If reply.Status = IPStatus.Success Then
 
-                                                        _ip = IPAddress.Parse(Me.SubNETval.Text + i.ToString)
-                                                        Me.IpAddressList.Rows.Add(Me.SubNETval.Text + i.ToString, reply.Status.ToString, Me.GetMac(Me.SubNETval.Text + i.ToString))
+                                                        _ip = IPAddress.Parse(subnet + i.ToString)
+                                                        Me.IpAddressList.Rows.Add(subnet + i.ToString, reply.Status.ToString, Me.GetMac(subnet + i.ToString))
                                                     End If
                                                 End Sub)
                                  End Using
@@ -39,7 +41,7 @@ Public Class IPScanner
 
         ' RunWorkerAsync throws if a scan is still running.
         If Not BackgroundWorkerIPScan.IsBusy Then
-            BackgroundWorkerIPScan.RunWorkerAsync()
+            BackgroundWorkerIPScan.RunWorkerAsync(SubNETval.Text)
         End If
 
     End Sub

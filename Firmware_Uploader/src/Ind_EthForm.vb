@@ -124,18 +124,20 @@ Public Class Ind_EthForm
         IpAddressList.Rows.Clear()
         WaitPictureBox.Visible = True
         StopScanButton.Enabled = True
-        BackgroundWorkerIPScan.RunWorkerAsync()
+        BackgroundWorkerIPScan.RunWorkerAsync(SubNETval.Text)
         StatusStripLabel.Text = "Scanning in Progress"
     End Sub
 
     Private Sub BackgroundWorkerIPScan_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerIPScan.DoWork
+        ' The subnet typed when Scan was pressed, read on the UI thread.
+        Dim subnet As String = e.Argument
         System.Threading.Thread.Sleep(500)
         ' The upper bound is exclusive, so host octets 0 through 254 are pinged.
         Threading.Tasks.Parallel.For(0, 255, Sub(i, loopstate)
                                                  Using pingSender As New System.Net.NetworkInformation.Ping()
                                                  Dim reply As PingReply
                                                  If STOPScanReq = False Then
-                                                     reply = pingSender.Send(SubNETval.Text & i.ToString)
+                                                     reply = pingSender.Send(subnet & i.ToString)
                                                      ' Grid updates and GetMac run on the UI thread
                                                      ' through BeginInvoke. The stop flag is checked
                                                      ' again there so that replies queued before Stop are
@@ -143,10 +145,10 @@ Public Class Ind_EthForm
                                                      BeginInvoke(New Action(Sub()
                                                                                 If STOPScanReq = False Then
                                                                                     If reply.Status = IPStatus.Success Then
-                                                                                        Dim ipadd As IPAddress = IPAddress.Parse(SubNETval.Text & i.ToString)
-                                                                                        Dim mac As String = GetMac(SubNETval.Text & i.ToString)
+                                                                                        Dim ipadd As IPAddress = IPAddress.Parse(subnet & i.ToString)
+                                                                                        Dim mac As String = GetMac(subnet & i.ToString)
                                                                                         If mac <> "NOTAvailable" Then
-                                                                                            Me.IpAddressList.Rows.Add(SubNETval.Text & i.ToString, reply.Status.ToString, mac)
+                                                                                            Me.IpAddressList.Rows.Add(subnet & i.ToString, reply.Status.ToString, mac)
                                                                                         End If
                                                                                     End If
                                                                                 End If
@@ -156,11 +158,12 @@ Public Class Ind_EthForm
 
                                              End Sub)
         ' Parallel.For returns only after every ping has finished, so this runs once at the end,
-        ' still on the worker thread. The two helpers below marshal to the UI thread.
+        ' still on the worker thread. The two helpers below and the status text marshal to the UI
+        ' thread.
         MessageBox.Show("Scan completed")
         StopButton()
         WaitPictureVisible()
-        StatusStripLabel.Text = "Scan Complete"
+        Invoke(New Action(Sub() StatusStripLabel.Text = "Scan Complete"))
     End Sub
     Public Delegate Sub StopButton_threadCallback()
     Private Sub StopButton()

@@ -206,6 +206,8 @@ Public Class DriveTests
         scanner.SubNETval.Text = "127.0.0."
         scanner.ScanButton.PerformClick()
         scanner.ScanButton.PerformClick()
+        ' A subnet typed while a scan runs is for the next scan.
+        scanner.SubNETval.Text = "127.0.1."
         ' One scan at a time, its window hidden while its worker thread shows the message box, as in the test above.
         scanner.Hide()
         Assert.True(WaitFor(Function() Messages.Contains("Scan completed"), 60))
@@ -214,10 +216,12 @@ Public Class DriveTests
         eth.SubNETval.Text = "127.0.0."
         eth.ScanButton.PerformClick()
         eth.ScanButton.PerformClick()
+        eth.SubNETval.Text = "127.0.1."
         eth.Hide()
         Assert.True(WaitFor(Function() Messages.Where(Function(m) m = "Scan completed").Count() = 2, 60))
         For Each grid In {scanner.IpAddressList, eth.IpAddressList}
             Assert.True(WaitFor(Function() grid.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells(0).Value) = "127.0.0.254"), 10))
+            Assert.DoesNotContain(grid.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(0).Value) Like "127.0.1.*")
         Next
     End Sub
 
