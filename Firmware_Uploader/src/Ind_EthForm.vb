@@ -41,8 +41,9 @@ Public Class Ind_EthForm
         ' Copies the 5 ms designer interval into the box, replacing its designer text "2000". The
         ' TextChanged handler then writes it back to the timer.
         TCP_Timeout.Text = Timer_Block.Interval
-        ' Start stays disabled until a file is chosen.
+        ' Start and Transfer stay disabled until a file is chosen.
         Start.Enabled = False
+        TransferZip.Enabled = False
     End Sub
 
 #Region "ScanButton"
@@ -443,6 +444,7 @@ Public Class Ind_EthForm
             HttpOpenFile.Filter = "ZIP Files (*.zip)|*.zip|NXI Files (*.nxi)|*.nxi"
             If HttpOpenFile.ShowDialog = Windows.Forms.DialogResult.OK Then
                 FileZIP = HttpOpenFile.FileName()
+                TransferZip.Enabled = True
                 HttpTextBox.AppendText("Opened File: " & HttpOpenFile.FileName & Environment.NewLine)
                 StatusStripLabel.Text = "Opened File: " & HttpOpenFile.FileName
             End If

@@ -147,6 +147,9 @@ Public Class DriveTests
         Using drive As New StandIn(dir, "--modbus", "0", "--http", "80", "--can", "0")
             Reset(zip)
             Dim frm = EthForm(Function(f) f.HTTPTabPage)
+            ' Transfer does not start before a file is chosen.
+            frm.TransferZip.PerformClick()
+            Assert.False(frm.Transfer_Timer.Enabled)
             frm.HttpFileSel.PerformClick()
             frm.TransferZip.PerformClick()
             Assert.True(WaitFor(Function() frm.HttpTextBox.Text.Contains("Drive RESET"), 30))
