@@ -97,7 +97,7 @@ Public Class Upload
                 End If
 
                 TextBox.AppendText(Environment.NewLine & get_stringa)
-                If get_stringa.Length = linea.Length Then
+                If linea.Length = 0 Then
                     Exit While
                 End If
             End While
@@ -297,6 +297,10 @@ Public Class Upload
                     serialPort.Close()
                     ' Blocks the UI thread for 1500 ms while the device restarts.
                     Thread.Sleep(retardo) 'Wait some time
+                    Return
+                Else
+                    TextBox.AppendText(Environment.NewLine & ex.Message)
+                    m_srv.Disconnect()
                     Return
                 End If
             End Try

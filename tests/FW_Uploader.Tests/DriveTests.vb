@@ -255,6 +255,48 @@ Public Class DriveTests
     End Sub
 
     <Fact>
+    Public Sub UploadReportsABootloaderSwitchTheDriveRefusesAndHandlesEveryLineOfARead()
+        ' The test answers as the drive on the pty.
+        Dim dir = NewFolder()
+        Dim fw = Path.Combine(dir, "fw.bin")
+        File.WriteAllBytes(fw, Image(256))
+        Dim pc = Path.Combine(dir, "ttyPC"), dev = Path.Combine(dir, "ttyDrive")
+        Dim socat = StandIn.PtyPair(pc, dev, 10)
+        Try
+            Using fromPc As New FileStream(dev, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1),
+                  toPc As New FileStream(dev, FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 1)
+                Reset(fw)
+                Dim frm As New Upload
+                frm.Show()
+                frm.M_PortComboBox.Items.Add(pc)
+                frm.M_PortComboBox.SelectedItem = pc
+                frm.FileSel.PerformClick()
+                ' The write of the 11 registers from 517 (31 bytes) gets the exception reply illegal data address (CRC low byte first).
+                Dim refuse = Task.Run(Sub()
+                                          Dim request(30) As Byte, got As Integer
+                                          While got < request.Length
+                                              got += fromPc.Read(request, got, request.Length - got)
+                                          End While
+                                          toPc.Write({&HF7, &H90, 2, &H2D, &HF3}, 0, 5)
+                                          toPc.Flush()
+                                      End Sub)
+                frm.BootMode.PerformClick()
+                Assert.True(refuse.Wait(5000))
+                Assert.DoesNotContain("Bootloader is ready", frm.TextBox.Text)
+                Assert.Contains("exception code 2", frm.TextBox.Text)
+                ' The first line is as long as the text after it.
+                frm.Start.PerformClick()
+                Dim lines = Text.Encoding.ASCII.GetBytes("Programming FLASH... done" & vbCrLf & "Application programmed" & vbCrLf)
+                toPc.Write(lines, 0, lines.Length)
+                toPc.Flush()
+                Assert.True(WaitFor(Function() Messages.Contains("Application programmed"), 10), frm.TextBox.Text)
+            End Using
+        Finally
+            socat.Kill()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub UploadPadsTheLastBlockOfAnImageWithZeros()
         ' 100 bytes past a whole number of 256-byte blocks.
         Dim dir = NewFolder()
