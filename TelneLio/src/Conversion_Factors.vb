@@ -404,9 +404,11 @@ Public Class Conversion_Factors
 
             Case 1
 
-                VelNumNumericUpDown.Text = 1
+                ' The gear ratio goes in hundredths, as in the cases below, so the integer fields
+                ' keep it whole: 2.5 gives 100 over 250.
+                VelNumNumericUpDown.Text = 100
 
-                VelDenNumericUpDown.Text = StringGearRatio
+                VelDenNumericUpDown.Text = CUInt(CDbl(StringGearRatio) * 100)
 
             Case 2
 
@@ -486,11 +488,10 @@ Public Class Conversion_Factors
 
             Case 1
 
-                PosNumNumericUpDown.Text = 1
+                ' As in the velocity case, the gear ratio goes in hundredths.
+                PosNumNumericUpDown.Text = 100
 
-                ' CInt rounds the gear ratio to an integer with banker's rounding (2.5 gives 2).
-                ' The velocity counterpart writes the gear text unchanged.
-                PosDenNumericUpDown.Text = CInt(StringGearRatio)
+                PosDenNumericUpDown.Text = CUInt(CDbl(StringGearRatio) * 100)
 
             Case 2
 
@@ -550,9 +551,9 @@ Public Class Conversion_Factors
 
             Case 1
 
-                AccNumNumericUpDown.Text = 1
+                AccNumNumericUpDown.Text = 100
 
-                AccDenNumericUpDown.Text = CInt(StringGearRatio)
+                AccDenNumericUpDown.Text = CUInt(CDbl(StringGearRatio) * 100)
 
             Case 2
 

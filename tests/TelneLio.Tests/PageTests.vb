@@ -378,6 +378,25 @@ Public Class PageTests
                End Sub)
     End Sub
 
+    ''' <summary>A gear ratio of 2.5 in counts goes whole, in hundredths, into the three factors and is written so.</summary>
+    <Fact>
+    Public Sub ConversionFactorsInCountsKeepAFractionalGearRatio()
+        OnPage(26172, Nothing, {},
+               Sub(main, drive)
+                   Type = 1
+                   Dim factors As New Conversion_Factors()
+                   main.ShowFormInPanel(factors, main.SplitContainer1.Panel2)
+                   factors.UnitPos_Selection.SelectedIndex = 1
+                   factors.UnitVel_Selection.SelectedIndex = 1
+                   factors.UnitAcc_Selection.SelectedIndex = 1
+                   factors.GearRatio.Text = "2.5"
+                   Assert.Equal({"100", "250", "100", "250", "100", "250"}, {factors.PosNumNumericUpDown.Text, factors.PosDenNumericUpDown.Text,
+                                factors.VelNumNumericUpDown.Text, factors.VelDenNumericUpDown.Text, factors.AccNumNumericUpDown.Text, factors.AccDenNumericUpDown.Text})
+                   factors.CalculateButton.PerformClick()
+                   drive.Expect("W 234 250", "W 238 250", "W 242 250")
+               End Sub)
+    End Sub
+
     ''' <summary>An emptied analog offset is sent neither by Enter nor by Apply, which then writes nothing.</summary>
     <Fact>
     Public Sub Welvinia550InputOutputPageLeavesAnEmptiedOffsetUnsent()
