@@ -3,8 +3,8 @@ Partial Public Class Control_Loops
 
     Private Sub Control_Loops_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        ' The first error jumps straight to the label, so a failed register read also skips the
-        ' KeyDown hookups below and leaves these editors unable to write.
+        ' The first error jumps straight to the label and skips the KeyDown hookups below. A failed
+        ' register read is logged and gives Nothing, which is not indexed, so the hookups still run.
         On Error GoTo Control_Loops_Err_Load_Handler
         'controls resize
         CurrentLoopSplitContainer2.SplitterDistance = 550
@@ -34,7 +34,7 @@ Partial Public Class Control_Loops
             bArr = 0
             bExf = 0
             bArr = ReadRegisters(&H7C9, 1, MainForm)
-            mTick = bArr(0)
+            If bArr IsNot Nothing Then mTick = bArr(0)
             ' mTick is later a divisor in the scope length sum, so a zero reading is replaced by
             ' 1.
             If mTick = 0 Then
@@ -44,7 +44,7 @@ Partial Public Class Control_Loops
             bExf = ReadRegisters(m_BaseAddress + &H14, 2, MainForm)
             ' Two 16-bit registers make one 32-bit value, low word first, then times 4: low 1000,
             ' high 1 gives (1000 + 65536) * 4 = 266144.
-            mResolution = (bExf(0) + (65536 * bExf(1))) * 4
+            If bExf IsNot Nothing Then mResolution = (bExf(0) + (65536 * bExf(1))) * 4
         End If
 
         LoopsMetroTabControl.SelectedTab = CurrentLoopTabPage
@@ -251,13 +251,18 @@ CurrentLoopStart_Err_Load_Handler:
                 Try
                     WriteSingleRegister(m_BaseInput + 6, 0, MainForm)
                 Catch ex As Exception
-                    ' A retry happens only on this exact message. Any other exception is dropped
-                    ' without a log line. If the retry throws, the exception leaves Stop_loop
-                    ' before mMode is reset and the timer is re-enabled.
+                    ' A retry happens only on this exact message. Any other exception, and a
+                    ' failed retry, is logged, so mMode is still reset and the timer re-enabled.
                     If ex.Message = "No Response from Modbus Slave" Then
                         MainForm.ModbusTextBox.AppendText("WARNING !!!!!!! No Response from Modbus Slave" + Environment.NewLine)
                         Threading.Thread.Sleep(100)
-                        WriteSingleRegister(m_BaseInput + 6, 0, MainForm)
+                        Try
+                            WriteSingleRegister(m_BaseInput + 6, 0, MainForm)
+                        Catch retryEx As Exception
+                            MainForm.ModbusTextBox.AppendText(retryEx.Message + Environment.NewLine)
+                        End Try
+                    Else
+                        MainForm.ModbusTextBox.AppendText(ex.Message + Environment.NewLine)
                     End If
                 End Try
             End If
@@ -272,10 +277,16 @@ CurrentLoopStart_Err_Load_Handler:
                     If ex.Message = "No Response from Modbus Slave" Then
                         MainForm.ModbusTextBox.AppendText("WARNING !!!!!!! No Response from Modbus Slave" + Environment.NewLine)
                         Threading.Thread.Sleep(100)
-                        WriteSingleRegister(m_BaseInput + 7, 0, MainForm)
-                        If WELVINIALightEnable Then
-                            WriteSingleRegister(m_BaseInput + 6, 0, MainForm)
-                        End If
+                        Try
+                            WriteSingleRegister(m_BaseInput + 7, 0, MainForm)
+                            If WELVINIALightEnable Then
+                                WriteSingleRegister(m_BaseInput + 6, 0, MainForm)
+                            End If
+                        Catch retryEx As Exception
+                            MainForm.ModbusTextBox.AppendText(retryEx.Message + Environment.NewLine)
+                        End Try
+                    Else
+                        MainForm.ModbusTextBox.AppendText(ex.Message + Environment.NewLine)
                     End If
                 End Try
             End If

@@ -225,8 +225,8 @@ PROC_ERR:
                 Dim ReadTick As Object = 0
                 Dim ReadPolePairsFeedbackDivider As Object = 0
 
-                ' Only this read is guarded. If it fails, ReadRegisters logs the error and returns
-                ' Nothing, and the method returns with mTick and mResolution unchanged.
+                ' If a read fails, ReadRegisters logs the error and returns Nothing, and the method
+                ' returns, leaving mTick and mResolution as they were.
                 Try
                     ReadTick = ReadRegisters(&H7C9, 1, MainForm)
                 Catch ex As Exception
@@ -242,6 +242,7 @@ PROC_ERR:
                 End If
 
                 ReadPolePairsFeedbackDivider = ReadRegisters(m_BaseAddress + 20, 2, MainForm)
+                If ReadPolePairsFeedbackDivider Is Nothing Then Exit Sub
                 ' The low word plus 65536 times the high word, multiplied by 4. Words 1000 and 0
                 ' give 4000, and words 0 and 1 give 262144.
                 mResolution = (ReadPolePairsFeedbackDivider(0) + (65536 * ReadPolePairsFeedbackDivider(1))) * 4
@@ -260,7 +261,7 @@ PROC_ERR:
                 If e.KeyCode = Keys.U Then
 
                     ' Ctrl+U repeats the reload done when the form becomes visible, and a failed
-                    ' tick read ends it as it ends that one.
+                    ' read ends it as it ends that one.
                     Select Case Type
                         Case 1
                             m_BaseAddress = Axis1AddressPar
@@ -291,6 +292,7 @@ PROC_ERR:
                         End If
 
                         ReadPolePairsFeedbackDivider = ReadRegisters(m_BaseAddress + 20, 2, MainForm)
+                        If ReadPolePairsFeedbackDivider Is Nothing Then Exit Sub
                         mResolution = (ReadPolePairsFeedbackDivider(0) + (65536 * ReadPolePairsFeedbackDivider(1))) * 4
 
                     End If

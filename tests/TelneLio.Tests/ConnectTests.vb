@@ -65,8 +65,9 @@ Public Class ConnectTests
     End Sub
 
     ''' <summary>
-    ''' The drive stops answering while a control loops page is shown: its refresh, Ctrl+U and showing it again
-    ''' each end on the failed read (logged) and the program goes on.
+    ''' The drive stops answering while a control loops page runs a current loop test: its refresh, Ctrl+U and
+    ''' showing it again each end on the failed read (logged) and the program goes on; the test's stop, whose write
+    ''' now fails on the broken link, says so.
     ''' </summary>
     <Fact>
     Public Sub ADriveThatStopsAnsweringLeavesTheControlLoopsPageRunning()
@@ -78,6 +79,7 @@ Public Class ConnectTests
                            Type = 1
                            Dim loops As New Control_Loops()
                            main.ShowFormInPanel(loops, main.SplitContainer1.Panel2)
+                           loops.CurrentLoop_Start.PerformClick()
                            drive.Dispose()
 
                            loops.CurrentLoop_RefreshButton.PerformClick()
@@ -86,6 +88,10 @@ Public Class ConnectTests
                            loops.Visible = True
                            Assert.True(ModbusRTU.m_CONNECTED)
                            Assert.Contains("No Response from Modbus Slave", main.ModbusTextBox.Text)
+                           ' The stop's write fails at once on the broken link, not for want of a reply.
+                           Dim logged = main.ModbusTextBox.Text
+                           loops.Stop_loop()
+                           Assert.NotEmpty(main.ModbusTextBox.Text.Substring(logged.Length).Trim())
                        Finally
                            drive.Dispose()
                        End Try
@@ -110,6 +116,58 @@ Public Class ConnectTests
                        Finally
                            drive.Dispose()
                        End Try
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The drive stops answering as a current loop test ends: the stop write and its retry fail and are logged, the
+    ''' test's mode is cleared and the poll timer runs again.
+    ''' </summary>
+    <Fact>
+    Public Sub ADriveThatStopsAnsweringAsALoopTestStopsLeavesThePollRunning()
+        OnUiThread(Sub(main, folder)
+                       Dim drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25171")
+                       Try
+                           ConnectTcp(main, 25171)
+                           Assert.True(ModbusRTU.m_CONNECTED)
+                           Type = 1
+                           Dim loops As New Control_Loops()
+                           main.ShowFormInPanel(loops, main.SplitContainer1.Panel2)
+                           loops.CurrentLoop_Start.PerformClick()
+                           drive.Dispose()
+
+                           loops.Stop_loop()
+                           Assert.Equal(0, loops.mMode)
+                           Assert.True(main.Timer.Enabled)
+                           Assert.Contains("WARNING !!!!!!! No Response from Modbus Slave", main.ModbusTextBox.Text)
+                       Finally
+                           drive.Dispose()
+                       End Try
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The drive answers after the timeout while a control loops page loads: the reads fail (logged), and once it
+    ''' answers in time Enter in a gain editor writes the gain.
+    ''' </summary>
+    <Fact>
+    Public Sub ADriveSlowToAnswerWhileTheControlLoopsPageLoadsLeavesItsEditorsWriting()
+        OnUiThread(Sub(main, folder)
+                       Using drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25172")
+                           ConnectTcp(main, 25172)
+                           Assert.True(ModbusRTU.m_CONNECTED)
+                           ' A timeout of 0 ms: every reply comes too late.
+                           Dim timeout = ModbusRTU.m_srv.ConnectionTimeout
+                           ModbusRTU.m_srv.ConnectionTimeout = 0
+                           Type = 1
+                           Dim loops As New Control_Loops()
+                           main.ShowFormInPanel(loops, main.SplitContainer1.Panel2)
+                           ModbusRTU.m_srv.ConnectionTimeout = timeout
+
+                           loops.CurrentLoop_Kp.Text = "130"
+                           loops.CurrentLoop_Kp.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(loops.CurrentLoop_Kp, {New KeyEventArgs(Keys.Enter)})
+                           Assert.True(SpinWait.SpinUntil(Function() drive.Lines().Contains("W 134 130"), 3000))
+                       End Using
                    End Sub)
     End Sub
 
