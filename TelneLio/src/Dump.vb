@@ -21,6 +21,9 @@ Public Class Dump
         Dim AX1DumpRegister As Object = ReadRegisters(100, 28, MainForm)
         Dim STACKDumpRegister As Object = ReadRegisters(256 + 256, 28, MainForm)
         Dim ENCODERDumpRegister As Object = ReadRegisters(256 + 256 + 128, 28, MainForm)
+        ' A failed read is logged and gives Nothing: the refresh ends there, leaving the grid as
+        ' it was and its edits written again.
+        If GenDumpRegister Is Nothing Or AX1DumpRegister Is Nothing Or STACKDumpRegister Is Nothing Or ENCODERDumpRegister Is Nothing Then OnRefersh = False : Exit Sub
 
         ' 184 rows = 100 general + 28 axis + 28 stack + 28 encoder, read from 0..99, 100..127,
         ' 512..539 and 640..667.
@@ -69,6 +72,7 @@ Public Class Dump
         Dim AX1DumpRegister As Object = ReadRegisters(228, 100 - 8, MainForm)
         Dim STACKDumpRegister As Object = ReadRegisters(256 + 256 + 28, 50, MainForm)
         Dim ENCODERDumpRegister As Object = ReadRegisters(256 + 256 + 28 + 128, 50, MainForm)
+        If GenDumpRegister Is Nothing Or AX1DumpRegister Is Nothing Or STACKDumpRegister Is Nothing Or ENCODERDumpRegister Is Nothing Then OnRefersh = False : Exit Sub
 
         ' 292 rows = 100 + 92 + 50 + 50. General and axis blocks are contiguous, at 128..227 and
         ' 228..319.
@@ -112,6 +116,7 @@ Public Class Dump
         ' The stack and encoder blocks start 50 registers after Axis #1's, at 590 and 718.
         Dim STACKDumpRegister As Object = ReadRegisters(256 + 256 + 28 + 50, 50, MainForm)
         Dim ENCODERDumpRegister As Object = ReadRegisters(256 + 256 + 28 + 128 + 50, 50, MainForm)
+        If GenDumpRegister Is Nothing Or AX1DumpRegister Is Nothing Or STACKDumpRegister Is Nothing Or ENCODERDumpRegister Is Nothing Then OnRefersh = False : Exit Sub
 
         For ii = 0 To 100 - 8 + 199
             If ii < 100 Then
@@ -148,6 +153,7 @@ Public Class Dump
         Dim DescDumpRegister As Object = ReadRegisters(1991, 14, MainForm)
         ' Reads 10 registers, 9980..9989.
         Dim DescDumpRegister1 As Object = ReadRegisters(9980, 10, MainForm)
+        If DescDumpRegister Is Nothing Or DescDumpRegister1 Is Nothing Then OnRefersh = False : Exit Sub
 
         Dim cnt As Integer = 0
         Dim cnt1 As Integer = 0

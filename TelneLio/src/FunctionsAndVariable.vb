@@ -1114,6 +1114,7 @@ Module FunctionsAndVariable
                     ' The three registers from 512 are read only to get a buffer; val(0) is
                     ' overwritten before use.
                     val = ReadRegisters(512, 3, MainForm)
+                    If val Is Nothing Then Exit Sub
                     val(0) = &H0 ' Load Default Flag
                     ' 515 is generic input offset 3, so WriteSingleRegister also mirrors the value
                     ' into Generic_Inputs(3).

@@ -67,6 +67,7 @@ Public Class Input_OutputDuetSTO
             ' keep their current drive values. Index 12 is register 32 and index 26 is register
             ' 46.
             holding_registers2 = FunctionsAndVariable.ReadRegisters(20, 28, MainForm)
+            If holding_registers2 Is Nothing Then Exit Sub
 
             holding_registers2(12) = Brake.SelectedIndex
             holding_registers2(26) = BrakePolarity.SelectedIndex

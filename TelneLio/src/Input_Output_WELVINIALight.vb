@@ -63,6 +63,8 @@ Public Class Input_Output_WELVINIALight
 
             Exit Sub
         End Try
+        ' ReadRegisters returns Nothing when the read fails, and then the controls stay as they were.
+        If Temp Is Nothing Then Exit Sub
 
         ' Each combo's TabIndex is its offset into the 28-register block at &H14. Changing a tab
         ' order in the designer moves which register a combo shows and writes.
@@ -130,6 +132,7 @@ Public Class Input_Output_WELVINIALight
         AI_Val.Text = SignedValue(Axis1_Outputs(3)) / 1000 'mv dalle read outputs
 
         Temp = ReadRegisters(Axis1AddressPar, 6, MainForm)
+        If Temp Is Nothing Then Exit Sub
         AnalogInEnableAxCheckBox.Checked = Temp(1)
 
         For Each Cntrl As Control In TableLayoutPanel1.Controls
@@ -208,6 +211,7 @@ Public Class Input_Output_WELVINIALight
             ' The whole block is read first so registers not on this screen are written back
             ' unchanged.
             Dim Temp As Object = ReadRegisters(&H14, 28, MainForm)
+            If Temp Is Nothing Then Exit Sub
 
             '****WELVINIA LIGHT****'
             Temp(0) = SQLiteDB.Find_ObjectID("InOut_Functions", "Input Function WELVINIALight", IN0.SelectedItem.ToString)

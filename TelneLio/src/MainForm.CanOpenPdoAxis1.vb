@@ -29,6 +29,7 @@ Partial Public Class MainForm
                     Dim RetData
                     'RPDO1 Axis1
                     RetData = ReadRegisters(Axis1AddressPar + &H88, 52, Me)
+                    If RetData Is Nothing Then Exit Sub
                     ' RPDO1 Reg 0 - CobID & Enable flag
                     If (RetData(1) And &H8000) = &H8000 Then ' if the MSB is one, then the RPDO is disabled
                         AX1RPDO1EnCheckBox.Checked = False
@@ -122,6 +123,7 @@ Partial Public Class MainForm
                         Dim RetData
                         ' RPDO1 Axis2
                         RetData = ReadRegisters(Axis2AddressPar + &H88, 52, Me)
+                        If RetData Is Nothing Then Exit Sub
                         ' RPDO1 Reg 0 - CobID & Enable flag
                         If (RetData(1) And &H8000) = &H8000 Then ' if the MSB is one, then the RPDO is disabled
                             AX2RPDO1EnCheckBox.Checked = False

@@ -88,6 +88,7 @@ Partial Public Class MainForm
             ' set below keep the values just read from the drive, including mapping slots past
             ' each list's count.
             Dim WRITEVAL = ReadRegisters((Axis1AddressPar + 136), 52, Me)
+            If WRITEVAL Is Nothing Then Exit Sub
 
             ' Enable word: 0 when the box is checked, &H8000 when it is not. COB-IDs go in 0 and
             ' 2, enable words in 1 and 3, and transmission types in 4 and 5.
@@ -174,6 +175,7 @@ Partial Public Class MainForm
 
         If ModbusRTU.m_CONNECTED Then
             Dim WRITEVAL = ReadRegisters((Axis2AddressPar + 136), 52, Me)
+            If WRITEVAL Is Nothing Then Exit Sub
 
             If AX2RPDO1EnCheckBox.Checked Then
                 WRITEVAL(1) = 0

@@ -22,6 +22,7 @@ Partial Public Class MainForm
             ' 35; pairs of two registers for RPDO1 from 8, RPDO2 from 16, TPDO1 from 36 and TPDO2
             ' from 44.
             Data = ReadRegisters(Axis1AddressPar + 136, 52, Me)
+            If Data Is Nothing Then Exit Sub
             ' With an empty list only the count becomes 0; the old pair registers are written back
             ' as they were read.
             Data(6) = EthAX1RPDO1ListView.Items.Count
@@ -60,6 +61,7 @@ Partial Public Class MainForm
         If ModbusRTU.m_CONNECTED = True Then
             ' Same layout and read-modify-write as the axis 1 handler, on the axis 2 block.
             Data = ReadRegisters(Axis2AddressPar + 136, 52, Me)
+            If Data Is Nothing Then Exit Sub
             Data(6) = EthAX2RPDO1ListView.Items.Count
             For i = 1 To EthAX2RPDO1ListView.Items.Count
                 Data(9 + ((i - 1) * 2)) = Convert.ToInt32(EthAX2RPDO1ListView.Items(i - 1).SubItems(0).Text.Remove(0, 2), 16) ' Get object address

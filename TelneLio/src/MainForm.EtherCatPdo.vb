@@ -65,6 +65,7 @@ Partial Public Class MainForm
                         ' and TPDO2 counts. Each table has four two-register slots, starting at 8,
                         ' 16, 36 and 44.
                         dataRecived = FunctionsAndVariable.ReadRegisters(FunctionsAndVariable.Axis1AddressPar + 136, 52, Me)
+                        If dataRecived Is Nothing Then Exit Sub
 
                         ' RPDO1 List View
                         EthAX1RPDO1ListView.Items.Clear()
@@ -127,6 +128,7 @@ Partial Public Class MainForm
                             ' Same register layout as axis 1, offset from the axis 2 parameter
                             ' base.
                             dataRecived = FunctionsAndVariable.ReadRegisters(FunctionsAndVariable.Axis2AddressPar + 136, 52, Me)
+                            If dataRecived Is Nothing Then Exit Sub
                             ' RPDO1 List View
                             EthAX2RPDO1ListView.Items.Clear()
                             For index = 1 To dataRecived(6)

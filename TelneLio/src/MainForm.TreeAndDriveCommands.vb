@@ -244,10 +244,13 @@ Partial Public Class MainForm
 
             ResponseControlBit = FunctionsAndVariable.ReadRegisters(0, 2, Me) 'Read Modbus Registers of Control Bit Modbus
 
-            ResponseControlBit(0) = 0
-            FunctionsAndVariable.WriteSingleRegister(FunctionsAndVariable.Axis1AddressIn + 6, ResponseControlBit(0), Me)
-            ResponseControlBit(0) = 0
-            If FunctionsAndVariable.AxisNo = 2 Then FunctionsAndVariable.WriteSingleRegister(FunctionsAndVariable.Axis2AddressIn + 6, ResponseControlBit(0), Me)
+            ' A failed read is logged and gives Nothing; nothing is written then.
+            If ResponseControlBit IsNot Nothing Then
+                ResponseControlBit(0) = 0
+                FunctionsAndVariable.WriteSingleRegister(FunctionsAndVariable.Axis1AddressIn + 6, ResponseControlBit(0), Me)
+                ResponseControlBit(0) = 0
+                If FunctionsAndVariable.AxisNo = 2 Then FunctionsAndVariable.WriteSingleRegister(FunctionsAndVariable.Axis2AddressIn + 6, ResponseControlBit(0), Me)
+            End If
         End If
 
         ' The charts are stopped even when no connection is open.

@@ -245,6 +245,7 @@ Error_Handler:
         Dim R As Object
         If m_CONNECTED = True Then
             R = ReadRegisters(&H0, 2, MainForm)
+            If R Is Nothing Then Exit Sub
 
             Select Case FunctionsAndVariable.Type
                 Case 1 'AXII
@@ -269,6 +270,7 @@ Error_Handler:
 
         If m_CONNECTED = True Then
             R = ReadRegisters(&H0, 2, MainForm)
+            If R Is Nothing Then Exit Sub
 
             Select Case FunctionsAndVariable.Type
                 Case 1 'AXII
@@ -298,6 +300,7 @@ Error_Handler:
                     ' &H225 is 549, the same register written below, so each click toggles it: a
                     ' stored 1 becomes 0 (Brown) and any other value becomes 1 (Silver).
                     R = ReadRegisters(&H225, 1, MainForm)
+                    If R Is Nothing Then Exit Sub
                     If R(0) = 1 Then
                         R(0) = 0
                         HaltTile.Appearance.BackColor = Color.Brown
@@ -310,6 +313,7 @@ Error_Handler:
                 Case 2 'AXIS
                     ' &H257 is 599, the register written below, with the same toggle as type 1.
                     R = ReadRegisters(&H257, 1, MainForm)
+                    If R Is Nothing Then Exit Sub
                     If R(0) = 1 Then
                         R(0) = 0
                         HaltTile.Appearance.BackColor = Color.Brown
@@ -398,6 +402,7 @@ Error_Handler:
 
         If m_CONNECTED = True Then
             R = ReadRegisters(&H0, 2, MainForm)
+            If R Is Nothing Then Exit Sub
             Select Case FunctionsAndVariable.Type
                 Case 1 'AXII
                     R(0) = 0
@@ -466,6 +471,7 @@ Error_Handler:
 
         If m_CONNECTED = True Then
             R = ReadRegisters(&H0, 2, MainForm)
+            If R Is Nothing Then Exit Sub
             Select Case FunctionsAndVariable.Type
                 Case 1 'AXII
                     R(0) = 0

@@ -82,9 +82,9 @@ Partial Public Class Run
 
                         If (m_CONNECTED) Then
                             Try
-                                ' Only this first read is guarded. Errors from the later reads in
-                                ' this block reach the caller. A missing reply is only logged; any
-                                ' other error also disconnects.
+                                ' A failed read is logged by ReadRegisters and gives Nothing, which
+                                ' ends the refresh here and after each read below. An exception
+                                ' with a missing reply is only logged; any other also disconnects.
                                 data = ReadRegisters(551, 15, MainForm)
                             Catch ex As Exception
                                 If ex.Message = "No Response from Modbus Slave" Then
@@ -95,6 +95,7 @@ Partial Public Class Run
                                 End If
                                 Exit Sub
                             End Try
+                            If data Is Nothing Then Exit Sub
 
                             ' A register value of 1 leaves the box unchecked; any other value
                             ' checks it.
@@ -124,6 +125,7 @@ Partial Public Class Run
                             ' Word 0 is the profiler flag. Words 1 to 8 hold acceleration,
                             ' deceleration, stop deceleration and max speed as 32-bit pairs.
                             data = ReadRegisters(153, 10, MainForm)
+                            If data Is Nothing Then Exit Sub
                             If data(0) = 1 Then
                                 ProfilerCheckBox.Checked = True
                             Else
@@ -134,6 +136,7 @@ Partial Public Class Run
                             StopDecelerationNumericUpDown.Text = SignedValueLong((data(5) And 65535) + (65536 * (data(6) And 65535)))
                             MaxSpeedNumericUpDown.Text = SignedValueLong((data(7) And 65535) + (65536 * (data(8) And 65535)))
                             data = ReadRegisters(549, 1, MainForm)
+                            If data Is Nothing Then Exit Sub
                             ' A halt value of 1 shows silver; anything else shows brown.
                             If data(0) = 1 Then
                                 HaltTile.Appearance.BackColor = Color.Silver
@@ -157,6 +160,7 @@ Partial Public Class Run
                                 End If
                                 Exit Sub
                             End Try
+                            If data Is Nothing Then Exit Sub
 
                             If data(0) = 1 Then
                                 AbsRelCheckBox.Checked = False
@@ -169,6 +173,7 @@ Partial Public Class Run
                             SpeedSetPointNumericUpDown.Text = SignedValueLong((data(2) And 65535) + (65536 * (data(3) And 65535)))
                             PositionTargetNumericUpDown.Text = SignedValueLong((data(4) And 65535) + (65536 * (data(5) And 65535)))
                             data = ReadRegisters(345, 10, MainForm)
+                            If data Is Nothing Then Exit Sub
                             If data(0) = 1 Then
                                 ProfilerCheckBox.Checked = True
                             Else
@@ -179,6 +184,7 @@ Partial Public Class Run
                             StopDecelerationNumericUpDown.Text = SignedValueLong((data(5) And 65535) + (65536 * (data(6) And 65535)))
                             MaxSpeedNumericUpDown.Text = SignedValueLong((data(7) And 65535) + (65536 * (data(8) And 65535)))
                             data = ReadRegisters(599, 1, MainForm)
+                            If data Is Nothing Then Exit Sub
                             If data(0) = 1 Then
                                 HaltTile.Appearance.BackColor = Color.Silver
                             Else

@@ -42,6 +42,9 @@ Partial Public Class Run
                 AddressOffesetout = Axis1AddressOut
                 If ModbusRTU.m_CONNECTED Then
                     Dim ReadIn = ReadRegisters(551, 15, MainForm)
+                    ' A failed read (logged, Nothing) ends the reads; the Enter handlers below are
+                    ' still added.
+                    If ReadIn Is Nothing Then Exit Select
                     AbsRelCheckBox.Checked = (ReadIn(0) = 0)
                     ' Masking to 16 bits gives SignedValue a raw register word.
                     Dim value As Integer = SignedValue((ReadIn(1) And &HFFFF))
@@ -70,6 +73,7 @@ Partial Public Class Run
                     End If
 
                     ReadIn = ReadRegisters(153, 10, MainForm)
+                    If ReadIn Is Nothing Then Exit Select
                     ' The profiler box is ticked only when the register is exactly 1.
                     If (ReadIn(0) = 1) Then
                         ProfilerCheckBox.Checked = True
@@ -81,6 +85,7 @@ Partial Public Class Run
                     StopDecelerationNumericUpDown.Text = (SignedValueLong((ReadIn(5) And &HFFFF) + &H10000 * (ReadIn(6) And &HFFFF)))
                     MaxSpeedNumericUpDown.Text = (SignedValueLong((ReadIn(7) And &HFFFF) + &H10000 * (ReadIn(8) And &HFFFF)))
                     ReadIn = ReadRegisters(549, 1, MainForm)
+                    If ReadIn Is Nothing Then Exit Select
                     ' A halt register of 1 shows the tile silver, and any other value shows it
                     ' brown.
                     If (ReadIn(0) = 1) Then
@@ -101,6 +106,7 @@ Partial Public Class Run
                 AddressOffesetout = Axis2AddressOut
                 If ModbusRTU.m_CONNECTED Then
                     Dim ReadIn = ReadRegisters(601, 15, MainForm)
+                    If ReadIn Is Nothing Then Exit Select
                     AbsRelCheckBox.Checked = (ReadIn(0) = 0)
                     Dim result As Double = SignedValue(ReadIn(1) And &HFFFF) / Axis2_InputScaler(CurrentSetPointNumericUpDown.TabIndex)
                     CurrentSetPointNumericUpDown.Text = result
@@ -120,6 +126,7 @@ Partial Public Class Run
 
                     End If
                     ReadIn = ReadRegisters(345, 10, MainForm)
+                    If ReadIn Is Nothing Then Exit Select
                     If (ReadIn(0) = 1) Then
                         ProfilerCheckBox.Checked = True
                     Else
@@ -130,6 +137,7 @@ Partial Public Class Run
                     StopDecelerationNumericUpDown.Text = (SignedValueLong((ReadIn(5) And &HFFFF) + &H10000 * (ReadIn(6) And &HFFFF)))
                     MaxSpeedNumericUpDown.Text = (SignedValueLong((ReadIn(7) And &HFFFF) + &H10000 * (ReadIn(8) And &HFFFF)))
                     ReadIn = ReadRegisters(599, 1, MainForm)
+                    If ReadIn Is Nothing Then Exit Select
                     If (ReadIn(0) = 1) Then
                     Else
                     End If

@@ -171,6 +171,109 @@ Public Class ConnectTests
                    End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The drive stops answering while a Run page is shown: showing it again, Ctrl+U, opening another Run page and
+    ''' the Disable, Fault reset, Halt and jog release tiles each end on the failed read (logged) and the program
+    ''' goes on.
+    ''' </summary>
+    <Fact>
+    Public Sub ADriveThatStopsAnsweringLeavesTheRunPageRunning()
+        OnUiThread(Sub(main, folder)
+                       Dim drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25173")
+                       Try
+                           ConnectTcp(main, 25173)
+                           Assert.True(ModbusRTU.m_CONNECTED)
+                           Type = 1
+                           Dim run As New Run()
+                           main.ShowFormInPanel(run, main.SplitContainer1.Panel2)
+                           drive.Dispose()
+
+                           run.Visible = False
+                           run.Visible = True
+                           Handler(run, "CtrlU_KeyDown", New KeyEventArgs(Keys.Control Or Keys.U))
+                           main.ShowFormInPanel(New Run(), main.SplitContainer1.Panel2)
+                           main.ShowFormInPanel(run, main.SplitContainer1.Panel2)
+                           run.DisableTile.PerformClick()
+                           run.FaultResetTile.PerformClick()
+                           run.HaltTile.PerformClick()
+                           Handler(run, "PositiveJogTile_NotClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+                           Handler(run, "NegativeJogTile_NotClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+                           Assert.True(ModbusRTU.m_CONNECTED)
+                           Assert.Contains("No Response from Modbus Slave", main.ModbusTextBox.Text)
+                       Finally
+                           drive.Dispose()
+                       End Try
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The drive stops answering: the main window's Stop Axes, its CANopen PDO tab and that tab's Apply each end on
+    ''' the failed read (logged) and the program goes on.
+    ''' </summary>
+    <Fact>
+    Public Sub ADriveThatStopsAnsweringLeavesStopAxesAndTheCanopenPdoTabRunning()
+        OnUiThread(Sub(main, folder)
+                       Dim drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25175")
+                       Try
+                           ConnectTcp(main, 25175)
+                           Assert.True(ModbusRTU.m_CONNECTED)
+                           drive.Dispose()
+
+                           main.StopAxisButton.PerformClick()
+                           main.RealTime_Charts.SelectedTab = main.CanOpenTabPage
+                           main.COAX1_ApplyButton.PerformClick()
+                           Assert.True(ModbusRTU.m_CONNECTED)
+                           Assert.Contains("No Response from Modbus Slave", main.ModbusTextBox.Text)
+                       Finally
+                           drive.Dispose()
+                       End Try
+                   End Sub)
+    End Sub
+
+    ''' <summary>The same for the EtherCAT PDO tab and its Apply, on a Duet AD EtherCAT.</summary>
+    <Fact>
+    Public Sub ADriveThatStopsAnsweringLeavesTheEthercatPdoTabRunning()
+        OnUiThread(Sub(main, folder)
+                       Dim drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25176", "--product", "33620483")
+                       Try
+                           ConnectTcp(main, 25176)
+                           Assert.True(ModbusRTU.m_CONNECTED)
+                           drive.Dispose()
+
+                           main.RealTime_Charts.SelectedTab = main.EtherCATTabPage
+                           main.ECAX1_ApplyButton.PerformClick()
+                           Assert.True(ModbusRTU.m_CONNECTED)
+                           Assert.Contains("No Response from Modbus Slave", main.ModbusTextBox.Text)
+                       Finally
+                           drive.Dispose()
+                       End Try
+                   End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Restoring the defaults, answered Yes, once the drive has stopped answering: the failed read ends it, logged,
+    ''' and no success is told.
+    ''' </summary>
+    <Fact>
+    Public Sub RestoringDefaultsOnADriveThatStopsAnsweringTellsNoSuccess()
+        OnUiThread(Sub(main, folder)
+                       Dim drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25174")
+                       Try
+                           ConnectTcp(main, 25174)
+                           Assert.True(ModbusRTU.m_CONNECTED)
+                           drive.Dispose()
+                           Yes = True
+                           Restore_Default_Parameters()
+                           Assert.Contains("Are you sure to Restore to Default?", Messages)
+                           Assert.DoesNotContain("Default parameters loaded", Messages)
+                           Assert.Contains("No Response from Modbus Slave", main.ModbusTextBox.Text)
+                       Finally
+                           Yes = False
+                           drive.Dispose()
+                       End Try
+                   End Sub)
+    End Sub
+
     <Fact>
     Public Sub ModbusRtuOnAPtyPairFindsADuetWithItsSto()
         OnUiThread(Sub(main, folder)
@@ -429,9 +532,10 @@ Public Class ConnectTests
 
     ' ---------------------------------------------------------------------------------------------
 
-    ''' <summary>Message boxes the program shows, noted and closed; Choose answers a Devices window.</summary>
+    ''' <summary>Message boxes the program shows, noted and closed (answered Yes while Yes is set); Choose answers a Devices window.</summary>
     Private Shared ReadOnly Messages As New List(Of String)
     Private Shared Choose As Action(Of Devices)
+    Private Shared Yes As Boolean
 
     ''' <summary>On a thread of its own, in a folder of its own: shows MainForm, runs the test, disconnects.</summary>
     Private Shared Sub OnUiThread(test As Action(Of MainForm, String))
@@ -468,7 +572,7 @@ Public Class ConnectTests
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.GetType().FullName.Contains("MessageBox") Then
                 Messages.Add(MessageText(f))
-                f.Close()
+                If Yes Then f.DialogResult = DialogResult.Yes Else f.Close()
             ElseIf TypeOf f Is Devices AndAlso f.Modal AndAlso Choose IsNot Nothing Then
                 Choose(DirectCast(f, Devices))
             End If

@@ -311,6 +311,31 @@ Public Class PageTests
                End Sub)
     End Sub
 
+    ''' <summary>
+    ''' The drive answers after the timeout during a dump refresh: the grid keeps what it showed, and an edited cell
+    ''' is written once the drive answers in time.
+    ''' </summary>
+    <Fact>
+    Public Sub DumpRefreshOnASlowDriveKeepsTheGridAndWritesEdits()
+        OnPage(26171, Nothing, {"1991=4321"},
+               Sub(main, drive)
+                   main.ShowFormInPanel(MemoryReg, main.SplitContainer1.Panel2)
+                   MemoryReg.DumpMetroTabPanel.SelectedIndex = 3
+                   ' A timeout of 0 ms: every reply comes too late.
+                   Dim timeout = ModbusRTU.m_srv.ConnectionTimeout
+                   ModbusRTU.m_srv.ConnectionTimeout = 0
+                   MemoryReg.RefreshButton4.PerformClick()
+                   MemoryReg.DumpMetroTabPanel.SelectedIndex = 0
+                   MemoryReg.RefreshButton1.PerformClick()
+                   ModbusRTU.m_srv.ConnectionTimeout = timeout
+                   Assert.NotEqual("4321", CStr(RowOf(MemoryReg.DumpMetroGrid4, 1991).Cells(3).Value))
+                   MemoryReg.DumpMetroGrid1.ClearSelection()
+                   RowOf(MemoryReg.DumpMetroGrid1, 535).Selected = True
+                   RowOf(MemoryReg.DumpMetroGrid1, 535).Cells(3).Value = 7
+                   drive.Expect("W 535 7")
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub FaultHistoryListsTheStoredFaultsNewestLast()
         ' Slot 0 holds fault bit 2 of 14.12.24 10:30:15, the write index points at it; slot 1 was never written.
@@ -452,6 +477,36 @@ Public Class PageTests
                    page.AI_SafeZero.Text = "6"
                    Enter(page, "DetectValueChange", page.AI_SafeZero)
                    drive.Expect("W 131 6")
+               End Sub)
+    End Sub
+
+    ''' <summary>Apply on the Duet STO page once the drive has gone off writes nothing and leaves the program running.</summary>
+    <Fact>
+    Public Sub DuetStoInputOutputPageTakesALostDrive()
+        OnPage(26173, "33620481", {"645=1"},
+               Sub(main, drive)
+                   Dim sto As New Input_OutputDuetSTO()
+                   main.ShowFormInPanel(sto, main.SplitContainer1.Panel2)
+                   drive.Dispose()
+                   sto.InOutApplyButton.PerformClick()
+                   Assert.True(ModbusRTU.m_CONNECTED)
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The WELVINIA Light page opened once the drive has gone off shows, and its Apply writes nothing; the program
+    ''' goes on.
+    ''' </summary>
+    <Fact>
+    Public Sub WelviniaLightInputOutputPageTakesALostDrive()
+        OnPage(26174, "67175169", {},
+               Sub(main, drive)
+                   drive.Dispose()
+                   Dim page As New Input_Output_WELVINIALight()
+                   main.ShowFormInPanel(page, main.SplitContainer1.Panel2)
+                   Assert.True(page.Visible)
+                   page.InOutApplyButton.PerformClick()
+                   Assert.True(ModbusRTU.m_CONNECTED)
                End Sub)
     End Sub
 
