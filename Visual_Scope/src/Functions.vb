@@ -150,10 +150,11 @@ Module Functions
 
                 Dim serarr() = Scope.SeriesPointArray_CALC(sc.ChartControl_Scope.Series.Item(i).Points, "Y")
                 Dim serarrx() = Scope.SeriesPointArray_CALC(sc.ChartControl_Scope.Series.Item(i).Points, "X")
-                Dim startindex = Array.IndexOf(serarrx, xy.AxisX.ConstantLines(0).AxisValue)
+                Dim startindex = Math.Max(Array.IndexOf(serarrx, xy.AxisX.ConstantLines(0).AxisValue), 0)
                 Dim endindex = Array.IndexOf(serarrx, xy.AxisX.ConstantLines(1).AxisValue)
 
-                ' With X ascending, startindex becomes the last point at or before marker 0.
+                ' With X ascending, startindex becomes the last point at or before marker 0, or
+                ' the first point when marker 0 lies before it.
                 ' Endindex becomes one past the last point at or before marker 1, so it is
                 ' exclusive. For example, with X = 0,1,2,3 and markers at 1.5 and 2.5, the range
                 ' is indices 1 to 2.

@@ -82,10 +82,12 @@ Public Class MainForm
     End Sub
 
     Private Sub TileButtonItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles TileButtonItem.ItemClick
+        If Me.ActiveMdiChild Is Nothing Then Exit Sub
         DirectCast(Me.ActiveMdiChild, Visual_Scope.Scope).WindowState = FormWindowState.Maximized
     End Sub
 
     Private Sub SavePNGButtonItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SavePNGButtonItem.ItemClick
+        If Me.ActiveMdiChild Is Nothing Then Exit Sub
 
         Dim SaveImageFileDialog As New SaveFileDialog()
         SaveImageFileDialog.Filter = "PNG Files (*.png)|*.png"
@@ -578,6 +580,7 @@ Err1:
 
 
         Dim ScopeStat As Scope = DirectCast(Me.ActiveMdiChild, Visual_Scope.Scope)
+        If ScopeStat Is Nothing Then Exit Sub
 
         If ScopeStat.IsActiveMdiChild Then
             If Not ScopeStat.PopUpDataGridView.Visible Then
@@ -610,6 +613,7 @@ Err1:
         Dim Xlimit2 As Double = 0
 
         Dim ScopesSync As Scope = DirectCast(Me.ActiveMdiChild, Visual_Scope.Scope)
+        If ScopesSync Is Nothing Then Exit Sub
         Dim MainForm_Diagram As XYDiagram = ScopesSync.ChartControl_Scope.Diagram
         ' Nothing is synced unless the active chart's cursors are shown. Positions are read once
         ' and written to every chart, the active one included.

@@ -194,7 +194,8 @@ Public Class Scope
 
         ' Leaves I0 at the last sample whose time is at or before the cursor and I1 at the next
         ' one. Index 255 is the last of the 256 samples Add_Series creates, so I1 is held there. A
-        ' cursor before the first sample leaves both at 0.
+        ' cursor before the first sample leaves both at 0. Where both are the same sample, its
+        ' value is read.
         For i As Integer = 0 To arrayX.Length - 1
             If arrayX(i) <= data Then
                 I0 = i
@@ -207,7 +208,7 @@ Public Class Scope
 
         ' Linear interpolation between the two bracketing samples. For example, samples (0.1, 2)
         ' and (0.2, 4) with the cursor at 0.15 give 3.
-        Return Position_In_Size(data, arrayX(I0), arrayX(I1), arrayY(I0), arrayY(I1)).ToString
+        Return If(I0 = I1, arrayY(I0), Position_In_Size(data, arrayX(I0), arrayX(I1), arrayY(I0), arrayY(I1))).ToString
     End Function
 
     Public Sub CL_Moving(ByVal ConstantLine As ConstantLine, ByVal scope As Scope)

@@ -232,7 +232,29 @@ Public Class JobTests
                 Click(main, "StatButtonItem_ItemClick")
                 cells = ramp.PopUpDataGridView.Rows(0).Cells
                 Assert.Equal({"Ramp", 50.0, -10.0, 20.0, 60.0}, Enumerable.Range(0, 5).Select(Function(i) cells(i).Value))
+                ' The user drags cursor 1 left of the first sample: the samples 0 to 140 count, and cursor 1 reads the first.
+                Dim lines = CType(ramp.ChartControl_Scope.Diagram, XYDiagram).AxisX.ConstantLines
+                lines(0).AxisValue = -0.0005
+                ramp.Cursor_Movement(ramp.ChartControl_Scope, New ConstantLineMovedEventArgs(lines(0)))
+                cells = ramp.PopUpDataGridView.Rows(0).Cells
+                Assert.Equal({"Ramp", 50.0, -20.0, 15.0, 70.0}, Enumerable.Range(0, 5).Select(Function(i) cells(i).Value))
+                Assert.Equal("-20", ramp.CursorsVal_ListView.Items(0).SubItems(2).Text)
             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ChartButtons_WithNoChartWindowOpenDoNothing()
+        Dim png = NewFile("none.png")
+        Run(Sub(main)
+                For Each handler In {"StatButtonItem_ItemClick", "SincWindow_ItemClick", "TileButtonItem_ItemClick"}
+                    Click(main, handler)
+                Next
+                Answers.Enqueue((png, 1))
+                Click(main, "SavePNGButtonItem_ItemClick")
+                Answers.Clear()
+                Assert.Empty(main.MdiChildren)
+            End Sub)
+        Assert.False(IO.File.Exists(png))
     End Sub
 
     <Fact>
