@@ -1352,8 +1352,9 @@ Public Class MainForm
         FirstMessage = False
 
         ' Byte 4 of the initiate reply is the block size the device accepts, i.e. how many
-        ' segments go out before its acknowledgement.
-        Dim RX_3rd_BYTE As Short = RXcanMessage(4)
+        ' segments go out before its acknowledgement. The first block sends no more full segments
+        ' than the file holds before its last byte, so the file ends in a later block.
+        Dim RX_3rd_BYTE As Short = Math.Min(RXcanMessage(4), Math.Max(1, (Filesize - 1) \ 7))
         ' pos always points just past the current segment, so the segment is bytes(pos - 7) to
         ' bytes(pos - 1). Example: count 0 gives pos 7 and bytes 0..6; count 1 gives pos 14 and
         ' bytes 7..13.
