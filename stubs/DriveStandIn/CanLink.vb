@@ -175,7 +175,7 @@ Module CanLink
                 ' The block is written to flash before the answer: BlockDownload sets its Receive
                 ' flag only after SendMessage returns, and takes an answer read before as none.
                 Thread.Sleep(5)
-                reply = New Byte() {&HA2, CByte(BlockSegments), CByte(NextBlockSize(BlockSize - Block.Count, False)), 0, 0, 0, 0, 0}
+                reply = New Byte() {&HA2, CByte(BlockSegments), CByte(NextBlockSize(BlockSize - Block.Count)), 0, 0, 0, 0, 0}
                 BlockSegments = 0
             ElseIf (d(0) And &HE1) = &HC1 Then
                 ' The end: bytes 1..2 carry the image's last two bytes (its CRC, put there by
@@ -210,7 +210,8 @@ Module CanLink
             Block = New List(Of Byte)
             BlockSegments = 0
             reply(0) = &HA4
-            reply(4) = CByte(NextBlockSize(BlockSize, True))
+            ' The first block may take the device's whole buffer, 127 segments.
+            reply(4) = 127
         Else
             reply(0) = &H80
             Array.Copy(BitConverter.GetBytes(&H6020000), 0, reply, 4, 4)
@@ -220,10 +221,9 @@ Module CanLink
 
     ' Segments per block (at most 127) for the rest of the image. BlockDownload ends the file only
     ' in a block that it is told covers the rest (7 bytes a segment), and then only if the block
-    ' ends with the file; after any other block at least 8 bytes must be left, and the first block
-    ' is never the last.
-    Private Function NextBlockSize(rest As Integer, first As Boolean) As Integer
-        If Not first AndAlso rest <= 7 * 127 Then Return Math.Max(1, (rest + 6) \ 7)
+    ' ends with the file; after any other block at least 8 bytes must be left.
+    Private Function NextBlockSize(rest As Integer) As Integer
+        If rest <= 7 * 127 Then Return Math.Max(1, (rest + 6) \ 7)
         Return Math.Max(1, Math.Min(127, (rest - 8) \ 7))
     End Function
 

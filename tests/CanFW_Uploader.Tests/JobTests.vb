@@ -31,16 +31,21 @@ Public Class JobTests
     <Fact>
     Public Sub UploadsTheBinToTheNode()
         Link(35032)
-        Dim file = UI.Image(2000)
         Using standIn = UI.CanNode(35032, 9)
             UI.Run(Sub(main)
                        main.NodeIDSelector.Value = 9
                        main.Connect.PerformClick()
-                       UI.Answers.Enqueue(file)
-                       main.AppTransferButton.PerformClick()
-                       Assert.True(UiThread.WaitFor(Function() UI.Shown("Application Transfer Complete"), 30))
-                       Assert.Equal(IO.File.ReadAllBytes(file), IO.File.ReadAllBytes(standIn.Received))
-                       Assert.Equal(main.TransmissionStatusBar.Maximum, main.TransmissionStatusBar.Value)
+                       ' The second file is shorter than the 127 segments the device offers for the first block.
+                       For Each file In {UI.Image(2000), UI.Image(300)}
+                           SyncLock UI.Messages
+                               UI.Messages.Clear()
+                           End SyncLock
+                           UI.Answers.Enqueue(file)
+                           main.AppTransferButton.PerformClick()
+                           Assert.True(UiThread.WaitFor(Function() UI.Shown("Application Transfer Complete"), 30))
+                           Assert.Equal(IO.File.ReadAllBytes(file), IO.File.ReadAllBytes(standIn.Received))
+                           Assert.Equal(main.TransmissionStatusBar.Maximum, main.TransmissionStatusBar.Value)
+                       Next
                    End Sub)
         End Using
     End Sub
