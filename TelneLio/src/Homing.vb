@@ -139,6 +139,7 @@ Public Class Homing
         Dim Output As Object = 0
         If m_CONNECTED Then ''' Check connection
             Output = ReadRegisters(m_BaseOutput + 2, 1, MainForm)
+            If Output Is Nothing Then Exit Sub
             Output(0) = 0
             ' Both control registers are driven to 0 first, so each ends with a change from 0 to 1
             ' even if it was already set. The 10 ms sleeps space the writes apart and block the UI
@@ -166,6 +167,7 @@ Public Class Homing
         Dim Output As Object = 0
         If m_CONNECTED Then ''' Check connection
             Output = ReadRegisters(m_BaseOutput + 2, 1, MainForm)
+            If Output Is Nothing Then Exit Sub
             Output(0) = 0
             ' Register +9 is held at 1 while +7 and +6 are cleared, then set back to 0 at the end.
             WriteSingleRegister(m_BaseInput + 9, CInt(1), MainForm)
@@ -366,6 +368,8 @@ Public Class Homing
             End If
             Exit Sub
         End Try
+        ' ReadRegisters logs a failed read and returns Nothing; the page then stays as it was.
+        If valueArray Is Nothing Then Exit Sub
         ' If the box was checked, clearing it raises CheckedChanged and writes 0 to the reset
         ' register.
         ResetAbsPOS.Checked = False

@@ -20,6 +20,8 @@ Partial Public Class Input_OutputPC
             End If
             Exit Sub
         End Try
+        ' ReadRegisters logs a failed read and returns Nothing; the screen then stays as it was.
+        If Actual_Regs_Vals Is Nothing Then Exit Sub
 
         For Each tlp5 As Control In TableLayoutPanel5.Controls
             If tlp5.GetType().FullName = "MetroFramework.Controls.MetroComboBox" Then
@@ -163,6 +165,7 @@ Partial Public Class Input_OutputPC
         ' Six registers are read per axis. Index 1 is the analog-input enable and index 4 is the
         ' offset.
         Actual_Regs_Vals = ReadRegisters(Axis1AddressPar, 6, MainForm)
+        If Actual_Regs_Vals Is Nothing Then Exit Sub
         AnalogInEnableAx1CheckBox.Checked = Actual_Regs_Vals(1)
         ' SignedValue is applied to the offset before it is shown.
         AI1_Offset.Text = SignedValue(Actual_Regs_Vals(4))
@@ -177,6 +180,7 @@ Partial Public Class Input_OutputPC
         Next
 
         Actual_Regs_Vals = ReadRegisters(Axis2AddressPar, 6, MainForm)
+        If Actual_Regs_Vals Is Nothing Then Exit Sub
         AnalogInEnableAX2CheckBox.Checked = Actual_Regs_Vals(1)
         AI2_Offset.Text = SignedValue(Actual_Regs_Vals(4))
 
@@ -195,6 +199,7 @@ Partial Public Class Input_OutputPC
         ' Reads the block first so that any register this screen does not set is written back with
         ' the value it already had.
         Temp_Arr = ReadRegisters(20, 28, MainForm)
+        If Temp_Arr Is Nothing Then Exit Sub
 
         ' Every function combo must have a selection here, because ToString on an empty
         ' SelectedItem throws.

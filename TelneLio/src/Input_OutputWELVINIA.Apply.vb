@@ -10,6 +10,7 @@ Partial Public Class Input_OutputWELVINIA
             ' The block starting at register 20 is read first so that slots this form never sets
             ' (8, 9, 22, 23) keep their drive values when the whole block is written back below.
             InOutParArray = ReadRegisters(20, 28, MainForm)
+            If InOutParArray Is Nothing Then Exit Sub
         Else
             ' Disconnected there is no block to write back, and nothing to read the page from.
             Exit Sub

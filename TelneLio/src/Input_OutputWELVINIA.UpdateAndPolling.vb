@@ -24,6 +24,8 @@ Partial Public Class Input_OutputWELVINIA
             End If
             Exit Sub
         End Try
+        ' ReadRegisters logs a failed read and returns Nothing; the form then stays as it was.
+        If DataRead Is Nothing Then Exit Sub
 
         'INPUT MODBUS FUNCTIONS
         For Each ctr As Control In TableLayoutPanel5.Controls
@@ -148,6 +150,7 @@ Partial Public Class Input_OutputWELVINIA
 
         'MODBUS AXIS 1 PARAMETER READ
         DataRead = ReadRegisters(Axis1AddressPar, 6, MainForm)
+        If DataRead Is Nothing Then Exit Sub
 
         ' Index 1 is register Axis1AddressPar + 1. When Checked changes here, CheckedChanged
         ' writes that value back to the drive.
@@ -163,6 +166,7 @@ Partial Public Class Input_OutputWELVINIA
 
         'MODBUS AXIS 2 PARAMETER READ
         DataRead = ReadRegisters(Axis2AddressPar, 6, MainForm)
+        If DataRead Is Nothing Then Exit Sub
 
         ' Same layout as axis 1. Assigning Checked can trigger a write to Axis2AddressPar + 1.
         AnalogInEnableAX2CheckBox.Checked = DataRead(1)

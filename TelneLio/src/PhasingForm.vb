@@ -65,7 +65,10 @@ Public Class PhasingForm
                 ErrorCounter = 0
                 ' This reads back the same register that the phase edit writes, TabIndex 101 plus
                 ' the axis offset.
-                PosFeedbackPhase.Text = ReadRegisters(AddressOffeset + 101, 2, MainForm)(0)
+                Dim Phase() As Integer = ReadRegisters(AddressOffeset + 101, 2, MainForm)
+                ' A failed read is logged and gives Nothing; the phase shown then stays as it was.
+                If Phase Is Nothing Then Exit Sub
+                PosFeedbackPhase.Text = Phase(0)
                 Select Case [Type]
                     Case 1
                         Axis1Data.PosFeedbackPhase.Text = PosFeedbackPhase.Text

@@ -447,6 +447,39 @@ Public Class ConnectTests
                    End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Over CANopen, the phasing window's enable set back to FALSE once the drive has stopped answering ends on the
+    ''' failed read of the phase (logged) and the program goes on.
+    ''' </summary>
+    <Fact>
+    Public Sub CanopenPhasingWindowTakesALostDrive()
+        OnUiThread(Sub(main, folder)
+                       Environment.SetEnvironmentVariable("VCI_CAN_LINK", "127.0.0.1:25191")
+                       Dim drive As New StandIn(folder, "--http", "0", "--modbus", "0", "--can", "25191")
+                       ConnPar.NodeIDSelector.Value = 1
+                       Try
+                           Can_Open.deviceList = Ixxat.Vci4.VciServer.Instance().DeviceManager.GetDeviceList()
+                           Can_Open.SelectDevice(1000)
+                           Can_Open.InitSocket(0)
+                           Can_Open.CanCOM_Active = True
+                           ModbusRTU.m_CONNECTED = True
+                           Type = 1
+                           Dim phasing As New PhasingForm()
+                           main.ShowFormInPanel(phasing, main.SplitContainer1.Panel2)
+                           phasing.EnableUP.SelectedItem = "TRUE"
+                           drive.Dispose()
+                           phasing.EnableUP.SelectedItem = "FALSE"
+                           Assert.False(phasing.PhasingIsRunning)
+                           Assert.Contains("The message was NOT received successfully.", main.ModbusTextBox.Text)
+                       Finally
+                           Can_Open.CanCOM_Active = False
+                           ModbusRTU.m_CONNECTED = False
+                           Can_Open.CloseCurrentExistingController()
+                           drive.Dispose()
+                       End Try
+                   End Sub)
+    End Sub
+
     ''' <summary>A gain above 32767 entered in a control loops editor is written, on axis 2 and on axis 1.</summary>
     <Fact>
     Public Sub ControlLoopsEditorsWriteAGainAbove32767()

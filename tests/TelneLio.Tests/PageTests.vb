@@ -145,6 +145,26 @@ Public Class PageTests
     End Sub
 
     ''' <summary>
+    ''' The homing page once the drive has gone off: Start, Stop and Refresh each end on the failed read (logged); the
+    ''' program goes on.
+    ''' </summary>
+    <Fact>
+    Public Sub HomingPageTakesALostDrive()
+        OnPage(26193, Nothing, {},
+               Sub(main, drive)
+                   Type = 1
+                   Dim home As New Homing()
+                   main.ShowFormInPanel(home, main.SplitContainer1.Panel2)
+                   drive.Dispose()
+                   home.StartButton.PerformClick()
+                   home.StopButton.PerformClick()
+                   home.RefreshButton.PerformClick()
+                   Assert.True(ModbusRTU.m_CONNECTED)
+                   Assert.Contains("No Response from Modbus Slave", main.ModbusTextBox.Text)
+               End Sub)
+    End Sub
+
+    ''' <summary>
     ''' The homing status follows the drive (702 = 8), on a page of its own, written on the page's thread by its
     ''' refresh loop.
     ''' </summary>
@@ -477,6 +497,43 @@ Public Class PageTests
                    page.AI_SafeZero.Text = "6"
                    Enter(page, "DetectValueChange", page.AI_SafeZero)
                    drive.Expect("W 131 6")
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The WELVINIA 550 page once the drive has gone off: shown again and applied, it ends on the failed read (logged)
+    ''' and shows no function as unknown; the program goes on.
+    ''' </summary>
+    <Fact>
+    Public Sub Welvinia550InputOutputPageTakesALostDrive()
+        OnPage(26191, Nothing, {},
+               Sub(main, drive)
+                   Dim page As New Input_OutputWELVINIA()
+                   main.ShowFormInPanel(page, main.SplitContainer1.Panel2)
+                   drive.Dispose()
+                   page.Visible = False
+                   page.Visible = True
+                   page.InOutApplyButton.PerformClick()
+                   Assert.True(ModbusRTU.m_CONNECTED)
+                   Assert.Contains("No Response from Modbus Slave", main.ModbusTextBox.Text)
+                   Assert.DoesNotContain("Unknown I/O Function", main.ModbusTextBox.Text)
+               End Sub)
+    End Sub
+
+    ''' <summary>The same on the Pallet Conveyor page.</summary>
+    <Fact>
+    Public Sub PalletConveyorInputOutputPageTakesALostDrive()
+        OnPage(26192, "50397442", {},
+               Sub(main, drive)
+                   Dim page As New Input_OutputPC()
+                   main.ShowFormInPanel(page, main.SplitContainer1.Panel2)
+                   drive.Dispose()
+                   page.Visible = False
+                   page.Visible = True
+                   page.PCInOutApplyButton.PerformClick()
+                   Assert.True(ModbusRTU.m_CONNECTED)
+                   Assert.Contains("No Response from Modbus Slave", main.ModbusTextBox.Text)
+                   Assert.DoesNotContain("Unknown I/O Function", main.ModbusTextBox.Text)
                End Sub)
     End Sub
 
