@@ -228,6 +228,17 @@ Public Class DriveTests
         Next
     End Sub
 
+    ''' <summary>The serial Upload window on the given port with the firmware file chosen.</summary>
+    Private Shared Function UploadForm(fw As String, port As String) As Upload
+        Reset(fw)
+        Dim frm As New Upload
+        frm.Show()
+        frm.M_PortComboBox.Items.Add(port)
+        frm.M_PortComboBox.SelectedItem = port
+        frm.FileSel.PerformClick()
+        Return frm
+    End Function
+
     <Fact>
     Public Sub UploadSendsTheFirmwareThroughTheSerialBootloader()
         Dim dir = NewFolder()
@@ -237,12 +248,7 @@ Public Class DriveTests
         Dim socat = StandIn.PtyPair(pc, dev, 10)
         Try
             Using drive As New StandIn(dir, "--modbus", "0", "--http", "0", "--can", "0", "--serial", dev)
-                Reset(fw)
-                Dim frm As New Upload
-                frm.Show()
-                frm.M_PortComboBox.Items.Add(pc)
-                frm.M_PortComboBox.SelectedItem = pc
-                frm.FileSel.PerformClick()
+                Dim frm = UploadForm(fw, pc)
                 frm.BootMode.PerformClick()
                 frm.Start.PerformClick()
                 Assert.True(WaitFor(Function() Messages.Contains("Application programmed"), 30), frm.TextBox.Text & String.Join(",", Messages) & String.Join(",", drive.Lines()))
@@ -265,12 +271,7 @@ Public Class DriveTests
         Try
             Using fromPc As New FileStream(dev, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1),
                   toPc As New FileStream(dev, FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 1)
-                Reset(fw)
-                Dim frm As New Upload
-                frm.Show()
-                frm.M_PortComboBox.Items.Add(pc)
-                frm.M_PortComboBox.SelectedItem = pc
-                frm.FileSel.PerformClick()
+                Dim frm = UploadForm(fw, pc)
                 ' The write of the 11 registers from 517 (31 bytes) gets the exception reply illegal data address (CRC low byte first).
                 Dim refuse = Task.Run(Sub()
                                           Dim request(30) As Byte, got As Integer
@@ -306,12 +307,7 @@ Public Class DriveTests
         Dim socat = StandIn.PtyPair(pc, dev, 10)
         Try
             Using drive As New StandIn(dir, "--modbus", "0", "--http", "0", "--can", "0", "--serial", dev)
-                Reset(fw)
-                Dim frm As New Upload
-                frm.Show()
-                frm.M_PortComboBox.Items.Add(pc)
-                frm.M_PortComboBox.SelectedItem = pc
-                frm.FileSel.PerformClick()
+                Dim frm = UploadForm(fw, pc)
                 frm.BootMode.PerformClick()
                 frm.Start.PerformClick()
                 Assert.True(WaitFor(Function() Messages.Contains("Application programmed"), 30))

@@ -72,8 +72,7 @@ Public Class ConnectTests
     <Fact>
     Public Sub ADriveThatStopsAnsweringLeavesTheControlLoopsPageRunning()
         OnUiThread(Sub(main, folder)
-                       Dim drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25162")
-                       Try
+                       Using drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25162")
                            ConnectTcp(main, 25162)
                            Assert.True(ModbusRTU.m_CONNECTED)
                            Type = 1
@@ -92,9 +91,7 @@ Public Class ConnectTests
                            Dim logged = main.ModbusTextBox.Text
                            loops.Stop_loop()
                            Assert.NotEmpty(main.ModbusTextBox.Text.Substring(logged.Length).Trim())
-                       Finally
-                           drive.Dispose()
-                       End Try
+                       End Using
                    End Sub)
     End Sub
 
@@ -102,8 +99,7 @@ Public Class ConnectTests
     <Fact>
     Public Sub ADriveThatStopsAnsweringLeavesTheInputsPageOpening()
         OnUiThread(Sub(main, folder)
-                       Dim drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25163")
-                       Try
+                       Using drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25163")
                            ConnectTcp(main, 25163)
                            Assert.True(ModbusRTU.m_CONNECTED)
                            drive.Dispose()
@@ -113,9 +109,7 @@ Public Class ConnectTests
                            main.ShowFormInPanel(page, main.SplitContainer1.Panel2)
                            Assert.True(page.Visible)
                            Assert.Equal("Axis #1 Inputs", page.InputsGroupBox.Text)
-                       Finally
-                           drive.Dispose()
-                       End Try
+                       End Using
                    End Sub)
     End Sub
 
@@ -126,8 +120,7 @@ Public Class ConnectTests
     <Fact>
     Public Sub ADriveThatStopsAnsweringAsALoopTestStopsLeavesThePollRunning()
         OnUiThread(Sub(main, folder)
-                       Dim drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25171")
-                       Try
+                       Using drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25171")
                            ConnectTcp(main, 25171)
                            Assert.True(ModbusRTU.m_CONNECTED)
                            Type = 1
@@ -140,9 +133,7 @@ Public Class ConnectTests
                            Assert.Equal(0, loops.mMode)
                            Assert.True(main.Timer.Enabled)
                            Assert.Contains("WARNING !!!!!!! No Response from Modbus Slave", main.ModbusTextBox.Text)
-                       Finally
-                           drive.Dispose()
-                       End Try
+                       End Using
                    End Sub)
     End Sub
 
@@ -179,8 +170,7 @@ Public Class ConnectTests
     <Fact>
     Public Sub ADriveThatStopsAnsweringLeavesTheRunPageRunning()
         OnUiThread(Sub(main, folder)
-                       Dim drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25173")
-                       Try
+                       Using drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25173")
                            ConnectTcp(main, 25173)
                            Assert.True(ModbusRTU.m_CONNECTED)
                            Type = 1
@@ -200,9 +190,7 @@ Public Class ConnectTests
                            Handler(run, "NegativeJogTile_NotClick", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
                            Assert.True(ModbusRTU.m_CONNECTED)
                            Assert.Contains("No Response from Modbus Slave", main.ModbusTextBox.Text)
-                       Finally
-                           drive.Dispose()
-                       End Try
+                       End Using
                    End Sub)
     End Sub
 
@@ -213,8 +201,7 @@ Public Class ConnectTests
     <Fact>
     Public Sub ADriveThatStopsAnsweringLeavesStopAxesAndTheCanopenPdoTabRunning()
         OnUiThread(Sub(main, folder)
-                       Dim drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25175")
-                       Try
+                       Using drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25175")
                            ConnectTcp(main, 25175)
                            Assert.True(ModbusRTU.m_CONNECTED)
                            drive.Dispose()
@@ -224,9 +211,7 @@ Public Class ConnectTests
                            main.COAX1_ApplyButton.PerformClick()
                            Assert.True(ModbusRTU.m_CONNECTED)
                            Assert.Contains("No Response from Modbus Slave", main.ModbusTextBox.Text)
-                       Finally
-                           drive.Dispose()
-                       End Try
+                       End Using
                    End Sub)
     End Sub
 
@@ -234,8 +219,7 @@ Public Class ConnectTests
     <Fact>
     Public Sub ADriveThatStopsAnsweringLeavesTheEthercatPdoTabRunning()
         OnUiThread(Sub(main, folder)
-                       Dim drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25176", "--product", "33620483")
-                       Try
+                       Using drive As New StandIn(folder, "--http", "0", "--can", "0", "--modbus", "25176", "--product", "33620483")
                            ConnectTcp(main, 25176)
                            Assert.True(ModbusRTU.m_CONNECTED)
                            drive.Dispose()
@@ -244,9 +228,7 @@ Public Class ConnectTests
                            main.ECAX1_ApplyButton.PerformClick()
                            Assert.True(ModbusRTU.m_CONNECTED)
                            Assert.Contains("No Response from Modbus Slave", main.ModbusTextBox.Text)
-                       Finally
-                           drive.Dispose()
-                       End Try
+                       End Using
                    End Sub)
     End Sub
 
