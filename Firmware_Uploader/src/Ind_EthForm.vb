@@ -649,6 +649,7 @@ Public Class Ind_EthForm
         Dim ipParts() As String = ipToValidate.Split(".")
         If ipParts.Length = 4 Then
             For i = 0 To ipParts.Length - 1
+                If ipParts(i) = "" Then Continue For
                 ipParts(i) = ipParts(i).TrimStart("0")
 
                 If ipParts(i) = "" Then

@@ -18,7 +18,9 @@ Public Class DriveTests
         frm.TCP_Port.Text = ModbusPort
         frm.TransferWaitingTime = 100
         frm.Start_IP.Text = "127.0.0.1"
-        frm.Last_IP.Text = "127.0.0.1"
+        ' Typed as a user types it, each character at the caret.
+        frm.Last_IP.Clear()
+        For Each c In "127.0.0.1" : frm.Last_IP.SelectedText = c : Next
         frm.ManualSelButton.PerformClick()
         Return frm
     End Function
